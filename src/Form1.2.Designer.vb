@@ -1,0 +1,51 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents SingleDepletionToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CumulativeDepletionToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ShowCalibrationFromToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ModelSelectionToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents NewProjectToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents OpenProjectToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents SaveProjectToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents UseRainfallDataToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents AutomaticRecessionSelectToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents CreateToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator8 As ToolStripSeparator
+    Friend WithEvents ToolStripSeparator6 As ToolStripSeparator
+    Friend WithEvents ToolStripSeparator7 As ToolStripSeparator
+    Friend WithEvents ToolStripSeparator9 As ToolStripSeparator
+    Friend WithEvents ModelSelectionToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents CalibrationFormToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator10 As ToolStripSeparator
+    Friend WithEvents CreateResultTableToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents DeleteAllDataToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator12 As ToolStripSeparator
+    Friend WithEvents OutflowDataTypeToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents DailyToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents WeeToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents DataGridView9 As DataGridView
+    Friend WithEvents DataGridViewTextBoxColumn5 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn6 As DataGridViewTextBoxColumn
+    Friend WithEvents ViewSelectedRecessionToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ImportDataToAnalyseToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents SlidingOfRecessionCurvesToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents DataGridView11 As DataGridView
+    Friend WithEvents DataGridView10 As DataGridView
+    Friend WithEvents Column14 As DataGridViewTextBoxColumn
+    Friend WithEvents Column15 As DataGridViewTextBoxColumn
+    Friend WithEvents Column16 As DataGridViewTextBoxColumn
+    Friend WithEvents Column17 As DataGridViewTextBoxColumn
+    Friend WithEvents DeleteSelectedRecessionToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents DeleteOutflowDataToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents DeleteRainfallDataToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator5 As ToolStripSeparator
+    Friend WithEvents ToolStripSeparator13 As ToolStripSeparator
+    Friend WithEvents ToolStrip1 As ToolStrip
+    Friend WithEvents ToolStripButton1 As ToolStripButton
+    Friend WithEvents ToolStripButton2 As ToolStripButton
+    Friend WithEvents ToolStripSeparator14 As ToolStripSeparator
+    Friend WithEvents ToolStripButton3 As ToolStripButton
+    Friend WithEvents ToolStripButton4 As ToolStripButton
+    Friend WithEvents ToolStripButton5 As ToolStripButton
+End Class
