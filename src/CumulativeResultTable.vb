@@ -28,11 +28,11 @@ Public Class CumulativeResultTable
         ' Removing the columns first means the headers built below start from index 0.
         DataGridView1.Columns.Clear()
         'Table_result
-        DataGridView1.Rows(0).Cells(0).Value = Form1.DataGridView11.Rows.Count - 2
 
         'sub-regime 1
         ' Adding
         DataGridView1.Columns.Add("A", "1.subregime")
+        DataGridView1.Rows.Add()
 
         ' Col is the index of this sub-regime's label column, and its parameters follow at Col+1
         ' onward. For sub-regime 1 it is 0, so the literal cell indexes 0..4 below match
@@ -623,7 +623,7 @@ Public Class CumulativeResultTable
 
                     DataGridView1.Rows(Ro).Cells(Col + 0).Value = "model Padilla "
                     DataGridView1.Rows(Ro).Cells(Col + 1).Value = CumulativeParameterCalibration.TextBox114.Text * 1
-                    DataGridView1.Rows(Ro).Cells(Col + 2).Value = CumulativeParameterCalibration.TextBox110.Text * 1
+                    DataGridView1.Rows(Ro).Cells(Col + 2).Value = CumulativeParameterCalibration.TextBox111.Text * 1
                     DataGridView1.Rows(Ro).Cells(Col + 3).Value = CumulativeParameterCalibration.TextBox113.Text * 1
                     DataGridView1.Rows(Ro).Cells(Col + 4).Value = CumulativeParameterCalibration.TextBox112.Text * 1
                 Case 4

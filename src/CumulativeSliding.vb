@@ -156,9 +156,9 @@ Public Class CumulativeSliding
                         Form1.DataGridView11.Columns.Add(i + 1, i + 1)
                         RadaPrvok = DataGridView1.Rows(i).Cells(1).Value * 1
                         For a = 0 To .Rows.Count - 1
-                            If Form1.DataGridView11.Rows.Count - 1 <= a + RadaPrvok Then
+                            Do While Form1.DataGridView11.Rows.Count - 1 <= a + RadaPrvok
                                 Form1.DataGridView11.Rows.Add()
-                            End If
+                            Loop
                             ' A curve with shift s lands s rows lower in the main table, so its
                             ' row a goes to row a + s and the first s rows of its column stay
                             ' empty. Rows are added as needed to make room.
@@ -319,7 +319,7 @@ Public Class CumulativeSliding
                     Chart4.Series.Item(e.RowIndex).Points.Clear()
                     For i = 0 To .Rows.Count - 1
                         If .Rows(i).Cells(e.RowIndex).Value > 0 Then
-                            Chart4.Series.Item(e.RowIndex).Points.AddXY(i + 1 + HScrollBar1.Value, .Rows(i).Cells(e.RowIndex).Value)
+                            Chart4.Series.Item(e.RowIndex).Points.AddXY(i + 1 + DataGridView1.Rows(e.RowIndex).Cells(1).Value, .Rows(i).Cells(e.RowIndex).Value)
                         Else
                             Exit For
                         End If

@@ -39,7 +39,7 @@ Partial Public Class Form1
 
             SaveFileDialog1.ShowDialog()
             If SaveFileDialog1.FileName <> "" Then
-
+                Project = SaveFileDialog1.FileName
                 SaveProject()
             End If
 

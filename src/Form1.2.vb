@@ -349,6 +349,8 @@ Partial Public Class Form1
     ''' new row is skipped.
     ''' </summary>
     Private Sub DataGridView5_RowsAdded(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowsAddedEventArgs) Handles DataGridView5.RowsAdded
+        ' Mono refuses to size the headers while only the new row is there; that error is skipped.
+        On Error Resume Next
         Dim i As Integer = 1
         For Each row As DataGridViewRow In DataGridView5.Rows
             If row.IsNewRow Then Continue For
@@ -362,6 +364,8 @@ Partial Public Class Form1
     ''' Removing a row shifts the rows after it, so every header is renumbered.
     ''' </summary>
     Private Sub DataGridView5_RowsRemoved(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowsRemovedEventArgs) Handles DataGridView5.RowsRemoved
+        ' Mono refuses to size the headers while only the new row is there; that error is skipped.
+        On Error Resume Next
         Dim i As Integer = 1
         For Each row As DataGridViewRow In DataGridView5.Rows
             If row.IsNewRow Then Continue For
@@ -372,6 +376,8 @@ Partial Public Class Form1
     End Sub
 
     Private Sub DataGridView7_RowsAdded(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowsAddedEventArgs) Handles DataGridView7.RowsAdded
+        ' Mono refuses to size the headers while only the new row is there; that error is skipped.
+        On Error Resume Next
         Dim i As Integer = 1
         For Each row As DataGridViewRow In DataGridView7.Rows
             If row.IsNewRow Then Continue For
@@ -382,6 +388,8 @@ Partial Public Class Form1
     End Sub
 
     Private Sub DataGridView7_RowsRemoved(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowsRemovedEventArgs) Handles DataGridView7.RowsRemoved
+        ' Mono refuses to size the headers while only the new row is there; that error is skipped.
+        On Error Resume Next
         Dim i As Integer = 1
         For Each row As DataGridViewRow In DataGridView7.Rows
             If row.IsNewRow Then Continue For

@@ -1363,7 +1363,7 @@ Partial Public Class Form1
                         w.WriteString(CumulativeParameterCalibration.TextBox108.Text)
                     Case 3  ' Q-t: Reserv noharris
                         w.WriteString(CumulativeParameterCalibration.TextBox114.Text & "|")
-                        w.WriteString(CumulativeParameterCalibration.TextBox110.Text & "|")
+                        w.WriteString(CumulativeParameterCalibration.TextBox111.Text & "|")
                         w.WriteString(CumulativeParameterCalibration.TextBox113.Text & "|")
                         w.WriteString(CumulativeParameterCalibration.TextBox112.Text)
                     Case 4  '   Exp. function

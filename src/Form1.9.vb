@@ -73,8 +73,8 @@ Partial Public Class Form1
 
             If DailyToolStripMenuItem.Checked = True Then NocQ = 1 Else NocQ = 7
             For aktualnyriadokJ = 0 To (Me.DataGridView8.Rows.Count - 2)
-                ' Each result row is one calendar day after the previous one.
-                aktualnyriadokDate = StartTemp.AddDays(aktualnyriadokJ)
+                ' Each result row is one time step (NocQ days) after the previous one.
+                aktualnyriadokDate = StartTemp.AddDays(aktualnyriadokJ * NocQ)
                 .DataGridView1.Rows(aktualnyriadokJ).Cells(0).Value = aktualnyriadokDate.ToShortDateString
             Next
 
@@ -109,7 +109,7 @@ Partial Public Class Form1
 
     Private Sub CalculatedRecessionToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CalculatedRecessionToolStripMenuItem.Click
         On Error Resume Next
-        If Me.DataGridView11.Rows.Count < 3 Or Me.DataGridView10.Rows.Count < 3 Then MsgBox("No calculated recession data.", 48) : Exit Sub
+        If Me.DataGridView10.Rows.Count < 3 Then MsgBox("No calculated recession data.", 48) : Exit Sub
         Me.Cursor = Cursors.WaitCursor
         TableResults.Show()
         Dim Result As Decimal
@@ -139,7 +139,7 @@ Partial Public Class Form1
                 .Rows(j).Cells(0).Value = j + 1
             Next
 
-            For j = 0 To Me.DataGridView11.Rows.Count - 1
+            For j = 0 To Me.DataGridView10.Rows.Count - 1
                 k = 0
                 For i = 0 To PoslednaModelovanaHodnotaJED - 1
                     k += 1
@@ -440,7 +440,7 @@ Partial Public Class Form1
             Me.Text = "RC 4.0 - Openning Rainfal Data..."
             Dim readsubor As StreamReader
             Me.Cursor = Cursors.WaitCursor
-            readsubor = New StreamReader(OpenFileDialog1.FileName.ToString)
+            readsubor = New StreamReader(Cesta_Zrazky)
             Dim subrindex As Integer
             Dim riadoksuboru As String = ""
             Dim riadoksuboruSplit() As String

@@ -798,4 +798,55 @@ Partial Public Class GAGeneration
         End With
     End Sub
 
+    Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button17.Click
+        If BackgroundWorker1.IsBusy Then Exit Sub
+        ' The last grid row is the empty row for new entries, so one segment needs two rows.
+        If DataGridView1.Rows.Count < 2 Then
+            MsgBox("There are no recession segments. Cut them first.", MsgBoxStyle.Exclamation)
+            Exit Sub
+        End If
+        If Not (IsNumeric(TextBox2.Text) And IsNumeric(TextBox3.Text) And IsNumeric(TextBox5.Text) And IsNumeric(TextBox6.Text) And IsNumeric(TextBox4.Text) And IsNumeric(TextBox7.Text)) Then
+            MsgBox("The parameters of the evolution must be numbers.", MsgBoxStyle.Exclamation)
+            Exit Sub
+        End If
+        DataGridView2.Rows.Clear()
+        DataGridView2.Rows.Add(DataGridView1.Rows.Count)
+        Chart3.Series(0).Points.Clear()
+        Chart3.Series(1).Points.Clear()
+        Chart4.Series(0).Points.Clear()
+        ' GG can already be one past the last generation when its last report is drawn.
+        ProgressBar1.Maximum = CInt(TextBox2.Text) + 1
+        ProgressBar1.Value = 0
+        Button12.Enabled = False
+        Button13.Enabled = False
+        Button14.Enabled = False
+        Button18.Enabled = False
+        BackgroundWorker1.RunWorkerAsync()
+    End Sub
+
+    Private Sub BackgroundWorker1_ProgressChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ProgressChangedEventArgs) Handles BackgroundWorker1.ProgressChanged
+        Dim J, T As Integer
+        Dim Best() As Decimal = GrawBestGen
+        Chart3.Series(0).Points.AddXY(GG, DrawBest)
+        Chart3.Series(1).Points.AddXY(GG, DrawAverage)
+        ' Each segment is drawn from its position in the best individual, up to its first empty cell.
+        Chart4.Series(0).Points.Clear()
+        For J = 0 To Best.Length - 1
+            For T = 0 To DataGridView1.Columns.Count - 1
+                If Not DataGridView1.Rows(J).Cells(T).Value > 0 Then Exit For
+                Chart4.Series(0).Points.AddXY(Best(J) + T, DataGridView1.Rows(J).Cells(T).Value)
+            Next T
+        Next J
+        ProgressBar1.Value = GG
+    End Sub
+
+    Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        Button12.Enabled = True
+        Button13.Enabled = True
+        Button14.Enabled = True
+        Button18.Enabled = True
+        ' A cancelled run has already asked about its best solution.
+        If Not e.Cancelled Then MsgBox("The evolution was finished.", MsgBoxStyle.Information)
+    End Sub
+
 End Class

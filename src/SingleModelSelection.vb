@@ -64,8 +64,7 @@ Public Class SingleModelSelection
 
 
         With Form1.Chart3
-            ' The chart is rebuilt from scratch, so Discharge is always index 0. Sub-regime n
-            ' lands at index n only when every lower sub-regime is enabled too.
+            ' The chart is rebuilt from scratch, so Discharge is always index 0.
             .Series.Clear()
 
             .Series.Add("Discharge")
@@ -93,16 +92,16 @@ Public Class SingleModelSelection
             End If
             If ComboBox3.Enabled = True Then
                 .Series.Add("3. " & ComboBox3.Text)
-                .Series(3).ChartType = SeriesChartType.Line
-                .Series(3).BorderWidth = 2
-                .Series(3).Color = Color.Red
+                .Series(.Series.Count - 1).ChartType = SeriesChartType.Line
+                .Series(.Series.Count - 1).BorderWidth = 2
+                .Series(.Series.Count - 1).Color = Color.Red
             End If
 
             If ComboBox4.Enabled = True Then
                 .Series.Add("4. " & ComboBox4.Text)
-                .Series(4).ChartType = SeriesChartType.Line
-                .Series(4).BorderWidth = 2
-                .Series(4).Color = Color.SeaGreen
+                .Series(.Series.Count - 1).ChartType = SeriesChartType.Line
+                .Series(.Series.Count - 1).BorderWidth = 2
+                .Series(.Series.Count - 1).Color = Color.SeaGreen
             End If
         End With
 

@@ -324,8 +324,8 @@ Public Class ViewSelectedRecession
 
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         Dim loc As Point = New Point()
-        loc.X = Me.Button6.Top + Me.Button6.Width / 2
-        loc.Y = Me.Button6.Left + Me.Button6.Height / 2
+        loc.X = Me.Button6.Width / 2
+        loc.Y = Me.Button6.Height / 2
         ContextMenuStrip1.Show(Me.Button6, loc)
     End Sub
 
@@ -670,7 +670,7 @@ Public Class ViewSelectedRecession
             End If
         Next i
 
-        For i = 1 To pom2 - 1
+        For i = 1 To pom2 - 2
             ' Row i is the last row of a flat run: equal to the row before it, different from the
             ' row after it.
             If DataGridView4.Rows(i).Cells(0).Value = DataGridView4.Rows(i - 1).Cells(0).Value And _
