@@ -16,7 +16,7 @@ Public Class CumulativeSliding
                 .Rows.Add()
                 .Rows.Item(i).Cells(0).Value = i + 1
                 .Rows.Item(i).Cells(1).Value = 0
-                .Rows.Item(i).Cells(2).Value = True.TrueString
+                .Rows.Item(i).Cells(2).Value = True
             Next
         End With
         With DataGridView2.Rows
@@ -313,7 +313,7 @@ Public Class CumulativeSliding
             use = DataGridView1.Rows(e.RowIndex).Cells(e.ColumnIndex).Value
             If use = True Then
                 Chart4.Series.Item(e.RowIndex).Points.Clear()
-                DataGridView1.Rows(e.RowIndex).Cells(e.ColumnIndex).Value = Boolean.FalseString
+                DataGridView1.Rows(e.RowIndex).Cells(e.ColumnIndex).Value = False
             Else
                 With DataGridView2
                     Chart4.Series.Item(e.RowIndex).Points.Clear()
@@ -325,7 +325,7 @@ Public Class CumulativeSliding
                         End If
                     Next
                 End With
-                DataGridView1.Rows(e.RowIndex).Cells(e.ColumnIndex).Value = Boolean.TrueString
+                DataGridView1.Rows(e.RowIndex).Cells(e.ColumnIndex).Value = True
             End If
         End If
     End Sub

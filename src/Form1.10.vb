@@ -110,7 +110,8 @@ Partial Public Class Form1
 
                     'odoberame len z klesajucej casti grafu
 
-                    If DataGridView1.Rows(i).Cells(1).Value >= DataGridView1.Rows(i + 1).Cells(1).Value And DataGridView1.Rows(i).Cells(1).Value > 0 Then
+                    ' The cells hold the text read from the file, so they are compared as numbers.
+                    If CDbl(DataGridView1.Rows(i).Cells(1).Value) >= CDbl(DataGridView1.Rows(i + 1).Cells(1).Value) And DataGridView1.Rows(i).Cells(1).Value > 0 Then
                         Odoberaj = True
                         Dlzka = Dlzka + 1
                     Else
@@ -218,7 +219,8 @@ Partial Public Class Form1
 
                     'odoberame len z klesajucej casti grafu
 
-                    If DataGridView1.Rows(i).Cells(1).Value > DataGridView1.Rows(i + 1).Cells(1).Value And DataGridView1.Rows(i).Cells(1).Value > 0 Then
+                    ' The cells hold the text read from the file, so they are compared as numbers.
+                    If CDbl(DataGridView1.Rows(i).Cells(1).Value) > CDbl(DataGridView1.Rows(i + 1).Cells(1).Value) And DataGridView1.Rows(i).Cells(1).Value > 0 Then
                         Odoberaj = True
                         Dlzka = Dlzka + 1
                     Else

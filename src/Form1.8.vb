@@ -120,10 +120,10 @@ Partial Public Class Form1
     End Sub
 
     Public Sub ZatvorimOdtok()
-
+        Chart2.Series(0).Points.Clear()
     End Sub
     Public Sub ZatvorimZrazky()
-
+        Chart1.Series(0).Points.Clear()
     End Sub
 
     ''' <summary>

@@ -68,12 +68,12 @@ Public Class ViewSelectedRecession
         End With
 
         With DataGridView1
-            ' One row per curve. The Use cell starts as 1, so every curve is kept unless it is
+            ' One row per curve. The Use cell starts as True, so every curve is kept unless it is
             ' unchecked or deleted.
             .Rows.Add(DataGridView2.Rows.Count - 1)
             For iRowDGV2 = 0 To .Rows.Count
                 .Rows(iRowDGV2).Cells(0).Value = iRowDGV2 + 1
-                .Rows(iRowDGV2).Cells(1).Value = 1
+                .Rows(iRowDGV2).Cells(1).Value = True
             Next iRowDGV2
         End With
 

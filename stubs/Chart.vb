@@ -6,6 +6,7 @@
 Imports System.ComponentModel
 Imports System.Drawing.Drawing2D
 Imports System.Drawing.Imaging
+Imports System.Linq
 Imports System.Threading
 
 Namespace Global.System.Windows.Forms.DataVisualization.Charting
@@ -14,44 +15,26 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
         Inherits Control
         Implements ISupportInitialize
 
-        ' The first colours of the real control's default palette (BrightPastel), for series
-        ' whose Color is not set.
+        ' The first colours of the real control's default palette, for series without a Color.
         Private Shared ReadOnly Palette As Color() = {
             Color.FromArgb(65, 140, 240), Color.FromArgb(252, 180, 65), Color.FromArgb(224, 64, 10),
             Color.FromArgb(5, 100, 146), Color.FromArgb(191, 191, 191), Color.FromArgb(26, 59, 105),
             Color.FromArgb(255, 227, 130), Color.FromArgb(18, 156, 221)}
 
-        Private ReadOnly _series As SeriesCollection
-        Private ReadOnly _chartAreas As ChartAreaCollection
-        Private ReadOnly _legends As LegendCollection
         Private _repaintPending As Integer
 
         Public Sub New()
-            _series = New SeriesCollection(Me)
-            _chartAreas = New ChartAreaCollection(Me)
-            _legends = New LegendCollection(Me)
+            Series = New SeriesCollection(Me)
+            ChartAreas = New ChartNamedElementCollection(Of ChartArea)(Me, "ChartArea")
+            Legends = New ChartNamedElementCollection(Of Legend)(Me, "Legend")
             SetStyle(ControlStyles.UserPaint Or ControlStyles.AllPaintingInWmPaint Or
                      ControlStyles.OptimizedDoubleBuffer Or ControlStyles.ResizeRedraw, True)
             BackColor = Color.White
         End Sub
 
-        Public ReadOnly Property Series() As SeriesCollection
-            Get
-                Return _series
-            End Get
-        End Property
-
-        Public ReadOnly Property ChartAreas() As ChartAreaCollection
-            Get
-                Return _chartAreas
-            End Get
-        End Property
-
-        Public ReadOnly Property Legends() As LegendCollection
-            Get
-                Return _legends
-            End Get
-        End Property
+        Public ReadOnly Property Series As SeriesCollection
+        Public ReadOnly Property ChartAreas As ChartNamedElementCollection(Of ChartArea)
+        Public ReadOnly Property Legends As ChartNamedElementCollection(Of Legend)
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
@@ -70,17 +53,15 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
                 If Not InvokeRequired Then
                     Invalidate()
                 ElseIf Interlocked.Exchange(_repaintPending, 1) = 0 Then
-                    BeginInvoke(New MethodInvoker(AddressOf RepaintNow))
+                    BeginInvoke(New MethodInvoker(Sub()
+                                                      _repaintPending = 0
+                                                      Invalidate()
+                                                  End Sub))
                 End If
             Catch ex As Exception
                 ' The handle went away meanwhile: there is nothing left to repaint.
                 _repaintPending = 0
             End Try
-        End Sub
-
-        Private Sub RepaintNow()
-            _repaintPending = 0
-            Invalidate()
         End Sub
 
         Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
@@ -93,10 +74,7 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
             MyBase.OnPaint(e)
         End Sub
 
-        ''' <summary>
-        ''' Draws the chart into a bitmap of the control's size and saves it. libgdiplus cannot
-        ''' record a metafile, so Emf is saved as PNG data under the given file name.
-        ''' </summary>
+        ''' <summary>Draws the chart into a bitmap of the control's size and saves it.</summary>
         Public Sub SaveImage(ByVal imageFileName As String, ByVal format As ChartImageFormat)
             Dim imageFormat As ImageFormat
             Select Case format
@@ -117,20 +95,66 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
             End Using
         End Sub
 
-        ''' <summary>One axis as drawn: its range in axis units (log10 of the value when logarithmic).</summary>
+        ''' <summary>
+        ''' One axis as drawn. Min, Max and Interval are in axis units (log10 of the value on a
+        ''' logarithmic axis); Start and Length place it in pixels (Length is negative for Y).
+        ''' </summary>
         Private Class AxisScale
             Public IsLog As Boolean
             Public Min, Max, Interval As Double
+            Public Start, Length As Single
+
+            ''' <summary>
+            ''' The range: Minimum and Maximum where set (not NaN), else from the data, rounded to
+            ''' the tick interval; a linear Y axis starts from zero, as in the real control.
+            ''' </summary>
+            Public Sub New(ByVal axis As Axis, ByVal dataMin As Double, ByVal dataMax As Double, ByVal isY As Boolean, ByVal pixels As Double)
+                IsLog = axis.IsLogarithmic
+                Dim userMin As Boolean = Not Double.IsNaN(axis.Minimum) AndAlso Not (IsLog AndAlso axis.Minimum <= 0)
+                Dim userMax As Boolean = Not Double.IsNaN(axis.Maximum) AndAlso Not (IsLog AndAlso axis.Maximum <= 0)
+                Dim lo As Double = If(dataMin <= dataMax, Units(dataMin), 0)
+                Dim hi As Double = If(dataMin <= dataMax, Units(dataMax), 1)
+                If IsLog Then
+                    lo = If(userMin, Math.Log10(axis.Minimum), Math.Floor(lo))
+                    hi = If(userMax, Math.Log10(axis.Maximum), Math.Ceiling(hi))
+                    If hi <= lo Then hi = lo + 1
+                    Interval = Math.Max(1, Math.Ceiling((hi - lo) / Math.Max(1, pixels / 40)))
+                Else
+                    If isY Then
+                        lo = Math.Min(lo, 0)
+                        hi = Math.Max(hi, 0)
+                    End If
+                    If userMin Then lo = axis.Minimum
+                    If userMax Then hi = axis.Maximum
+                    If hi <= lo Then hi = lo + 1
+                    Dim raw As Double = (hi - lo) / Math.Max(2, pixels / 50)
+                    Dim magnitude As Double = 10 ^ Math.Floor(Math.Log10(raw))
+                    Interval = magnitude * If(raw / magnitude <= 1, 1, If(raw / magnitude <= 2, 2, If(raw / magnitude <= 5, 5, 10)))
+                    If Not userMin Then lo = Math.Floor(lo / Interval) * Interval
+                    If Not userMax Then hi = Math.Ceiling(hi / Interval) * Interval
+                    If hi <= lo Then hi = lo + Interval
+                End If
+                Min = lo
+                Max = hi
+            End Sub
 
             Public Function Units(ByVal v As Double) As Double
                 Return If(IsLog, Math.Log10(v), v)
             End Function
 
-            Public Function Fraction(ByVal v As Double) As Double
-                Return (Units(v) - Min) / (Max - Min)
+            ''' <summary>False for NaN, infinity, and values a logarithmic axis cannot show.</summary>
+            Public Function Usable(ByVal v As Double) As Boolean
+                Return Not Double.IsNaN(v) AndAlso Not Double.IsInfinity(v) AndAlso (Not IsLog OrElse v > 0)
             End Function
 
-            ''' <summary>The major tick positions, in axis units.</summary>
+            Public Function PixelOfUnits(ByVal t As Double) As Single
+                Return CSng(Math.Max(-100000.0, Math.Min(100000.0, Start + (t - Min) / (Max - Min) * Length)))
+            End Function
+
+            Public Function Pixel(ByVal v As Double) As Single
+                Return PixelOfUnits(Units(v))
+            End Function
+
             Public Function Ticks() As List(Of Double)
                 Dim list As New List(Of Double)
                 Dim t As Double = Math.Ceiling(Min / Interval - 0.000000001) * Interval
@@ -141,88 +165,64 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
                 Return list
             End Function
 
+            ''' <summary>Minor grid positions: fifths of the interval, or 2 to 9 in each decade when logarithmic.</summary>
+            Public Function MinorTicks() As List(Of Double)
+                Dim list As New List(Of Double)
+                If IsLog AndAlso Interval = 1 Then
+                    For d As Double = Math.Floor(Min) To Max
+                        For m As Integer = 2 To 9
+                            If d + Math.Log10(m) > Min AndAlso d + Math.Log10(m) < Max Then list.Add(d + Math.Log10(m))
+                        Next
+                    Next
+                ElseIf Not IsLog Then
+                    Dim t As Double = Math.Ceiling(Min / Interval * 5) * Interval / 5
+                    Do While t <= Max AndAlso list.Count < 1000
+                        list.Add(t)
+                        t += Interval / 5
+                    Loop
+                End If
+                Return list
+            End Function
+
             Public Function Label(ByVal t As Double) As String
                 If IsLog Then Return (10 ^ t).ToString("G6")
                 If Math.Abs(t) < Interval * 0.000000001 Then t = 0
-                Dim decimals As Integer = Math.Max(0, -CInt(Math.Floor(Math.Log10(Interval))))
-                Return Math.Round(t, Math.Min(15, decimals)).ToString()
+                Return Math.Round(t, Math.Min(15, Math.Max(0, -CInt(Math.Floor(Math.Log10(Interval)))))).ToString()
             End Function
         End Class
 
-        Private Shared Function NiceInterval(ByVal raw As Double) As Double
-            If Not raw > 0 OrElse Double.IsInfinity(raw) Then Return 1
-            Dim magnitude As Double = 10 ^ Math.Floor(Math.Log10(raw))
-            Dim f As Double = raw / magnitude
-            Return If(f <= 1, 1, If(f <= 2, 2, If(f <= 5, 5, 10))) * magnitude
-        End Function
-
-        ''' <summary>
-        ''' The axis range: Minimum and Maximum where set (not NaN), else from the data, rounded
-        ''' to the tick interval; a linear Y axis starts from zero, as in the real control.
-        ''' </summary>
-        Private Shared Function MakeScale(ByVal axis As Axis, ByVal hasData As Boolean, ByVal dataMin As Double,
-                                          ByVal dataMax As Double, ByVal isY As Boolean, ByVal pixels As Double) As AxisScale
-            Dim s As New AxisScale With {.IsLog = axis.IsLogarithmic}
-            Dim userMin As Boolean = Not Double.IsNaN(axis.Minimum) AndAlso Not (s.IsLog AndAlso axis.Minimum <= 0)
-            Dim userMax As Boolean = Not Double.IsNaN(axis.Maximum) AndAlso Not (s.IsLog AndAlso axis.Maximum <= 0)
-            Dim lo As Double = If(hasData, s.Units(dataMin), 0)
-            Dim hi As Double = If(hasData, s.Units(dataMax), 1)
-            If s.IsLog Then
-                lo = If(userMin, Math.Log10(axis.Minimum), Math.Floor(lo))
-                hi = If(userMax, Math.Log10(axis.Maximum), Math.Ceiling(hi))
-                If hi <= lo Then hi = lo + 1
-                s.Interval = Math.Max(1, Math.Ceiling((hi - lo) / Math.Max(1, pixels / 40)))
-            Else
-                If isY Then
-                    lo = Math.Min(lo, 0)
-                    hi = Math.Max(hi, 0)
-                End If
-                If userMin Then lo = axis.Minimum
-                If userMax Then hi = axis.Maximum
-                If hi <= lo Then hi = lo + 1
-                s.Interval = NiceInterval((hi - lo) / Math.Max(2, pixels / 50))
-                If Not userMin Then lo = Math.Floor(lo / s.Interval) * s.Interval
-                If Not userMax Then hi = Math.Ceiling(hi / s.Interval) * s.Interval
-                If hi <= lo Then hi = lo + s.Interval
-            End If
-            s.Min = lo
-            s.Max = hi
-            Return s
-        End Function
-
-        ''' <summary>A series as painted: its points copied under the lock, its colour, and where X comes from.</summary>
+        ''' <summary>A series as painted: its points copied under the lock, and its colour.</summary>
         Private Class SeriesPicture
             Public Series As Series
             Public Points As DataPoint()
             Public Color As Color
-            ''' <summary>All X values 0 (points added by AddY or with text X): drawn at 1, 2, 3 ...</summary>
+            ''' <summary>All X values 0 (points added by AddY or with a text X): drawn at 1, 2, 3 ...</summary>
             Public Indexed As Boolean
 
             Public Function X(ByVal j As Integer) As Double
                 Return If(Indexed, j + 1, Points(j).XValue)
             End Function
-        End Class
 
-        Private Shared Function Usable(ByVal v As Double, ByVal scale As AxisScale) As Boolean
-            Return Not Double.IsNaN(v) AndAlso Not Double.IsInfinity(v) AndAlso (Not scale.IsLog OrElse v > 0)
-        End Function
+            Public Function Shown(ByVal j As Integer, ByVal xs As AxisScale, ByVal ys As AxisScale) As Boolean
+                Return Not Points(j).IsEmpty AndAlso xs.Usable(X(j)) AndAlso ys.Usable(Points(j).YValues(0))
+            End Function
+        End Class
 
         ''' <summary>Paints the whole chart into bounds; used by OnPaint and SaveImage.</summary>
         Private Sub PaintChart(ByVal g As Graphics, ByVal bounds As Rectangle)
             Using back As New SolidBrush(BackColor)
                 g.FillRectangle(back, bounds)
             End Using
-            Dim areas As ChartArea() = _chartAreas.ToArray()
-            If areas.Length = 0 OrElse bounds.Width < 20 OrElse bounds.Height < 20 Then Return
+            Dim areas As ChartArea() = ChartAreas.ToArray()
+            If areas.Length = 0 OrElse bounds.Width < 40 OrElse bounds.Height < 40 Then Return
             Dim area As ChartArea = areas(0)
-            Dim font As Font = Me.Font
-            Dim lineH As Single = font.GetHeight(g)
+            Dim lineH As Single = Font.GetHeight(g)
             g.SmoothingMode = SmoothingMode.AntiAlias
 
-            ' The data is copied under the lock; a worker thread may add points meanwhile.
+            ' The data is copied under the lock; a worker thread may be adding points.
             Dim pictures As New List(Of SeriesPicture)
             SyncLock ChartData.Lock
-                Dim all As Series() = _series.ToArray()
+                Dim all As Series() = Series.ToArray()
                 For i As Integer = 0 To all.Length - 1
                     If Not all(i).Enabled Then Continue For
                     Dim p As New SeriesPicture With {.Series = all(i), .Points = all(i).Points.ToArray(),
@@ -232,90 +232,64 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
                 Next
             End SyncLock
 
-            ' The legend takes a column at the right while the first legend is enabled.
-            Dim legends As Legend() = _legends.ToArray()
-            Dim legend As Legend = If(legends.Length > 0 AndAlso legends(0).Enabled AndAlso pictures.Count > 0, legends(0), Nothing)
+            ' The first legend, while enabled, takes a column at the right.
+            Dim legendList As Legend() = Legends.ToArray()
+            Dim legend As Legend = If(legendList.Length > 0 AndAlso legendList(0).Enabled AndAlso pictures.Count > 0, legendList(0), Nothing)
             Dim legendWidth As Single = 0
             If legend IsNot Nothing Then
-                legendWidth = g.MeasureString(legend.Title, font).Width
+                legendWidth = g.MeasureString(legend.Title, Font).Width
                 For Each p As SeriesPicture In pictures
-                    legendWidth = Math.Max(legendWidth, g.MeasureString(p.Series.Name, font).Width + 24)
+                    legendWidth = Math.Max(legendWidth, g.MeasureString(p.Series.Name, Font).Width + 24)
                 Next
                 legendWidth = Math.Min(legendWidth + 10, bounds.Width / 3.0F)
             End If
 
-            ' Data ranges, with the points a logarithmic axis cannot show left out.
-            Dim xLog As New AxisScale With {.IsLog = area.AxisX.IsLogarithmic}
-            Dim yLog As New AxisScale With {.IsLog = area.AxisY.IsLogarithmic}
+            ' The data ranges, without the points that the axes cannot show.
+            Dim xProbe As New AxisScale(area.AxisX, 1, 1, False, 100), yProbe As New AxisScale(area.AxisY, 1, 1, True, 100)
             Dim xMin As Double = Double.MaxValue, xMax As Double = Double.MinValue
             Dim yMin As Double = Double.MaxValue, yMax As Double = Double.MinValue
-            Dim hasColumns As Boolean = False
             For Each p As SeriesPicture In pictures
-                If p.Series.ChartType = SeriesChartType.Column Then hasColumns = True
                 For j As Integer = 0 To p.Points.Length - 1
-                    Dim x As Double = p.X(j), y As Double = p.Points(j).YValues(0)
-                    If p.Points(j).IsEmpty OrElse Not Usable(x, xLog) OrElse Not Usable(y, yLog) Then Continue For
-                    xMin = Math.Min(xMin, x) : xMax = Math.Max(xMax, x)
-                    yMin = Math.Min(yMin, y) : yMax = Math.Max(yMax, y)
+                    If Not p.Shown(j, xProbe, yProbe) Then Continue For
+                    ' Room for the outer half of the first and last column.
+                    Dim half As Double = If(p.Series.ChartType = SeriesChartType.Column AndAlso Not xProbe.IsLog, 0.5, 0)
+                    xMin = Math.Min(xMin, p.X(j) - half)
+                    xMax = Math.Max(xMax, p.X(j) + half)
+                    yMin = Math.Min(yMin, p.Points(j).YValues(0))
+                    yMax = Math.Max(yMax, p.Points(j).YValues(0))
                 Next
             Next
-            Dim hasData As Boolean = xMin <= xMax
-            If hasData AndAlso hasColumns AndAlso Not xLog.IsLog Then
-                ' Room for the outer half of the first and last column.
-                xMin -= 0.5
-                xMax += 0.5
-            End If
 
             ' Layout: Y title and labels at the left, X labels and title below, legend at the right.
             Dim showX As Boolean = area.AxisX.Enabled <> AxisEnabled.False
             Dim showY As Boolean = area.AxisY.Enabled <> AxisEnabled.False
-            Dim top As Single = bounds.Top + lineH / 2 + 4
-            Dim bottom As Single = bounds.Bottom - 6
-            If showX Then bottom -= lineH + 4
-            If showX AndAlso area.AxisX.Title <> "" Then bottom -= lineH + 4
-            Dim yScale As AxisScale = MakeScale(area.AxisY, hasData, yMin, yMax, True, bottom - top)
-            Dim yTicks As List(Of Double) = yScale.Ticks()
-            Dim left As Single = bounds.Left + 6
-            If showY AndAlso area.AxisY.Title <> "" Then left += lineH + 4
-            If showY Then
-                Dim labelWidth As Single = 0
-                For Each t As Double In yTicks
-                    labelWidth = Math.Max(labelWidth, g.MeasureString(yScale.Label(t), font).Width)
-                Next
-                left += labelWidth + 4
-            End If
-            Dim right As Single = bounds.Right - 10 - If(legendWidth > 0, legendWidth + 6, 0)
-            If right - left < 10 OrElse bottom - top < 10 Then Return
-            Dim xScale As AxisScale = MakeScale(area.AxisX, hasData, xMin, xMax, False, right - left)
-            Dim plot As New RectangleF(left, top, right - left, bottom - top)
-
-            Dim px As Func(Of Double, Single) = Function(v) CSng(Math.Max(-100000.0, Math.Min(100000.0, plot.Left + xScale.Fraction(v) * plot.Width)))
-            Dim py As Func(Of Double, Single) = Function(v) CSng(Math.Max(-100000.0, Math.Min(100000.0, plot.Bottom - yScale.Fraction(v) * plot.Height)))
-            Dim pxUnits As Func(Of Double, Single) = Function(t) CSng(plot.Left + (t - xScale.Min) / (xScale.Max - xScale.Min) * plot.Width)
-            Dim pyUnits As Func(Of Double, Single) = Function(t) CSng(plot.Bottom - (t - yScale.Min) / (yScale.Max - yScale.Min) * plot.Height)
+            Dim plot As New RectangleF(bounds.Left + 6, bounds.Top + lineH / 2 + 4, 0, 0)
+            plot.Height = bounds.Bottom - 6 - plot.Top - If(showX, lineH + 4, 0) - If(showX AndAlso area.AxisX.Title <> "", lineH + 4, 0)
+            Dim ys As New AxisScale(area.AxisY, yMin, yMax, True, plot.Height) With {.Start = plot.Bottom, .Length = -plot.Height}
+            If showY AndAlso area.AxisY.Title <> "" Then plot.X += lineH + 4
+            If showY Then plot.X += ys.Ticks().Select(Function(t) g.MeasureString(ys.Label(t), Font).Width).DefaultIfEmpty(0).Max() + 4
+            plot.Width = bounds.Right - 10 - If(legendWidth > 0, legendWidth + 6, 0) - plot.Left
+            If plot.Width < 10 OrElse plot.Height < 10 Then Return
+            Dim xs As New AxisScale(area.AxisX, xMin, xMax, False, plot.Width) With {.Start = plot.Left, .Length = plot.Width}
 
             ' Plot background and grid.
             If Not area.BackColor.IsEmpty Then
-                Dim second As Color = If(area.BackSecondaryColor.IsEmpty, area.BackColor, area.BackSecondaryColor)
-                Using brush As Brush = If(area.BackGradientStyle = GradientStyle.TopBottom OrElse area.BackGradientStyle = GradientStyle.LeftRight,
-                        New LinearGradientBrush(plot, area.BackColor, second, If(area.BackGradientStyle = GradientStyle.TopBottom,
-                            LinearGradientMode.Vertical, LinearGradientMode.Horizontal)),
-                        CType(New SolidBrush(area.BackColor), Brush))
+                Dim second As Color = If(area.BackSecondaryColor.IsEmpty OrElse area.BackGradientStyle <> GradientStyle.TopBottom, area.BackColor, area.BackSecondaryColor)
+                Using brush As New LinearGradientBrush(New RectangleF(plot.X, plot.Y - 1, plot.Width, plot.Height + 2), area.BackColor, second, LinearGradientMode.Vertical)
                     g.FillRectangle(brush, plot)
                 End Using
             End If
-            Dim xTicks As List(Of Double) = xScale.Ticks()
-            DrawGrid(g, area.AxisX.MinorGrid, MinorTicks(xScale), pxUnits, True, plot)
-            DrawGrid(g, area.AxisY.MinorGrid, MinorTicks(yScale), pyUnits, False, plot)
-            DrawGrid(g, area.AxisX.MajorGrid, xTicks, pxUnits, True, plot)
-            DrawGrid(g, area.AxisY.MajorGrid, yTicks, pyUnits, False, plot)
+            DrawGrid(g, area.AxisX.MinorGrid, xs, xs.MinorTicks(), plot, True)
+            DrawGrid(g, area.AxisY.MinorGrid, ys, ys.MinorTicks(), plot, False)
+            DrawGrid(g, area.AxisX.MajorGrid, xs, xs.Ticks(), plot, True)
+            DrawGrid(g, area.AxisY.MajorGrid, ys, ys.Ticks(), plot, False)
 
-            ' Series, in their order, so later ones paint over earlier ones.
+            ' The series in their order, so that later ones paint over earlier ones.
             Dim clip As Region = g.Clip
             g.SetClip(plot)
-            Dim baseY As Single = If(yScale.IsLog, plot.Bottom, pyUnits(Math.Max(yScale.Min, Math.Min(yScale.Max, 0))))
+            Dim baseY As Single = If(ys.IsLog, plot.Bottom, ys.PixelOfUnits(Math.Max(ys.Min, Math.Min(ys.Max, 0))))
             For Each p As SeriesPicture In pictures
-                DrawSeries(g, p, px, py, baseY, font, xScale.IsLog, yScale.IsLog)
+                DrawSeries(g, p, xs, ys, baseY)
             Next
             g.Clip = clip
 
@@ -325,142 +299,106 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
                 If showX Then
                     g.DrawLine(Pens.Black, plot.Left, plot.Bottom, plot.Right, plot.Bottom)
                     ' Text X values (dates read from the file) label the axis by point index.
-                    Dim reference As SeriesPicture = pictures.Find(Function(p) p.Indexed AndAlso p.Points.Length > 0 AndAlso p.Points(0).AxisLabel <> "")
-                    For Each t As Double In xTicks
-                        Dim text As String = xScale.Label(t)
-                        If reference IsNot Nothing AndAlso Not xScale.IsLog Then
-                            text = If(t = Math.Round(t) AndAlso t >= 1 AndAlso t <= reference.Points.Length, reference.Points(CInt(t) - 1).AxisLabel, "")
+                    Dim labelled As SeriesPicture = pictures.Find(Function(p) p.Indexed AndAlso p.Points.Length > 0 AndAlso p.Points(0).AxisLabel <> "")
+                    For Each t As Double In xs.Ticks()
+                        Dim text As String = xs.Label(t)
+                        If labelled IsNot Nothing AndAlso Not xs.IsLog Then
+                            text = If(t = Math.Round(t) AndAlso t >= 1 AndAlso t <= labelled.Points.Length, labelled.Points(CInt(t) - 1).AxisLabel, "")
                         End If
-                        g.DrawLine(Pens.Black, pxUnits(t), plot.Bottom, pxUnits(t), plot.Bottom + 3)
-                        g.DrawString(text, font, textBrush, pxUnits(t), plot.Bottom + 3, centred)
+                        g.DrawLine(Pens.Black, xs.PixelOfUnits(t), plot.Bottom, xs.PixelOfUnits(t), plot.Bottom + 3)
+                        g.DrawString(text, Font, textBrush, xs.PixelOfUnits(t), plot.Bottom + 3, centred)
                     Next
-                    If area.AxisX.Title <> "" Then
-                        Using titleBrush As New SolidBrush(area.AxisX.TitleForeColor)
-                            g.DrawString(area.AxisX.Title, font, titleBrush, plot.Left + plot.Width / 2, plot.Bottom + lineH + 8, centred)
-                        End Using
-                    End If
+                    Using titleBrush As New SolidBrush(area.AxisX.TitleForeColor)
+                        g.DrawString(area.AxisX.Title, Font, titleBrush, plot.Left + plot.Width / 2, plot.Bottom + lineH + 8, centred)
+                    End Using
                 End If
                 If showY Then
                     g.DrawLine(Pens.Black, plot.Left, plot.Top, plot.Left, plot.Bottom)
                     Dim rightAligned As New StringFormat With {.Alignment = StringAlignment.Far, .LineAlignment = StringAlignment.Center}
-                    For Each t As Double In yTicks
-                        g.DrawLine(Pens.Black, plot.Left - 3, pyUnits(t), plot.Left, pyUnits(t))
-                        g.DrawString(yScale.Label(t), font, textBrush, plot.Left - 3, pyUnits(t), rightAligned)
+                    For Each t As Double In ys.Ticks()
+                        g.DrawLine(Pens.Black, plot.Left - 3, ys.PixelOfUnits(t), plot.Left, ys.PixelOfUnits(t))
+                        g.DrawString(ys.Label(t), Font, textBrush, plot.Left - 3, ys.PixelOfUnits(t), rightAligned)
                     Next
-                    If area.AxisY.Title <> "" Then
-                        Dim state As GraphicsState = g.Save()
-                        g.TranslateTransform(bounds.Left + 4, plot.Top + plot.Height / 2)
-                        g.RotateTransform(-90)
-                        Using titleBrush As New SolidBrush(area.AxisY.TitleForeColor)
-                            g.DrawString(area.AxisY.Title, font, titleBrush, 0, 0, centred)
-                        End Using
-                        g.Restore(state)
-                    End If
+                    Dim state As GraphicsState = g.Save()
+                    g.TranslateTransform(bounds.Left + 4, plot.Top + plot.Height / 2)
+                    g.RotateTransform(-90)
+                    Using titleBrush As New SolidBrush(area.AxisY.TitleForeColor)
+                        g.DrawString(area.AxisY.Title, Font, titleBrush, 0, 0, centred)
+                    End Using
+                    g.Restore(state)
                 End If
-                If legend IsNot Nothing Then DrawLegend(g, legend, pictures, New RectangleF(bounds.Right - legendWidth - 6, top, legendWidth, bottom - top), font, textBrush)
+                If legend IsNot Nothing Then DrawLegend(g, legend, pictures, New RectangleF(bounds.Right - legendWidth - 6, plot.Top, legendWidth, plot.Height), textBrush)
             End Using
         End Sub
 
-        ''' <summary>Minor grid positions: fifths of the interval, or 2 to 9 in each decade of a logarithmic axis.</summary>
-        Private Shared Function MinorTicks(ByVal scale As AxisScale) As List(Of Double)
-            Dim list As New List(Of Double)
-            If scale.IsLog Then
-                If scale.Interval > 1 Then Return list
-                For d As Double = Math.Floor(scale.Min) To scale.Max
-                    For m As Integer = 2 To 9
-                        Dim t As Double = d + Math.Log10(m)
-                        If t > scale.Min AndAlso t < scale.Max Then list.Add(t)
-                    Next
-                Next
-            Else
-                Dim t As Double = Math.Ceiling(scale.Min / (scale.Interval / 5)) * scale.Interval / 5
-                Do While t < scale.Max AndAlso list.Count < 1000
-                    list.Add(t)
-                    t += scale.Interval / 5
-                Loop
-            End If
-            Return list
-        End Function
-
-        Private Shared Sub DrawGrid(ByVal g As Graphics, ByVal grid As Grid, ByVal ticks As List(Of Double),
-                                    ByVal toPixel As Func(Of Double, Single), ByVal vertical As Boolean, ByVal plot As RectangleF)
+        Private Shared Sub DrawGrid(ByVal g As Graphics, ByVal grid As Grid, ByVal scale As AxisScale, ByVal ticks As List(Of Double),
+                                    ByVal plot As RectangleF, ByVal vertical As Boolean)
             If Not grid.Enabled Then Return
             Using pen As New Pen(grid.LineColor)
                 If grid.LineDashStyle = ChartDashStyle.Dot Then pen.DashStyle = DashStyle.Dot
-                If grid.LineDashStyle = ChartDashStyle.Dash Then pen.DashStyle = DashStyle.Dash
                 For Each t As Double In ticks
-                    Dim v As Single = toPixel(t)
+                    Dim v As Single = scale.PixelOfUnits(t)
                     If vertical Then g.DrawLine(pen, v, plot.Top, v, plot.Bottom) Else g.DrawLine(pen, plot.Left, v, plot.Right, v)
                 Next
             End Using
         End Sub
 
         ''' <summary>
-        ''' Draws one series by its chart type. Empty points and points a logarithmic axis cannot
-        ''' show break lines and areas into runs.
+        ''' Draws one series by its chart type, then its markers and point labels. Points that are
+        ''' not shown (empty, or not on a logarithmic axis) break lines and areas into runs.
         ''' </summary>
-        Private Sub DrawSeries(ByVal g As Graphics, ByVal p As SeriesPicture, ByVal px As Func(Of Double, Single),
-                               ByVal py As Func(Of Double, Single), ByVal baseY As Single, ByVal font As Font,
-                               ByVal xLog As Boolean, ByVal yLog As Boolean)
+        Private Sub DrawSeries(ByVal g As Graphics, ByVal p As SeriesPicture, ByVal xs As AxisScale, ByVal ys As AxisScale, ByVal baseY As Single)
             Dim s As Series = p.Series
-            Dim runs As New List(Of List(Of PointF))
-            Dim run As List(Of PointF) = Nothing
+            Dim runs As New List(Of PointF())
+            Dim run As New List(Of PointF)
             Dim all As New List(Of PointF)
             Dim labels As New List(Of String)
-            For j As Integer = 0 To p.Points.Length - 1
-                Dim x As Double = p.X(j), y As Double = p.Points(j).YValues(0)
-                If p.Points(j).IsEmpty OrElse Double.IsNaN(x) OrElse Double.IsNaN(y) OrElse Double.IsInfinity(x) OrElse
-                   Double.IsInfinity(y) OrElse (xLog AndAlso x <= 0) OrElse (yLog AndAlso y <= 0) Then
-                    run = Nothing
-                    Continue For
+            For j As Integer = 0 To p.Points.Length
+                If j < p.Points.Length AndAlso p.Shown(j, xs, ys) Then
+                    run.Add(New PointF(xs.Pixel(p.X(j)), ys.Pixel(p.Points(j).YValues(0))))
+                    all.Add(run(run.Count - 1))
+                    labels.Add(p.Points(j).Label)
+                ElseIf run.Count > 0 Then
+                    runs.Add(run.ToArray())
+                    run.Clear()
                 End If
-                If run Is Nothing Then
-                    run = New List(Of PointF)
-                    runs.Add(run)
-                End If
-                Dim pt As New PointF(px(x), py(y))
-                run.Add(pt)
-                all.Add(pt)
-                labels.Add(p.Points(j).Label)
             Next
 
             Dim fill As Brush = If(s.BackHatchStyle = ChartHatchStyle.Percent50,
                                    CType(New HatchBrush(HatchStyle.Percent50, p.Color, Color.Transparent), Brush), New SolidBrush(p.Color))
             Dim border As Pen = If(s.BorderColor.IsEmpty OrElse s.BorderWidth <= 0, Nothing, New Pen(s.BorderColor, s.BorderWidth))
+            Dim spline As Boolean = s.ChartType = SeriesChartType.Spline OrElse s.ChartType = SeriesChartType.SplineArea
             Try
                 Select Case s.ChartType
                     Case SeriesChartType.Line, SeriesChartType.Spline
                         Using pen As New Pen(p.Color, Math.Max(1, s.BorderWidth))
-                            For Each r As List(Of PointF) In runs
-                                If r.Count < 2 Then Continue For
-                                If s.ChartType = SeriesChartType.Spline Then g.DrawCurve(pen, r.ToArray(), 0.5F) Else g.DrawLines(pen, r.ToArray())
+                            For Each r As PointF() In runs
+                                If r.Length < 2 Then Continue For
+                                If spline Then g.DrawCurve(pen, r, 0.5F) Else g.DrawLines(pen, r)
                             Next
                         End Using
                     Case SeriesChartType.Area, SeriesChartType.SplineArea
-                        For Each r As List(Of PointF) In runs
-                            If r.Count < 2 Then Continue For
+                        For Each r As PointF() In runs
+                            If r.Length < 2 Then Continue For
                             Using path As New GraphicsPath
                                 path.AddLine(r(0).X, baseY, r(0).X, r(0).Y)
-                                If s.ChartType = SeriesChartType.SplineArea Then path.AddCurve(r.ToArray(), 0.5F) Else path.AddLines(r.ToArray())
-                                path.AddLine(r(r.Count - 1).X, r(r.Count - 1).Y, r(r.Count - 1).X, baseY)
-                                path.CloseFigure()
+                                If spline Then path.AddCurve(r, 0.5F) Else path.AddLines(r)
+                                path.AddLine(r(r.Length - 1).X, r(r.Length - 1).Y, r(r.Length - 1).X, baseY)
                                 g.FillPath(fill, path)
                             End Using
-                            If border IsNot Nothing Then
-                                If s.ChartType = SeriesChartType.SplineArea Then g.DrawCurve(border, r.ToArray(), 0.5F) Else g.DrawLines(border, r.ToArray())
-                            End If
+                            If border IsNot Nothing AndAlso spline Then g.DrawCurve(border, r, 0.5F)
+                            If border IsNot Nothing AndAlso Not spline Then g.DrawLines(border, r)
                         Next
                     Case SeriesChartType.Column
                         ' Columns are 0.8 of the narrowest gap between neighbouring points wide.
-                        Dim xs As List(Of Single) = all.ConvertAll(Function(q) q.X)
-                        xs.Sort()
+                        Dim xsSorted As List(Of Single) = all.ConvertAll(Function(q) q.X)
+                        xsSorted.Sort()
                         Dim gap As Single = 30
-                        For k As Integer = 1 To xs.Count - 1
-                            If xs(k) - xs(k - 1) > 0.5 Then gap = Math.Min(gap, xs(k) - xs(k - 1))
+                        For k As Integer = 1 To xsSorted.Count - 1
+                            If xsSorted(k) - xsSorted(k - 1) > 0.5 Then gap = Math.Min(gap, xsSorted(k) - xsSorted(k - 1))
                         Next
-                        Dim w As Single = Math.Max(1, gap * 0.8F)
                         For Each q As PointF In all
-                            Dim rect As New RectangleF(q.X - w / 2, Math.Min(q.Y, baseY), w, Math.Abs(baseY - q.Y))
+                            Dim rect As New RectangleF(q.X - gap * 0.4F, Math.Min(q.Y, baseY), gap * 0.8F, Math.Abs(baseY - q.Y))
                             g.FillRectangle(fill, rect)
                             If border IsNot Nothing Then g.DrawRectangle(border, rect.X, rect.Y, rect.Width, rect.Height)
                         Next
@@ -470,49 +408,44 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
                 If border IsNot Nothing Then border.Dispose()
             End Try
 
-            ' Markers: where a marker style is set, and on point charts (circles by default).
+            ' Markers where a marker style is set, and on point charts (circles unless set).
             Dim marker As MarkerStyle = s.MarkerStyle
             If marker = MarkerStyle.None AndAlso s.ChartType = SeriesChartType.Point Then marker = MarkerStyle.Circle
             If marker <> MarkerStyle.None Then
-                Dim size As Single = Math.Max(2, s.MarkerSize)
+                Dim h As Single = Math.Max(2, s.MarkerSize) / 2.0F
                 Dim fillColor As Color = If(s.MarkerColor.IsEmpty, p.Color, s.MarkerColor)
                 Using markerBrush As New SolidBrush(fillColor),
                       markerPen As New Pen(If(s.MarkerBorderColor.IsEmpty, fillColor, s.MarkerBorderColor), Math.Max(1, s.MarkerBorderWidth))
                     For Each q As PointF In all
-                        Dim h As Single = size / 2
-                        Select Case marker
-                            Case MarkerStyle.Diamond
-                                Dim shape As PointF() = {New PointF(q.X, q.Y - h), New PointF(q.X + h, q.Y), New PointF(q.X, q.Y + h), New PointF(q.X - h, q.Y)}
-                                g.FillPolygon(markerBrush, shape)
-                                g.DrawPolygon(markerPen, shape)
-                            Case MarkerStyle.Square
-                                g.FillRectangle(markerBrush, q.X - h, q.Y - h, size, size)
-                                g.DrawRectangle(markerPen, q.X - h, q.Y - h, size, size)
-                            Case Else
-                                g.FillEllipse(markerBrush, q.X - h, q.Y - h, size, size)
-                                g.DrawEllipse(markerPen, q.X - h, q.Y - h, size, size)
-                        End Select
+                        If marker = MarkerStyle.Diamond Then
+                            Dim shape As PointF() = {New PointF(q.X, q.Y - h), New PointF(q.X + h, q.Y), New PointF(q.X, q.Y + h), New PointF(q.X - h, q.Y)}
+                            g.FillPolygon(markerBrush, shape)
+                            g.DrawPolygon(markerPen, shape)
+                        Else
+                            g.FillEllipse(markerBrush, q.X - h, q.Y - h, 2 * h, 2 * h)
+                            g.DrawEllipse(markerPen, q.X - h, q.Y - h, 2 * h, 2 * h)
+                        End If
                     Next
                 End Using
             End If
 
             ' Point labels, just above their points.
             Using textBrush As New SolidBrush(ForeColor)
-                Dim centred As New StringFormat With {.Alignment = StringAlignment.Center, .LineAlignment = StringAlignment.Far}
+                Dim above As New StringFormat With {.Alignment = StringAlignment.Center, .LineAlignment = StringAlignment.Far}
                 For k As Integer = 0 To all.Count - 1
-                    If labels(k) <> "" Then g.DrawString(labels(k), font, textBrush, all(k).X, all(k).Y - 2, centred)
+                    If labels(k) <> "" Then g.DrawString(labels(k), Font, textBrush, all(k).X, all(k).Y - 2, above)
                 Next
             End Using
         End Sub
 
-        ''' <summary>The legend: title, then each enabled series with its colour, as many as fit.</summary>
-        Private Shared Sub DrawLegend(ByVal g As Graphics, ByVal legend As Legend, ByVal pictures As List(Of SeriesPicture),
-                                      ByVal space As RectangleF, ByVal font As Font, ByVal textBrush As Brush)
-            Dim lineH As Single = font.GetHeight(g) + 2
-            Dim rows As Integer = CInt(Math.Min(pictures.Count, Math.Floor((space.Height - 6 - If(legend.Title <> "", lineH + 3, 0)) / lineH)))
+        ''' <summary>The legend: its title, then each enabled series with its colour, as many as fit.</summary>
+        Private Sub DrawLegend(ByVal g As Graphics, ByVal legend As Legend, ByVal pictures As List(Of SeriesPicture),
+                               ByVal space As RectangleF, ByVal textBrush As Brush)
+            Dim lineH As Single = Font.GetHeight(g) + 2
+            Dim titleH As Single = If(legend.Title <> "", lineH + 3, 0)
+            Dim rows As Integer = CInt(Math.Min(pictures.Count, Math.Floor((space.Height - 6 - titleH) / lineH)))
             If rows < 1 Then Return
-            Dim height As Single = 6 + rows * lineH + If(legend.Title <> "", lineH + 3, 0)
-            Dim box As New RectangleF(space.Left, space.Top + (space.Height - height) / 2, space.Width, height)
+            Dim box As New RectangleF(space.Left, space.Top + (space.Height - 6 - titleH - rows * lineH) / 2, space.Width, 6 + titleH + rows * lineH)
             If Not legend.BackColor.IsEmpty Then
                 Using back As New SolidBrush(legend.BackColor)
                     g.FillRectangle(back, box)
@@ -524,34 +457,26 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
                 End Using
             End If
             Dim y As Single = box.Top + 3
-            If legend.Title <> "" Then
+            If titleH > 0 Then
                 Using titleBrush As New SolidBrush(legend.TitleForeColor)
-                    g.DrawString(legend.Title, font, titleBrush, box.Left + 3, y)
+                    g.DrawString(legend.Title, Font, titleBrush, box.Left + 3, y)
                 End Using
-                y += lineH
-                g.DrawLine(Pens.Gray, box.Left + 2, y, box.Right - 2, y)
-                y += 3
+                g.DrawLine(Pens.Gray, box.Left + 2, y + lineH, box.Right - 2, y + lineH)
+                y += titleH
             End If
+            Dim noWrap As New StringFormat With {.Trimming = StringTrimming.EllipsisCharacter, .FormatFlags = StringFormatFlags.NoWrap}
             For k As Integer = 0 To rows - 1
                 Dim p As SeriesPicture = pictures(k)
-                Dim mid As Single = y + lineH / 2
-                Select Case p.Series.ChartType
-                    Case SeriesChartType.Line, SeriesChartType.Spline
-                        Using pen As New Pen(p.Color, Math.Max(2, p.Series.BorderWidth))
-                            g.DrawLine(pen, box.Left + 4, mid, box.Left + 20, mid)
-                        End Using
-                    Case SeriesChartType.Point
-                        Using brush As New SolidBrush(p.Color)
-                            g.FillEllipse(brush, box.Left + 9, mid - 3, 6, 6)
-                        End Using
-                    Case Else
-                        Using brush As New SolidBrush(p.Color)
-                            g.FillRectangle(brush, box.Left + 5, mid - 4, 14, 8)
-                        End Using
-                End Select
-                Dim name As String = p.Series.Name
-                If k = rows - 1 AndAlso rows < pictures.Count Then name = "..."
-                g.DrawString(name, font, textBrush, New RectangleF(box.Left + 22, y, box.Width - 24, lineH), New StringFormat With {.Trimming = StringTrimming.EllipsisCharacter, .FormatFlags = StringFormatFlags.NoWrap})
+                Dim middle As Single = y + lineH / 2
+                Using pen As New Pen(p.Color, Math.Max(2, p.Series.BorderWidth)), brush As New SolidBrush(p.Color)
+                    Select Case p.Series.ChartType
+                        Case SeriesChartType.Line, SeriesChartType.Spline : g.DrawLine(pen, box.Left + 4, middle, box.Left + 20, middle)
+                        Case SeriesChartType.Point : g.FillEllipse(brush, box.Left + 9, middle - 3, 6, 6)
+                        Case Else : g.FillRectangle(brush, box.Left + 5, middle - 4, 14, 8)
+                    End Select
+                End Using
+                Dim name As String = If(k = rows - 1 AndAlso rows < pictures.Count, "...", p.Series.Name)
+                g.DrawString(name, Font, textBrush, New RectangleF(box.Left + 22, y, box.Width - 24, lineH), noWrap)
                 y += lineH
             Next
         End Sub

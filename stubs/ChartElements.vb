@@ -93,15 +93,6 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
             Changed()
         End Sub
 
-        Protected Overrides Sub SetItem(ByVal index As Integer, ByVal item As T)
-            SyncLock ChartData.Lock
-                Attach(Me(index), False)
-                Attach(item, True)
-                MyBase.SetItem(index, item)
-            End SyncLock
-            Changed()
-        End Sub
-
         Protected Overrides Sub RemoveItem(ByVal index As Integer)
             SyncLock ChartData.Lock
                 Attach(Me(index), False)

@@ -44,8 +44,13 @@ Module TestSupport
     ''' box, a file dialog or one of its own dialogs) with <paramref name="act"/>, from the UI
     ''' thread while that form waits. Answers are used in the order they are given.</summary>
     Public Sub Answer(ByVal act As Action(Of Form))
-        If Answers.Count = 0 Then AddHandler Application.Idle, AddressOf OnIdle
+        ' A dialog shown again (a file dialog is) can be answered again.
+        Answered.RemoveAll(Function(x) Not x.Visible)
         Answers.Enqueue(act)
+        ' A timer of the test's own thread ticks inside the dialog's modal loop until it answers.
+        Dim t As New Timer With {.Interval = 50}
+        AddHandler t.Tick, Sub() If Answers.Count = 0 OrElse AnswerOne() Then t.Dispose()
+        t.Start()
     End Sub
 
     ''' <summary>Clicks the button with this text in the next message box.</summary>
@@ -88,17 +93,15 @@ Module TestSupport
         Throw New InvalidOperationException("no button " & String.Join("/", texts) & " in " & f.Text)
     End Sub
 
-    Private Sub OnIdle(ByVal sender As Object, ByVal e As EventArgs)
-        Answered.RemoveAll(Function(x) Not x.Visible)
+    Private Function AnswerOne() As Boolean
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             If f.Modal AndAlso f.Visible AndAlso Not Answered.Contains(f) Then
                 Answered.Add(f)
-                Dim act As Action(Of Form) = Answers.Dequeue()
-                If Answers.Count = 0 Then RemoveHandler Application.Idle, AddressOf OnIdle
-                act(f)
-                Exit Sub
+                Answers.Dequeue()(f)
+                Return True
             End If
         Next
-    End Sub
+        Return False
+    End Function
 
 End Module
