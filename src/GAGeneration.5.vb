@@ -136,12 +136,12 @@ Partial Public Class GAGeneration
                                         ' Scanning a row stops at the first cell that is not
                                         ' positive. Later columns are ignored even if they hold
                                         ' values.
-                                        If .Rows(I).Cells(T).Value > 0 Then
-                                            If TV(CInt(T + b)) < .Rows(I).Cells(T).Value Then TV(CInt(T + b)) = .Rows(I).Cells(T).Value
+                                        If .Rows(J).Cells(T).Value > 0 Then
+                                            If TV(CInt(T + b)) < .Rows(J).Cells(T).Value Then TV(CInt(T + b)) = .Rows(J).Cells(T).Value
                                             ' Zero marks an empty bucket. The first value seeds
                                             ' the minimum in TS, while TV keeps the maximum.
                                             If TS(CInt(T + b)) = 0 Then TS(CInt(T + b)) = TV(CInt(T + b))
-                                            If TS(CInt(T + b)) > .Rows(I).Cells(T).Value Then TS(CInt(T + b)) = .Rows(I).Cells(T).Value
+                                            If TS(CInt(T + b)) > .Rows(J).Cells(T).Value Then TS(CInt(T + b)) = .Rows(J).Cells(T).Value
                                         Else
                                             Exit For
                                         End If
@@ -150,7 +150,7 @@ Partial Public Class GAGeneration
                                     For T = 0 To .Columns.Count - 1
                                         ' The interpolating branch needs the following column, so
                                         ' it stops once that column is not positive.
-                                        If .Rows(I).Cells(T + 1).Value > 0 Then
+                                        If .Rows(J).Cells(T + 1).Value > 0 Then
 
                                             Prop = b 'property
                                             NextProp = b + 1 'next property
@@ -243,17 +243,17 @@ Partial Public Class GAGeneration
                                 If b = Math.Round(b) Then
 
                                     For T = 0 To .Columns.Count - 1
-                                        If .Rows(I).Cells(T).Value > 0 Then
-                                            If TVC(CInt(T + b)) < .Rows(I).Cells(T).Value Then TVC(CInt(T + b)) = .Rows(I).Cells(T).Value
+                                        If .Rows(J).Cells(T).Value > 0 Then
+                                            If TVC(CInt(T + b)) < .Rows(J).Cells(T).Value Then TVC(CInt(T + b)) = .Rows(J).Cells(T).Value
                                             If TSC(CInt(T + b)) = 0 Then TSC(CInt(T + b)) = TVC(CInt(T + b))
-                                            If TSC(CInt(T + b)) > .Rows(I).Cells(T).Value Then TSC(CInt(T + b)) = .Rows(I).Cells(T).Value
+                                            If TSC(CInt(T + b)) > .Rows(J).Cells(T).Value Then TSC(CInt(T + b)) = .Rows(J).Cells(T).Value
                                         Else
                                             Exit For
                                         End If
                                     Next T
                                 Else
                                     For T = 0 To .Columns.Count - 1
-                                        If .Rows(I).Cells(T + 1).Value > 0 Then
+                                        If .Rows(J).Cells(T + 1).Value > 0 Then
 
                                             Prop = b 'property
                                             NextProp = b + 1 'next property
@@ -377,7 +377,7 @@ Partial Public Class GAGeneration
                                     ' every crossover child in the generation.
                                     For N = 0 To .Columns.Count - 1
 
-                                        If .Rows(I).Cells(N + 1).Value > 0 Then
+                                        If .Rows(J).Cells(N + 1).Value > 0 Then
 
                                             Prop = b 'property
                                             NextProp = b + 1 'next property
@@ -399,7 +399,7 @@ Partial Public Class GAGeneration
                                     b = CDec(TEMP_2(pK, J))
                                     For N = 0 To .Columns.Count - 1
 
-                                        If .Rows(I).Cells(N + 1).Value > 0 Then
+                                        If .Rows(J).Cells(N + 1).Value > 0 Then
 
                                             Prop = b 'property
                                             NextProp = b + 1 'next property
@@ -550,7 +550,7 @@ Partial Public Class GAGeneration
                                     b = CDec(TEMP_c(pI, J))
                                     For N = 0 To .Columns.Count - 1
 
-                                        If .Rows(I).Cells(N + 1).Value > 0 Then
+                                        If .Rows(J).Cells(N + 1).Value > 0 Then
 
                                             Prop = b 'property
                                             NextProp = b + 1 'next property
@@ -572,7 +572,7 @@ Partial Public Class GAGeneration
                                     b = CDec(TEMP_c(pK, J))
                                     For N = 0 To .Columns.Count - 1
 
-                                        If .Rows(I).Cells(N + 1).Value > 0 Then
+                                        If .Rows(J).Cells(N + 1).Value > 0 Then
 
                                             Prop = b 'property
                                             NextProp = b + 1 'next property

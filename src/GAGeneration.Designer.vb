@@ -533,7 +533,7 @@ Partial Class GAGeneration
         '
         Me.Label10.Location = New System.Drawing.Point(10, 74)
         Me.Label10.Name = "Label10"
-        Me.Label10.Size = New System.Drawing.Size(96, 13)
+        Me.Label10.Size = New System.Drawing.Size(130, 13)
         Me.Label10.TabIndex = 4
         Me.Label10.Text = "Chance of crossover:"
         '
@@ -613,7 +613,7 @@ Partial Class GAGeneration
         '
         Me.Label9.Location = New System.Drawing.Point(8, 244)
         Me.Label9.Name = "Label9"
-        Me.Label9.Size = New System.Drawing.Size(124, 13)
+        Me.Label9.Size = New System.Drawing.Size(200, 13)
         Me.Label9.TabIndex = 3
         Me.Label9.Text = "Positions of the segments:"
         '
@@ -658,9 +658,9 @@ Partial Class GAGeneration
         Me.GroupBox3.Controls.Add(Me.TextBox7)
         Me.GroupBox3.Controls.Add(Me.Label15)
         Me.GroupBox3.Controls.Add(Me.Button16)
-        Me.GroupBox3.Location = New System.Drawing.Point(256, 6)
+        Me.GroupBox3.Location = New System.Drawing.Point(256, 30)
         Me.GroupBox3.Name = "GroupBox3"
-        Me.GroupBox3.Size = New System.Drawing.Size(528, 480)
+        Me.GroupBox3.Size = New System.Drawing.Size(528, 456)
         Me.GroupBox3.TabIndex = 7
         Me.GroupBox3.Text = "Mutation step by generation"
         Me.GroupBox3.Visible = False
@@ -675,13 +675,13 @@ Partial Class GAGeneration
         Series4.ChartType = System.Windows.Forms.DataVisualization.Charting.SeriesChartType.Line
         Series4.Name = "Series1"
         Me.Chart5.Series.Add(Series4)
-        Me.Chart5.Size = New System.Drawing.Size(516, 360)
+        Me.Chart5.Size = New System.Drawing.Size(516, 336)
         Me.Chart5.TabIndex = 0
         Me.Chart5.Text = "Chart5"
         '
         'RadioButton5
         '
-        Me.RadioButton5.Location = New System.Drawing.Point(10, 390)
+        Me.RadioButton5.Location = New System.Drawing.Point(10, 366)
         Me.RadioButton5.Name = "RadioButton5"
         Me.RadioButton5.Size = New System.Drawing.Size(190, 17)
         Me.RadioButton5.TabIndex = 1
@@ -689,7 +689,7 @@ Partial Class GAGeneration
         '
         'RadioButton6
         '
-        Me.RadioButton6.Location = New System.Drawing.Point(10, 413)
+        Me.RadioButton6.Location = New System.Drawing.Point(10, 389)
         Me.RadioButton6.Name = "RadioButton6"
         Me.RadioButton6.Size = New System.Drawing.Size(196, 17)
         Me.RadioButton6.TabIndex = 2
@@ -697,7 +697,7 @@ Partial Class GAGeneration
         '
         'Label13
         '
-        Me.Label13.Location = New System.Drawing.Point(280, 392)
+        Me.Label13.Location = New System.Drawing.Point(280, 368)
         Me.Label13.Name = "Label13"
         Me.Label13.Size = New System.Drawing.Size(16, 13)
         Me.Label13.TabIndex = 3
@@ -705,7 +705,7 @@ Partial Class GAGeneration
         '
         'TextBox4
         '
-        Me.TextBox4.Location = New System.Drawing.Point(300, 389)
+        Me.TextBox4.Location = New System.Drawing.Point(300, 365)
         Me.TextBox4.Name = "TextBox4"
         Me.TextBox4.Size = New System.Drawing.Size(60, 20)
         Me.TextBox4.TabIndex = 4
@@ -713,7 +713,7 @@ Partial Class GAGeneration
         '
         'Label14
         '
-        Me.Label14.Location = New System.Drawing.Point(280, 418)
+        Me.Label14.Location = New System.Drawing.Point(280, 394)
         Me.Label14.Name = "Label14"
         Me.Label14.Size = New System.Drawing.Size(16, 13)
         Me.Label14.TabIndex = 5
@@ -721,7 +721,7 @@ Partial Class GAGeneration
         '
         'TextBox7
         '
-        Me.TextBox7.Location = New System.Drawing.Point(300, 415)
+        Me.TextBox7.Location = New System.Drawing.Point(300, 391)
         Me.TextBox7.Name = "TextBox7"
         Me.TextBox7.Size = New System.Drawing.Size(60, 20)
         Me.TextBox7.TabIndex = 6
@@ -729,7 +729,7 @@ Partial Class GAGeneration
         '
         'Label15
         '
-        Me.Label15.Location = New System.Drawing.Point(10, 445)
+        Me.Label15.Location = New System.Drawing.Point(10, 421)
         Me.Label15.Name = "Label15"
         Me.Label15.Size = New System.Drawing.Size(190, 13)
         Me.Label15.TabIndex = 7
@@ -737,7 +737,7 @@ Partial Class GAGeneration
         '
         'Button16
         '
-        Me.Button16.Location = New System.Drawing.Point(447, 445)
+        Me.Button16.Location = New System.Drawing.Point(447, 421)
         Me.Button16.Name = "Button16"
         Me.Button16.Size = New System.Drawing.Size(75, 23)
         Me.Button16.TabIndex = 8

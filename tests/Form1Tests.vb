@@ -89,6 +89,10 @@ Public Class Form1Tests
 
         f.StaticYaxisToolStripMenuItem.PerformClick()
         Assert.Equal(20.0, f.Chart2.ChartAreas(0).AxisY.Maximum)
+        f.HideInputDataToolStripMenuItem.PerformClick()
+        Assert.True(f.SplitContainer1.Panel1Collapsed)
+        f.ShowInputDataToolStripMenuItem.PerformClick()
+        Assert.False(f.SplitContainer1.Panel1Collapsed)
         f.DynamicYaxisToolStripMenuItem.PerformClick()
         Assert.True(Double.IsNaN(f.Chart2.ChartAreas(0).AxisY.Maximum))
     End Sub
