@@ -22,10 +22,6 @@ Public Class Form1Tests
         Return f
     End Function
 
-    Private Shared Function Tmp(ByVal ext As String) As String
-        Return Path.Combine(Path.GetTempPath(), "rc40_" & Guid.NewGuid().ToString("N") & ext)
-    End Function
-
     <Fact>
     Public Sub RainfallIsOpenedShownAndDeleted()
         Dim f As Form1 = Loaded()
@@ -154,17 +150,29 @@ Public Class Form1Tests
         Assert.Equal(DataVisualization.Charting.SeriesChartType.SplineArea, f.Chart3.Series(0).ChartType)
         f.NormalToolStripMenuItem.PerformClick()
         Assert.Equal(DataVisualization.Charting.SeriesChartType.Area, f.Chart3.Series(0).ChartType)
+        f.ToolStripMenuItem12.PerformClick()
+        Assert.Equal(DataVisualization.Charting.SeriesChartType.Spline, f.Chart4.Series(1).ChartType)
+        f.ToolStripMenuItem11.PerformClick()
+        Assert.Equal(DataVisualization.Charting.SeriesChartType.Area, f.Chart4.Series(0).ChartType)
         f.HideToolStripMenuItem.PerformClick()
         f.ToolStripMenuItem15.PerformClick()
         Assert.False(f.Chart3.Legends(0).Enabled Or f.Chart4.Legends(0).Enabled)
 
-        Dim one As String = Tmp(".png"), mrc As String = Tmp(".bmp")
+        Dim one As String = TempFile(".png"), mrc As String = TempFile(".bmp")
         PickFile(one)
         f.SaveGraphToolStripMenuItem.PerformClick()
         PickFile(mrc)
         f.ToolStripMenuItem3.PerformClick()
         Assert.Equal(f.Chart3.Width, Image.FromFile(one).Width)
         Assert.Equal(f.Chart4.Height, Image.FromFile(mrc).Height)
+
+        Dim about As String = Nothing
+        Answer(Sub(d)
+                   about = d.Text
+                   d.Controls.OfType(Of Button)().First().PerformClick()
+               End Sub)
+        f.AboutARC20ToolStripMenuItem.PerformClick()
+        Assert.Equal("About RC 4.0", about)
 
         f.CumulativeAnalysesToolStripMenuItem.PerformClick()
         Assert.Equal(3, f.TabControl1.SelectedIndex)
@@ -217,11 +225,11 @@ Public Class Form1Tests
         Forms.CumulativeParameterCalibration.TextBox111.Text = "0.5"
 
         ' Save Project on a project never saved asks for the name and writes there.
-        Dim project As String = Tmp(".xml")
+        Dim project As String = TempFile(".xml")
         PickFile(project)
         f.ToolStripMenuItem26.PerformClick()
         Assert.True(File.Exists(project))
-        Dim other As String = Tmp(".xml")
+        Dim other As String = TempFile(".xml")
         PickFile(other)
         f.SaveProjectToolStripMenuItem.PerformClick()
         Assert.True(File.Exists(other))

@@ -188,7 +188,7 @@ Public Class OtherFormsTests
                 Forms.SingleParameterCalibration.DataGridView18.Rows(r).Cells(c).Value = CStr(10 * r + c)
             Next
         Next
-        Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), "rc40_" & Guid.NewGuid().ToString("N") & ".txt")
+        Dim path As String = TempFile(".txt")
         Dim heads As String = ""
         Answer(Sub(m)
                    Dim t As SingleResultTable = CType(m, SingleResultTable)
@@ -242,7 +242,7 @@ Public Class OtherFormsTests
             .TextBox15.Text = "100" : .TextBox14.Text = "0.5"
             .TextBox46.Text = "1" : .TextBox43.Text = "2" : .TextBox45.Text = "3" : .TextBox44.Text = "4"
         End With
-        Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), "rc40_" & Guid.NewGuid().ToString("N") & ".txt")
+        Dim path As String = TempFile(".txt")
         Answer(Sub(m)
                    PickFile(path)
                    CType(m, CumulativeResultTable).Button1.PerformClick()

@@ -68,7 +68,7 @@ Public Class SmallFormsTests
         Dim t As DataGridView = Forms.TableResults.DataGridView1
         Assert.Equal(6, t.Rows.Count)
 
-        Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), "rc40_" & Guid.NewGuid().ToString("N") & ".txt")
+        Dim path As String = TempFile(".txt")
         PickFile(path)
         Forms.TableResults.Button1.PerformClick()
         Assert.Equal(0, Pending())

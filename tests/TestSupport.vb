@@ -29,7 +29,7 @@ Module TestSupport
     ''' <summary>A file with a header line, then one "date TAB value" line per value, a day
     ''' (or <paramref name="stepDays"/>) apart from 1 January 2000.</summary>
     Public Function SeriesFile(ByVal values As IEnumerable(Of Double), Optional ByVal stepDays As Integer = 1) As String
-        Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), "rc40_" & Guid.NewGuid().ToString("N") & ".txt")
+        Dim path As String = TempFile(".txt")
         Dim lines As New List(Of String) From {"Date" & vbTab & "Value"}
         Dim d As Date = #1/1/2000#
         For Each v As Double In values
@@ -38,6 +38,14 @@ Module TestSupport
         Next
         IO.File.WriteAllLines(path, lines)
         Return path
+    End Function
+
+    ''' <summary>A new file name in a folder of this test run's own, so that the file dialogs,
+    ''' which list the folder last used, have little to list.</summary>
+    Public Function TempFile(ByVal ext As String) As String
+        Dim folder As String = IO.Path.Combine(IO.Path.GetTempPath(), "rc40-tests-" & Diagnostics.Process.GetCurrentProcess().Id)
+        IO.Directory.CreateDirectory(folder)
+        Return IO.Path.Combine(folder, Guid.NewGuid().ToString("N") & ext)
     End Function
 
     ''' <summary>Answers the next modal form that the program opens (a message box, an input
