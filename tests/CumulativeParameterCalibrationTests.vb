@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports System.Windows.Forms.DataVisualization.Charting
 
 Public Class CumulativeParameterCalibrationTests
@@ -94,7 +93,7 @@ Public Class CumulativeParameterCalibrationTests
                                  End Sub)
                End Sub)
         Answer(Sub(m)
-                   message = CStr(m.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(m))
+                   message = MessageText(m)
                    m.Controls.OfType(Of Button).First().PerformClick()
                End Sub)
         f.CalibrationFormToolStripMenuItem.PerformClick()

@@ -79,7 +79,7 @@ Public Class Form1Tests
         f.Button1.PerformClick()
         Assert.Equal(f.DataGridView1.Rows(3).Cells(0).Value, f.TextBox3.Text)
         ' The scroll bar moves the window to its value.
-        GetType(ScrollBar).GetMethod("OnScroll", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f.HScrollBar1, {New ScrollEventArgs(ScrollEventType.ThumbPosition, 20)})
+        Raise(f.HScrollBar1, "OnScroll", New ScrollEventArgs(ScrollEventType.ThumbPosition, 20))
         Assert.Equal(f.DataGridView1.Rows(20).Cells(0).Value, f.TextBox3.Text)
         Assert.Equal(CDbl(f.DataGridView1.Rows(20).Cells(1).Value), f.Chart2.Series(0).Points(0).YValues(0))
 

@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports System.Windows.Forms.DataVisualization.Charting
 
 Public Class OtherFormsTests
@@ -18,11 +17,6 @@ Public Class OtherFormsTests
     Private Function Ys(ByVal s As Series) As Double()
         Return s.Points.Select(Function(p) p.YValues(0)).ToArray()
     End Function
-
-    ''' <summary>Raises a control's protected event method, as the user's mouse would.</summary>
-    Private Sub Raise(ByVal c As Control, ByVal name As String, ByVal e As EventArgs)
-        c.GetType().GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {e})
-    End Sub
 
     <Fact>
     Public Sub ViewSelectedRecessionBrowsesTheCurves()

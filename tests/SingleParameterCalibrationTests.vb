@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 Public Class SingleParameterCalibrationTests
 
     ''' <summary>Two curves (10, 8, 6 and 5, 4) imported, sub-regime 1 = Linear reservoir.</summary>
@@ -79,7 +77,7 @@ Public Class SingleParameterCalibrationTests
                    c.Close()
                End Sub)
         Answer(Sub(m)
-                   message = CStr(m.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(m))
+                   message = MessageText(m)
                    m.Controls.OfType(Of Button).First().PerformClick()
                End Sub)
         f.ShowCalibrationFromToolStripMenuItem.PerformClick()

@@ -1,11 +1,9 @@
-Imports System.Reflection
-
 Public Class SmallFormsTests
 
     ''' <summary>Moves a bar as the user does: the value changes, then Scroll is raised.</summary>
     Private Shared Sub Slide(ByVal bar As TrackBar, ByVal value As Integer)
         bar.Value = value
-        GetType(TrackBar).GetMethod("OnScroll", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(bar, {EventArgs.Empty})
+        Raise(bar, "OnScroll", EventArgs.Empty)
     End Sub
 
     <Fact>

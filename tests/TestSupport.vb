@@ -86,6 +86,16 @@ Module TestSupport
                End Sub)
     End Sub
 
+    ''' <summary>Raises a control's protected event method, as the user's mouse would.</summary>
+    Public Sub Raise(ByVal c As Control, ByVal name As String, ByVal e As EventArgs)
+        c.GetType().GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {e})
+    End Sub
+
+    ''' <summary>The text of a message box, which Mono keeps in a private field.</summary>
+    Public Function MessageText(ByVal box As Form) As String
+        Return CStr(box.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(box))
+    End Function
+
     ''' <summary>How many answers have not been used yet.</summary>
     Public Function Pending() As Integer
         Return Answers.Count
