@@ -56,13 +56,13 @@ Public Class CumulativeModelSelection
     End Sub
 
     ''' <summary>
-    ''' The dialog is hidden rather than closed, so its selections survive for the next time it is
-    ''' shown. With Resume Next, Hide runs even if the redraw raises an error.
+    ''' Setting DialogResult ends the dialog without disposing it, so its selections survive for the
+    ''' next time it is shown. With Resume Next, the dialog ends even if the redraw raises an error.
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button1.Click
         On Error Resume Next
         VyriesVyber()
-        Me.Hide()
+        Me.DialogResult = DialogResult.OK
     End Sub
 
     ''' <summary>

@@ -105,9 +105,9 @@ Public Class SingleModelSelection
             End If
         End With
 
-        ' The form is hidden rather than closed, so its check and model choices stay in place for
-        ' the next time it is shown.
-        Me.Hide()
+        ' Setting DialogResult ends the dialog without disposing the form, so its check and model
+        ' choices stay in place for the next time it is shown.
+        Me.DialogResult = DialogResult.OK
 
     End Sub
 

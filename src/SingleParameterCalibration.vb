@@ -52,13 +52,14 @@ Public Class SingleParameterCalibration
 
     ''' <summary>
     ''' Writes the shown TextBoxes into the row of the shown curve in each enabled sub-regime's
-    ''' grid. A box that is empty or not a number is named in a message, and nothing is written.
+    ''' grid. When checked, a box that is empty or not a number is named in a message, and nothing
+    ''' is written; unchecked, the boxes that hold numbers are written.
     ''' </summary>
-    Private Function Ulozit() As Boolean
+    Private Function Ulozit(Optional ByVal kontrola As Boolean = True) As Boolean
         Dim r As Integer = CInt(Label194.Text) - 1
         Dim i As Integer
         For Each g As Integer In Gridy()
-            If g = 0 Then Continue For
+            If g = 0 Or Not kontrola Then Continue For
             For i = 0 To Boxes(g - 1).Length - 1
                 If Not IsNumeric(Box(Boxes(g - 1)(i)).Text) Then
                     MsgBox("Subregime " & (g - 1) \ 14 + 1 & ": " & Grid(g).Columns(i).HeaderText & " is empty or not a number.", 48)
@@ -69,7 +70,7 @@ Public Class SingleParameterCalibration
         For Each g As Integer In Gridy()
             If g = 0 OrElse r >= Grid(g).Rows.Count Then Continue For
             For i = 0 To Boxes(g - 1).Length - 1
-                Grid(g).Rows(r).Cells(i).Value = Box(Boxes(g - 1)(i)).Text
+                If IsNumeric(Box(Boxes(g - 1)(i)).Text) Then Grid(g).Rows(r).Cells(i).Value = Box(Boxes(g - 1)(i)).Text
             Next
         Next
         Return True
@@ -129,10 +130,11 @@ Public Class SingleParameterCalibration
         Next
     End Sub
 
-    ''' <summary>Shows curve c: its parameters from the grids in the boxes, and its chart.</summary>
+    ''' <summary>Writes the boxes that hold numbers into the shown curve's row, then shows curve c: its
+    ''' parameters from the grids in the boxes, and its chart.</summary>
     Private Sub Posun(ByVal c As Integer)
         If c < 1 Or c > Form1.DataGridView7.Rows.Count - 1 Then Exit Sub
-        If Not Ulozit() Then Exit Sub
+        Ulozit(False)
         Label194.Text = c
         For Each g As Integer In Gridy()
             If g = 0 OrElse c > Grid(g).Rows.Count Then Continue For
@@ -153,14 +155,6 @@ Public Class SingleParameterCalibration
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Posun(CInt(Label194.Text) + 1)
-    End Sub
-
-    ''' <summary>The form holds the analysis while the program runs, so closing only hides it.</summary>
-    Private Sub SingleParameterCalibration_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles Me.FormClosing
-        If e.CloseReason = CloseReason.UserClosing Then
-            e.Cancel = True
-            Me.Hide()
-        End If
     End Sub
 
 End Class

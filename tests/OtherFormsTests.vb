@@ -153,6 +153,7 @@ Public Class OtherFormsTests
                End Sub)
         f.ModelSelectionToolStripMenuItem.PerformClick()
         Assert.Equal(0, Pending())
+        Assert.True(f.Enabled)
         With Forms.SingleModelSelection
             Assert.False(.Visible)
             Assert.True(.CheckBox1.Checked And .ComboBox1.Enabled And .ComboBox3.Enabled)
@@ -216,6 +217,7 @@ Public Class OtherFormsTests
                End Sub)
         f.ModelSelectionToolStripMenuItem1.PerformClick()
         Assert.Equal(0, Pending())
+        Assert.True(f.Enabled)
         Assert.False(Forms.CumulativeModelSelection.Visible)
         Assert.True(Forms.CumulativeModelSelection.CheckBox1.Checked)
         Assert.Equal(5, Forms.CumulativeParameterCalibration.TabControl2.SelectedIndex)

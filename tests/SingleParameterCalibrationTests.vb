@@ -38,6 +38,7 @@ Public Class SingleParameterCalibrationTests
                End Sub)
         f.ShowCalibrationFromToolStripMenuItem.PerformClick()
         Assert.Equal(0, Pending())
+        Assert.True(f.Enabled)
 
         ' Back on curve 1: its values, and its curve Q = 10·exp(−t/2) at x = t + 1.
         Dim c1 As SingleParameterCalibration = Forms.SingleParameterCalibration
@@ -67,24 +68,38 @@ Public Class SingleParameterCalibrationTests
     End Sub
 
     <Fact>
-    Public Sub EmptyBoxIsNamedAndNothingComputed()
+    Public Sub EmptyBoxIsNamedByCalculateNotByStepping()
         Dim f As Form1 = TwoCurves()
-        Dim message As String = Nothing
+        Dim messages As New List(Of String)
+        Dim written As Object = "", shown As String = "", rows As Integer
         Answer(Sub(d)
                    Dim c As SingleParameterCalibration = CType(d, SingleParameterCalibration)
                    c.TextBox1.Text = "10"
                    c.Button1.PerformClick()
+                   written = c.DataGridView1.Rows(0).Cells(0).Value
+                   rows = f.DataGridView8.Rows.Count
+                   c.Button3.PerformClick()
+                   shown = c.Label194.Text
+                   c.Button2.PerformClick()
                    c.Close()
                End Sub)
-        Answer(Sub(m)
-                   message = MessageText(m)
-                   m.Controls.OfType(Of Button).First().PerformClick()
-               End Sub)
+        ' A second answer, for a message that stepping must not show.
+        For i As Integer = 1 To 2
+            Answer(Sub(m)
+                       messages.Add(MessageText(m))
+                       m.Controls.OfType(Of Button).First().PerformClick()
+                   End Sub)
+        Next
         f.ShowCalibrationFromToolStripMenuItem.PerformClick()
-        Assert.Equal(0, Pending())
-        Assert.Contains(": k ", message)
-        Assert.Null(Forms.SingleParameterCalibration.DataGridView1.Rows(0).Cells(0).Value)
-        Assert.Equal(1, f.DataGridView8.Rows.Count) ' its new-row line only
+        Assert.Single(messages)
+        Assert.Contains(": k ", messages(0))
+        Assert.Null(written)
+        Assert.Equal(1, rows) ' its new-row line only
+        ' Stepping to the empty curve 2 and back keeps the number typed for curve 1.
+        Assert.Equal("2", shown)
+        Assert.Equal("1", Forms.SingleParameterCalibration.Label194.Text)
+        Assert.Equal("10", Forms.SingleParameterCalibration.TextBox1.Text)
+        Assert.True(f.Enabled)
     End Sub
 
     <Fact>
