@@ -222,11 +222,13 @@ Partial Public Class Form1
                             JednotkovyHydrogram = Nothing
                         Next
                     Next
-                    ' Switches the column to Decimal so the sort compares times as numbers. It
-                    ' then goes back to String so the scientific text can be written into it.
+                    ' The rows are sorted by time as numbers, the new-entry row last; Mono's column
+                    ' sort takes times less than 1 apart as equal. The column then goes back to
+                    ' String so the scientific text can be written into it.
                     .Columns(0).ValueType = GetType(Decimal)
                     .Columns(0).SortMode = DataGridViewColumnSortMode.Programmatic
-                    .Sort(.Columns(0), System.ComponentModel.ListSortDirection.Ascending)
+                    .Sort(Comparer(Of DataGridViewRow).Create(Function(a, b) If(IsNumeric(a.Cells(0).Value), CDbl(a.Cells(0).Value), Double.MaxValue).CompareTo(
+                          If(IsNumeric(b.Cells(0).Value), CDbl(b.Cells(0).Value), Double.MaxValue))))
                     .Columns(0).ValueType = GetType(String)
 
                     For i = 0 To .Rows.Count - 2

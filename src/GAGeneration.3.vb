@@ -229,9 +229,11 @@ Partial Public Class GAGeneration
         Me.DataGridView4.Columns(0).ValueType = GetType(Decimal)
         Me.DataGridView4.Columns.Item(0).SortMode = DataGridViewColumnSortMode.Programmatic
 
-        ' Rows are sorted descending by the first column, then copied back so DataGridView1 takes
-        ' the same order.
-        Me.DataGridView4.Sort(Me.DataGridView4.Columns(0), System.ComponentModel.ListSortDirection.Descending)
+        ' Rows are sorted descending by the first column, empty rows after them, then copied back
+        ' so DataGridView1 takes the same order. The comparer does so on Mono too, whose column sort
+        ' puts empty cells first and takes numbers less than 1 apart as equal.
+        Me.DataGridView4.Sort(Comparer(Of DataGridViewRow).Create(Function(a, b) If(IsNumeric(b.Cells(0).Value), CDbl(b.Cells(0).Value), Double.MinValue).CompareTo(
+                              If(IsNumeric(a.Cells(0).Value), CDbl(a.Cells(0).Value), Double.MinValue))))
 
         For j = 0 To Me.DataGridView1.Columns.Count - 1
 

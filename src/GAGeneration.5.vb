@@ -321,8 +321,8 @@ Partial Public Class GAGeneration
             End Select
 
             'Selection
-            ReDim TEMP_s(PS)
-            ReDim TEMP_1(PS)
+            ReDim TEMP_s(CInt(CX))
+            ReDim TEMP_1(CInt(CX))
 
             Select Case Algorithm
 
@@ -339,18 +339,18 @@ Partial Public Class GAGeneration
 
                         'The selection
 
-                        For J = 1 To PS
+                        For J = 1 To PopSize
 
                             ' The parent is the slot just below the first bound above x. The
-                            ' search runs over 1..PS, and if no bound in that range exceeds x, pI
-                            ' keeps its value from the previous child.
+                            ' search runs over the whole population, and if no bound exceeds x,
+                            ' pI keeps its value from the previous child.
                             If RANGE1(J) > x Then
                                 pI = CInt(J - 1)
                                 Exit For
 
                             End If
                         Next J
-                        For J = 1 To PS
+                        For J = 1 To PopSize
 
                             If RANGE1(J) > f Then
                                 pK = CInt(J - 1)
@@ -520,7 +520,7 @@ Partial Public Class GAGeneration
 
                         'nahodny vyber
 
-                        For J = 1 To PS
+                        For J = 1 To PopSize
 
                             If RANGE2(J) > x Then
                                 pI = CInt(J - 1)
@@ -528,7 +528,7 @@ Partial Public Class GAGeneration
 
                             End If
                         Next J
-                        For J = 1 To PS
+                        For J = 1 To PopSize
 
                             If RANGE2(J) > f Then
                                 pK = CInt(J - 1)

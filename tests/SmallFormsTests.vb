@@ -49,7 +49,7 @@ Public Class SmallFormsTests
     End Sub
 
     <Fact>
-    Public Sub TableResultsSavesTheTableItShows()
+    Public Sub TableResultsListsTheGaMrcInTimeOrderAndSavesIt()
         Dim f As Form1 = Fresh()
         f.TypMRC = "Gen"
         With f.DataGridView13
@@ -57,14 +57,16 @@ Public Class SmallFormsTests
             For i As Integer = 0 To 2
                 .Columns.Add("A", CStr(i))
             Next
-            .Rows.Add(1, 4, 2)
-            .Rows.Add(3, 1, Nothing)
-            .Rows.Add(2, 3, 0.5)
+            .Rows.Add(1.5, 4, 2)
+            .Rows.Add(2.2, 1, Nothing)
+            .Rows.Add(1.8, 3, 0.5)
             .Rows.Add(4, 0, Nothing)
         End With
         f.MRCToolStripMenuItem.PerformClick()
         Dim t As DataGridView = Forms.TableResults.DataGridView1
         Assert.Equal(6, t.Rows.Count)
+        ' Times less than a day apart are in order too.
+        Assert.Equal({1.5, 1.8, 2.2, 2.5, 2.8}, Enumerable.Range(0, 5).Select(Function(k) CDbl(t.Rows(k).Cells(0).Value)))
 
         Dim path As String = TempFile(".txt")
         PickFile(path)
