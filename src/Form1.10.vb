@@ -37,8 +37,8 @@ Partial Public Class Form1
                 SaveFileDialog1.FileName = "Analyze_1.xml"
             End If
 
-            SaveFileDialog1.ShowDialog()
-            If SaveFileDialog1.FileName <> "" Then
+            ' Cancelling leaves the default name in place, so only OK saves.
+            If SaveFileDialog1.ShowDialog() = DialogResult.OK And SaveFileDialog1.FileName <> "" Then
                 Project = SaveFileDialog1.FileName
                 SaveProject()
             End If

@@ -625,9 +625,12 @@ Partial Public Class Form1
             ' Project does not hide it again.
             ToolStripMenuItem26.Visible = True
             ' OpenProject takes no argument, so the chosen path reaches it only through Project.
-            ' Project must be set before the call.
+            ' Project must be set before the call. A file that OpenProject refuses leaves the
+            ' data as it was, so the path of that data is put back.
+            Dim Predosly As String = Project
             Project = OpenFileDialog1.FileName
             OpenProject()
+            If Project = "" Then Project = Predosly
         End If
     End Sub
 

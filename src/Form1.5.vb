@@ -45,10 +45,13 @@ Partial Public Class Form1
             ' lookup works this way, so element names must be unique within a project file.
             CurrentNode = Navigator.SelectSingleNode(nr)
             ' The comparison is exact and case-sensitive. InnerXml returns markup, so surrounding
-            ' whitespace or escaped characters also make the check fail.
+            ' whitespace or escaped characters also make the check fail. A file that cannot be
+            ' read or parsed leaves CurrentNode Nothing, and the failing test resumes in here too.
             If CurrentNode.InnerXml <> "RC" Then
 
                 MsgBox("This file is not dedicated for RC 4.0 program.", MsgBoxStyle.Exclamation)
+                ' An empty Project tells the caller that nothing was loaded.
+                Project = ""
                 Me.Text = "RC 4.0"
                 Cursor = System.Windows.Forms.Cursors.Default
                 Exit Sub
@@ -62,6 +65,7 @@ Partial Public Class Form1
             If CurrentNode.InnerXml <> "4.0" Then
 
                 MsgBox("This program can open only project files for 4.0 version.", MsgBoxStyle.Exclamation)
+                Project = ""
                 Me.Text = "RC 4.0"
                 Cursor = System.Windows.Forms.Cursors.Default
                 Exit Sub

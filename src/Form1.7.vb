@@ -17,11 +17,12 @@ Partial Public Class Form1
         ' With Resume Next, a statement that raises an error is skipped and execution goes on with
         ' the next one. A failing cell read or write therefore drops that piece of text instead of
         ' stopping the save. The title and cursor at the end are still restored, and no error ever
-        ' reaches the caller.
+        ' reaches the caller. Only a path that cannot be written stops the save, with a message.
         On Error Resume Next
 
         ' The title and wait cursor stay in place for the whole save and are put back only after
-        ' the writer is closed.
+        ' the writer is closed, or when the path cannot be written.
+        Dim Titulok As String = Me.Text
         Me.Text = "RC 4.0 - Saving Analyze..."
         Me.Cursor = Cursors.WaitCursor
 
@@ -38,7 +39,9 @@ Partial Public Class Form1
         Dim aa As String
 
         ' Create instance of XmlTextWriter
+        On Error GoTo Chyba
         Dim w As New XmlTextWriter(Project, Nothing)
+        On Error Resume Next
 
         ' StartDocument -> <?xml version="1.0">
         w.WriteStartDocument()
@@ -1513,6 +1516,12 @@ Partial Public Class Form1
         ' The title shows the project file name without its folder or extension. For example, a
         ' path ending in "basin.xml" shows "RC 4.0 - basin".
         Me.Text = "RC 4.0 - " & System.IO.Path.GetFileNameWithoutExtension(Project)
+        Me.Cursor = Cursors.Default
+        Exit Sub
+
+Chyba:
+        MsgBox("The project cannot be saved: " & Err.Description, MsgBoxStyle.Critical)
+        Me.Text = Titulok
         Me.Cursor = Cursors.Default
     End Sub
 

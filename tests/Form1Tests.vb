@@ -224,7 +224,12 @@ Public Class Form1Tests
         Forms.CumulativeModelSelection.ComboBox4.SelectedIndex = 3
         Forms.CumulativeParameterCalibration.TextBox111.Text = "0.5"
 
-        ' Save Project on a project never saved asks for the name and writes there.
+        ' Save Project on a project never saved asks for the name and writes there; cancelled,
+        ' it saves nothing.
+        Dim title As String = f.Text
+        Press("Cancel")
+        f.ToolStripMenuItem26.PerformClick()
+        Assert.Equal(title, f.Text)
         Dim project As String = TempFile(".xml")
         PickFile(project)
         f.ToolStripMenuItem26.PerformClick()
@@ -233,6 +238,16 @@ Public Class Form1Tests
         PickFile(other)
         f.SaveProjectToolStripMenuItem.PerformClick()
         Assert.True(File.Exists(other))
+
+        ' A folder that is not there: the user is told that nothing was saved.
+        Dim message As String = ""
+        PickFile(Path.Combine(TempFile(""), "p.xml"))
+        Answer(Sub(m)
+                   message = MessageText(m)
+                   m.Controls.OfType(Of Button).First().PerformClick()
+               End Sub)
+        f.SaveProjectToolStripMenuItem.PerformClick()
+        Assert.StartsWith("The project cannot be saved", message)
 
         f = Fresh()
         PickFile(project)
@@ -248,6 +263,16 @@ Public Class Form1Tests
         Assert.Equal(1, f.DataGridView1.Rows.Count)
         Assert.Equal(5, f.DataGridView5.Rows.Count)
         Assert.Equal(3, Forms.CumulativeModelSelection.ComboBox4.SelectedIndex)
+
+        ' A file that is no project is refused, and Save then keeps to the project still open.
+        Dim bad As String = TempFile(".xml")
+        File.WriteAllText(bad, "not a project")
+        PickFile(bad)
+        Press("OK")
+        f.OpenProjectToolStripMenuItem.PerformClick()
+        f.ToolStripMenuItem26.PerformClick()
+        Assert.Equal("not a project", File.ReadAllText(bad))
+        Assert.Equal(0, Pending())
     End Sub
 
     <Fact>
