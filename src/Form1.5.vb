@@ -2051,12 +2051,12 @@ Partial Public Class Form1
 
             ' Podradie 1
             ' Ak existuje rada gridu pre Cumulative
-            If My.Forms.CumulativeModelSelection.ComboBox1.Enabled = True Then
+            If My.Forms.CumulativeModelSelection.ComboBox1.Enabled = True And Not Navigator.SelectSingleNode("//Subregime_1_M") Is Nothing Then
 
-                ' This runs whenever ComboBox1 of CumulativeModelSelection is enabled, whether or
-                ' not this file has a cumulative calibration. The cumulative form has no per-model
-                ' grids, only boxes numbered as on the single form: 1-34 for subregime 1, 35-68,
-                ' 69-102 and 103-136.
+                ' This runs when ComboBox1 of CumulativeModelSelection is enabled and this file has
+                ' a cumulative calibration; without one, s would still hold the text read last. The
+                ' cumulative form has no per-model grids, only boxes numbered as on the single
+                ' form: 1-34 for subregime 1, 35-68, 69-102 and 103-136.
                 nr = Navigator.Compile("//Subregime_1_M")
                 CurrentNode = Navigator.SelectSingleNode(nr)
                 s = CurrentNode.InnerXml
