@@ -747,8 +747,8 @@ Public Class CumulativeResultTable
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
-        ' Any failed statement is skipped, so the cursor reset at the end is still reached.
-        On Error Resume Next
+        ' A file that cannot be opened or written stops the save with a message.
+        On Error GoTo SaveError
         Dim FILE_NAME As String
 
         Dim TextFile As System.IO.StreamWriter
@@ -766,14 +766,13 @@ Public Class CumulativeResultTable
         FILE_NAME = savedlg.FileName
 
         If FILE_NAME <> "" Then
-            ' AppendText adds to an existing file instead of replacing it. Saving twice under the
-            ' same name stacks a second header and row under the first.
-            TextFile = System.IO.File.AppendText(FILE_NAME)
+            ' CreateText replaces an existing file, whose overwrite the dialog has confirmed.
+            TextFile = System.IO.File.CreateText(FILE_NAME)
             Dim i, j, r, iMax As Integer
             ' Rows.Count - 2 leaves out the grid's trailing new-row placeholder. With one data row
             ' plus the placeholder, Count is 2, iMax is 0, and only row 0 is written.
             iMax = DataGridView1.Rows.Count - 2
-            r = DataGridView1.Columns.Count
+            r = DataGridView1.Columns.Count - 1
 
             Dim StrLine As String = ""
 
@@ -799,5 +798,9 @@ Public Class CumulativeResultTable
         End If
         ' The cursor is restored whether or not a file was written.
         Me.Cursor = Cursors.Default
+        Exit Sub
+SaveError:
+        Me.Cursor = Cursors.Default
+        MsgBox("The table was not saved to " & FILE_NAME & "." & vbCrLf & Err.Description, MsgBoxStyle.Exclamation)
     End Sub
 End Class

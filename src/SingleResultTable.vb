@@ -982,9 +982,8 @@ Public Class SingleResultTable
         Dim line As String
         Dim sfd As New SaveFileDialog
 
-        ' Errors are skipped here as well. A failed write still reaches Close and the cursor
-        ' reset, and no message is shown.
-        On Error Resume Next
+        ' A file that cannot be opened or written stops the save with a message.
+        On Error GoTo SaveError
         Me.Cursor = Cursors.WaitCursor
 
         ' The filter offers .xls, .doc and .rtf, but the content written is always plain
@@ -997,13 +996,13 @@ Public Class SingleResultTable
         sfd.ShowDialog()
 
         If sfd.FileName <> "" Then
-            ' AppendText adds to the end of an existing file instead of replacing it. Saving twice
-            ' to the same name stacks two tables, each with its own header line. A missing file is
-            ' created. Text is written as UTF-8, so header symbols such as α and ø are kept.
-            streamw = System.IO.File.AppendText(sfd.FileName)
+            ' CreateText replaces an existing file, whose overwrite the dialog has confirmed. A
+            ' missing file is created. Text is written as UTF-8, so header symbols such as α and ø
+            ' are kept.
+            streamw = System.IO.File.CreateText(sfd.FileName)
             ' m skips the new-row line. With Rows.Count 6, rows 0 to 4 are written.
             m = DataGridView1.Rows.Count - 2
-            j = DataGridView1.Columns.Count
+            j = DataGridView1.Columns.Count - 1
             line = ""
 
             For i = 0 To j
@@ -1030,13 +1029,17 @@ Public Class SingleResultTable
                 ' The buffer is cleared so each period starts a fresh line.
                 line = ""
             Next
-            ' Closing flushes the buffered lines to the file. It runs even after a failed write.
+            ' Closing flushes the buffered lines to the file.
             streamw.Close()
 
         End If
 
-        ' Reached even when statements above failed, because errors resume at the next statement.
         Me.Cursor = Cursors.Default
+        Exit Sub
+
+SaveError:
+        Me.Cursor = Cursors.Default
+        MsgBox("The table was not saved to " & sfd.FileName & "." & vbCrLf & Err.Description, MsgBoxStyle.Exclamation)
 
     End Sub
 End Class

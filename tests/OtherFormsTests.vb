@@ -14,6 +14,26 @@ Public Class OtherFormsTests
         Return f
     End Function
 
+    ''' <summary>Saves a result table again to the file that <paramref name="save"/> has just
+    ''' written, confirming the overwrite, then to a file that another program holds open.
+    ''' Returns the message of the last save.</summary>
+    Private Function SaveAgain(ByVal path As String, ByVal save As Action) As String
+        PickFile(path) : Press("OK")
+        save()
+        Dim message As String = ""
+        Dim held As String = TempFile(".txt")
+        IO.File.WriteAllText(held, "")
+        Using IO.File.Open(held, IO.FileMode.Open, IO.FileAccess.Read, IO.FileShare.None)
+            PickFile(held) : Press("OK")
+            Answer(Sub(b)
+                       message = MessageText(b)
+                       b.Controls.OfType(Of Button).First().PerformClick()
+                   End Sub)
+            save()
+        End Using
+        Return message
+    End Function
+
     Private Function Ys(ByVal s As Series) As Double()
         Return s.Points.Select(Function(p) p.YValues(0)).ToArray()
     End Function
@@ -185,15 +205,18 @@ Public Class OtherFormsTests
         Next
         Dim path As String = TempFile(".txt")
         Dim heads As String = ""
+        Dim message As String = ""
         Answer(Sub(m)
                    Dim t As SingleResultTable = CType(m, SingleResultTable)
                    heads = String.Join(" ", t.DataGridView1.Columns.Cast(Of DataGridViewColumn).Select(Function(c) c.HeaderText))
                    PickFile(path)
                    t.Button1.PerformClick()
+                   message = SaveAgain(path, AddressOf t.Button1.PerformClick)
                    t.Button2.PerformClick()
                End Sub)
         f.CreateToolStripMenuItem.PerformClick()
         Assert.Equal(0, Pending())
+        Assert.StartsWith("The table was not saved to ", message)
         Assert.Equal("Nr. Start End Days 1.subregime Q_0 k 2.subregime Q_0 Q_c α0 n", heads)
         Dim lines() As String = IO.File.ReadAllLines(path)
         Assert.Equal(4, lines.Length)
@@ -234,20 +257,28 @@ Public Class OtherFormsTests
         Forms.CumulativeModelSelection.ComboBox1.SelectedIndex = 5
         Forms.CumulativeModelSelection.CheckBox2.Checked = True
         Forms.CumulativeModelSelection.ComboBox2.SelectedIndex = 3
+        Forms.CumulativeModelSelection.CheckBox4.Checked = True
+        Forms.CumulativeModelSelection.ComboBox4.SelectedIndex = 3
         With Forms.CumulativeParameterCalibration
             .TextBox15.Text = "100" : .TextBox14.Text = "0.5"
             .TextBox46.Text = "1" : .TextBox43.Text = "2" : .TextBox45.Text = "3" : .TextBox44.Text = "4"
+            .TextBox114.Text = "5" : .TextBox111.Text = "6" : .TextBox113.Text = "7" : .TextBox112.Text = "8" : .TextBox110.Text = "9"
         End With
         Dim path As String = TempFile(".txt")
+        Dim message As String = ""
         Answer(Sub(m)
                    PickFile(path)
                    CType(m, CumulativeResultTable).Button1.PerformClick()
+                   message = SaveAgain(path, AddressOf CType(m, CumulativeResultTable).Button1.PerformClick)
                    CType(m, CumulativeResultTable).Button2.PerformClick()
                End Sub)
         f.CreateResultTableToolStripMenuItem.PerformClick()
         Assert.Equal(0, Pending())
-        Assert.Equal({"1.subregime" & vbTab & "Q_0" & vbTab & "ø" & vbTab & "2.subregime" & vbTab & "Q_0" & vbTab & "Q_c" & vbTab & "α0" & vbTab & "n" & vbTab,
-                      "Exponential reservoir" & vbTab & "100" & vbTab & 0.5 & vbTab & "model Padilla " & vbTab & "1" & vbTab & "2" & vbTab & "3" & vbTab & "4" & vbTab},
+        Assert.StartsWith("The table was not saved to ", message)
+        Dim padilla As String = "Q_0" & vbTab & "Q_c" & vbTab & "α0" & vbTab & "n" & vbTab
+        Assert.Equal({"1.subregime" & vbTab & "Q_0" & vbTab & "ø" & vbTab & "2.subregime" & vbTab & padilla & "4.subregime" & vbTab & padilla,
+                      "Exponential reservoir" & vbTab & "100" & vbTab & 0.5 & vbTab & "model Padilla " & vbTab & "1" & vbTab & "2" & vbTab & "3" & vbTab & "4" & vbTab &
+                      "model Padilla " & vbTab & "5" & vbTab & "6" & vbTab & "7" & vbTab & "8" & vbTab},
                      IO.File.ReadAllLines(path))
     End Sub
 
