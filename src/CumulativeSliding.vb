@@ -219,6 +219,7 @@ Public Class CumulativeSliding
                 RadaPrvok = 0
             End If
             DataGridView1.Rows(a).Cells(1).Value = RadaPrvok
+            HScrollBar1.Value = RadaPrvok
             With DataGridView2
                 Chart4.Series.Item(a).Points.Clear()
                 For i = 0 To .Rows.Count - 1
@@ -259,7 +260,7 @@ Public Class CumulativeSliding
     Private Sub TextBox2_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox2.GotFocus
         ' Resets the upper value to 100 when it fails the check against the lower value or exceeds
         ' 500.
-        If TextBox2.Text < TextBox1.Text Or TextBox2.Text > 500 Then
+        If CDbl(TextBox2.Text) < CDbl(TextBox1.Text) Or TextBox2.Text > 500 Then
             TextBox2.Text = 100
         End If
     End Sub
@@ -267,7 +268,7 @@ Public Class CumulativeSliding
     Private Sub TextBox1_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox1.GotFocus
         ' Resets the lower value to 0 when it fails the check against the upper value or is
         ' negative.
-        If TextBox2.Text < TextBox1.Text Or TextBox1.Text < 0 Then
+        If CDbl(TextBox2.Text) < CDbl(TextBox1.Text) Or TextBox1.Text < 0 Then
             TextBox1.Text = 0
         End If
     End Sub

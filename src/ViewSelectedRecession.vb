@@ -288,7 +288,7 @@ Public Class ViewSelectedRecession
 
                         ' Rows of Form1.DataGridView6 are created only once, when the first kept
                         ' curve is added (one data row plus the new row).
-                        If .Rows.Count = 2 Then Form1.DataGridView6.Rows.Add(DataGridView3.Rows.Count)
+                        If .Rows.Count = 2 Then Form1.DataGridView6.Rows.Add(DataGridView3.Rows.Count - 1)
 
                         For iRowDGV2 = 0 To Form1.DataGridView6.Rows.Count
                             Form1.DataGridView6.Rows(iRowDGV2).Cells(Form1.DataGridView6.Columns.Count - 1).Value = _
@@ -420,6 +420,11 @@ Public Class ViewSelectedRecession
             DataGridView3.Rows(i).Cells(hodnota_selectID).Value = ""
         Next
 
+        ' Rows are added to both grids when the edited curve has grown longer than they are.
+        For i = Form1.DataGridView6.Rows.Count To DataGridView4.Rows.Count - 1
+            Form1.DataGridView6.Rows.Add()
+            DataGridView3.Rows.Add()
+        Next
         ' Only the value column is written back; the dates in column 1 are not saved.
         For i = 0 To DataGridView4.Rows.Count - 1
             Form1.DataGridView6.Rows(i).Cells(hodnota_selectID).Value = DataGridView4.Rows(i).Cells(0).Value
