@@ -103,7 +103,7 @@ Partial Public Class Form1
                     ' The cap is tested at the top of each row, after a curve may already have
                     ' been added. The date in the message is that of the row where selection
                     ' stopped.
-                    If .Columns.Count > 256 Then
+                    If .Columns.Count >= 256 Then
                         MsgBox("The maximal count of selected recession curves is 256. Recession curves selection process was interupted " & DataGridView1.Rows(i).Cells(0).Value & ".", MsgBoxStyle.Information)
                         Exit For
                     End If
@@ -212,7 +212,7 @@ Partial Public Class Form1
                         Exit For
                     End If
 
-                    If .Columns.Count > 256 Then
+                    If .Columns.Count >= 256 Then
                         MsgBox("The maximal count of selected recession curves is 256. Recession curves selection process was interupted " & DataGridView1.Rows(i).Cells(0).Value & ".", MsgBoxStyle.Information)
                         Exit For
                     End If

@@ -44,11 +44,15 @@ Partial Public Class Form1
         If OpenFileDialog1.FileName <> "" Then
             OtvorimOdtok()
 
+            Dim stored_text As String = Me.Text
             Me.Text = "RC 4.0 - Openning..."
             Me.Cursor = Cursors.WaitCursor
 
             Dim Jednotlive_hodnoty() As String
             Dim New_File As New System.IO.StreamReader(OpenFileDialog1.FileName)
+            ' A file that cannot be opened (locked or unreadable) leaves New_File empty: the user
+            ' is told, and the data already loaded stay.
+            If New_File Is Nothing Then MsgBox("The outflow data cannot be read!" & vbCrLf & "(" & Err.Description & ")", MsgBoxStyle.Exclamation) : Me.Text = stored_text : Me.Cursor = Cursors.Default : Exit Sub
 
             Dim New_Line As String = ""
             New_Line = New_File.ReadLine
@@ -68,6 +72,8 @@ Partial Public Class Form1
                     ' blank new row last.
                     .Rows(.Rows.Count - 2).Cells(0).Value = Jednotlive_hodnoty(0)
                     .Rows(.Rows.Count - 2).Cells(1).Value = Jednotlive_hodnoty(1)
+                    ' A read that fails is skipped; New_Line is emptied first so that it ends the loop.
+                    New_Line = Nothing
                     New_Line = New_File.ReadLine
                 Loop
             End With
@@ -117,6 +123,7 @@ Partial Public Class Form1
 
             Dim Jednotlive_hodnoty() As String
             Dim New_File As New System.IO.StreamReader(OpenFileDialog1.FileName.ToString)
+            If New_File Is Nothing Then MsgBox("The rainfall data cannot be read!" & vbCrLf & "(" & Err.Description & ")", MsgBoxStyle.Exclamation) : Me.Text = stored_text : Me.Cursor = Cursors.Default : Exit Sub
 
             Dim New_Line As String = ""
             New_Line = New_File.ReadLine
@@ -130,6 +137,8 @@ Partial Public Class Form1
                     .Rows.Add()
                     .Rows(.Rows.Count - 2).Cells(0).Value = Jednotlive_hodnoty(0)
                     .Rows(.Rows.Count - 2).Cells(1).Value = Jednotlive_hodnoty(1)
+                    ' A read that fails is skipped; New_Line is emptied first so that it ends the loop.
+                    New_Line = Nothing
                     New_Line = New_File.ReadLine
                 Loop
             End With
@@ -270,9 +279,13 @@ Partial Public Class Form1
 
         KonecnyRiadok = CDbl(ZaciatocnyRiadok + CDbl(TextBox2.Text) * CDbl(1))
 
-        ' The chart is redrawn only when the whole shifted window lies inside the grid.
-        If ZaciatocnyRiadok > 0 And KonecnyRiadok < Max_index Then
+        ' The chart is redrawn only when the whole shifted window lies inside the data, whose last
+        ' row is Max_index - 2 (the blank new row comes after it). A refused step redraws the
+        ' window shown, from its start date, so the start and end rows are those of that window again.
+        If ZaciatocnyRiadok >= 0 And KonecnyRiadok < Max_index - 1 Then
             DrawGraph()
+        Else
+            Button6.PerformClick()
         End If
         Me.Cursor = Cursors.Default
     End Sub
@@ -295,8 +308,10 @@ Partial Public Class Form1
 
         KonecnyRiadok = CDbl(ZaciatocnyRiadok + CDbl(TextBox2.Text) * CDbl(1))
 
-        If ZaciatocnyRiadok > 0 And KonecnyRiadok < Max_index Then
+        If ZaciatocnyRiadok >= 0 And KonecnyRiadok < Max_index - 1 Then
             DrawGraph()
+        Else
+            Button6.PerformClick()
         End If
         Me.Cursor = Cursors.Default
     End Sub

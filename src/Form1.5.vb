@@ -185,11 +185,11 @@ Partial Public Class Form1
 
                         Pole_Q = s.Split("|")
 
-                        ' The grid only grows, adding rows until there are at least as many as the
-                        ' longest list so far. With 3 rows and 10 values the loop adds 10 - (3 -
-                        ' 1) = 8 rows, giving 11. Shorter lists leave the lower cells of their
-                        ' column blank.
-                        If DataGridView6.Rows.Count < Pole_Q.Length Then
+                        ' The grid only grows, adding rows until it has as many above its new-entry
+                        ' row as the longest list so far. With 3 rows and 10 values the loop adds
+                        ' 10 - (3 - 1) = 8 rows, giving 11. Shorter lists leave the lower cells of
+                        ' their column blank.
+                        If DataGridView6.Rows.Count <= Pole_Q.Length Then
                             For j = 1 To Pole_Q.Length - (DataGridView6.Rows.Count - 1)
                                 DataGridView6.Rows.Add()
 

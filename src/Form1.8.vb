@@ -145,7 +145,8 @@ Partial Public Class Form1
         ' takes effect on the next focus. Because the scroll value is a row index, this is the
         ' number of records one click in the track skips. By the usual scroll bar rule, user
         ' scrolling tops out at Maximum - LargeChange + 1, e.g. Maximum 99 with LargeChange 10
-        ' stops at 90.
+        ' stops at 90. Text that is no step (empty, not a number, negative) keeps the step before.
+        On Error Resume Next
         HScrollBar1.LargeChange = TextBox5.Text
     End Sub
 
@@ -364,6 +365,7 @@ Partial Public Class Form1
         If dialog.FileName = "" Then
         Else
             Me.Cursor = Cursors.WaitCursor
+            Err.Clear()
             Select Case m_Extension.ToString
                 Case ".bmp"
 
@@ -385,6 +387,8 @@ Partial Public Class Form1
                     Chart3.SaveImage(dialog.FileName, DataVisualization.Charting.ChartImageFormat.Tiff)
             End Select
             Me.Cursor = Cursors.Default
+            ' A file that cannot be written (folder without rights, file in use) is named.
+            If Err.Number <> 0 Then MsgBox("The graph cannot be saved!" & vbCrLf & "(" & Err.Description & ")", MsgBoxStyle.Exclamation)
         End If
 
     End Sub
@@ -418,6 +422,7 @@ Partial Public Class Form1
         If dialog.FileName = "" Then
         Else
             Me.Cursor = Cursors.WaitCursor
+            Err.Clear()
             Select Case m_Extension.ToString
                 Case ".bmp"
 
@@ -439,6 +444,8 @@ Partial Public Class Form1
                     Chart4.SaveImage(dialog.FileName, DataVisualization.Charting.ChartImageFormat.Tiff)
             End Select
             Me.Cursor = Cursors.Default
+            ' A file that cannot be written (folder without rights, file in use) is named.
+            If Err.Number <> 0 Then MsgBox("The graph cannot be saved!" & vbCrLf & "(" & Err.Description & ")", MsgBoxStyle.Exclamation)
         End If
 
     End Sub

@@ -91,6 +91,18 @@ Public Class Form1Tests
         Assert.False(f.SplitContainer1.Panel1Collapsed)
         f.DynamicYaxisToolStripMenuItem.PerformClick()
         Assert.True(Double.IsNaN(f.Chart2.ChartAreas(0).AxisY.Maximum))
+
+        ' A step that would end the window on the blank new row (row 57) is refused.
+        f.TextBox3.Text = f.DataGridView1.Rows(40).Cells(0).Value
+        f.Button6.PerformClick()
+        f.Button2.PerformClick()
+        Assert.Equal(f.DataGridView1.Rows(40).Cells(0).Value, f.TextBox3.Text)
+        Assert.Equal(f.DataGridView1.Rows(50).Cells(0).Value, f.TextBox4.Text)
+        ' The step box takes focus with no number in it, and the scroll bar keeps its step.
+        Raise(f.TextBox5, "OnGotFocus", EventArgs.Empty)
+        f.TextBox5.Text = ""
+        Raise(f.TextBox5, "OnGotFocus", EventArgs.Empty)
+        Assert.Equal(7, f.HScrollBar1.LargeChange)
     End Sub
 
     <Fact>
@@ -119,6 +131,19 @@ Public Class Form1Tests
         f.DeleteSelectedRecessionToolStripMenuItem.PerformClick()
         Assert.Equal(0, f.DataGridView6.Columns.Count)
         Assert.Equal(1, f.DataGridView5.Rows.Count)
+
+        ' A later curve one value longer than the first comes back whole from a saved project.
+        f.DataGridView1.Rows(15).Cells(1).Value = "21"
+        Type("10")
+        f.WithConstantValuesToolStripMenuItem.PerformClick()
+        Dim project As String = TempFile(".xml")
+        PickFile(project)
+        f.SaveProjectToolStripMenuItem.PerformClick()
+        f = Fresh()
+        PickFile(project)
+        f.OpenProjectToolStripMenuItem.PerformClick()
+        Assert.Equal(15, f.DataGridView6.Rows.Count)
+        Assert.Equal("2", f.DataGridView6.Rows(13).Cells(1).Value)
     End Sub
 
     <Fact>
