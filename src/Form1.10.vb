@@ -391,6 +391,7 @@ Partial Public Class Form1
 
         If SaveFileDialog1.FileName <> "" Then
             Cursor = Cursors.WaitCursor
+            Err.Clear()
 
 
             ' Graf picks the chart: 1 to 4 map to Chart1 to Chart4. Each caller sets Graf before
@@ -475,6 +476,8 @@ Partial Public Class Form1
 
 
             Cursor = Cursors.Default
+            ' A file that cannot be written (folder without rights, file in use) is named.
+            If Err.Number <> 0 Then MsgBox("The graph cannot be saved!" & vbCrLf & "(" & Err.Description & ")", MsgBoxStyle.Exclamation)
         End If
 
     End Sub
