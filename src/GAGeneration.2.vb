@@ -24,8 +24,12 @@ Partial Public Class GAGeneration
         Me.DataGridView1.Rows.Add()
         With Form1.DataGridView6
             For g = 0 To .Columns.Count - 1
-                ' h restarts at 0 for every column while n carries over, so each column's first
-                ' values go into the current last row from cell 0.
+                ' Each column starts at cell 0 of a row of its own: a part left unfinished by the
+                ' previous column keeps its row, and the next row is added for this column.
+                If h > 0 Then
+                    n = n + 1
+                    Me.DataGridView1.Rows.Add()
+                End If
                 h = 0
                 For i = 0 To .Rows.Count - 1
                     ' A column is read from the top only until its first value that is not
@@ -125,21 +129,22 @@ Partial Public Class GAGeneration
         Dim g As Integer
         Dim h As Integer
         h = TrackBar2.Value - TrackBar1.Value
-        ' Each click appends one new row for the segment marked by the two bars.
-        Me.DataGridView1.Rows.Add()
-        If Me.DataGridView1.Columns.Count < h Then
-            ' Adds h - Count + 1 columns. Example: 3 columns, bars at 2 and 7, give h = 5, so 3
-            ' columns are added and the 6 values from rows 1 to 6 fit.
+        If Me.DataGridView1.Columns.Count <= h Then
+            ' Adds h - Count + 1 columns, so the h + 1 values fit. Example: 3 columns, bars at 2
+            ' and 7, give h = 5, so 3 columns are added and the 6 values from rows 1 to 6 fit.
             For i = 0 To h - Me.DataGridView1.Columns.Count
                 Me.DataGridView1.Columns.Add("N " & CStr(Me.DataGridView1.Columns.Count + 1), "N " & CStr(Me.DataGridView1.Columns.Count + 1))
             Next
         End If
+        ' Each click appends one new row for the segment marked by the two bars, once the table
+        ' has its columns. The row goes before the empty row for new entries.
+        Dim r As Integer = Me.DataGridView1.Rows.Add()
         g = ComboBox1.Text
         Dim s As Integer = TrackBar1.Value - 1
         For i = s To (TrackBar2.Value - 1)
             ' Copies rows TrackBar1-1 through TrackBar2-1 of the chosen column, i.e. h+1 values,
-            ' into the new last row; k starts at 0.
-            Me.DataGridView1.Rows(Me.DataGridView1.Rows.Count - 1).Cells(k).Value = Form1.DataGridView6.Rows(i).Cells(g - 1).Value
+            ' into the added row; k starts at 0.
+            Me.DataGridView1.Rows(r).Cells(k).Value = Form1.DataGridView6.Rows(i).Cells(g - 1).Value
             k = k + 1
         Next
         VykresliSegment()
@@ -275,6 +280,8 @@ Partial Public Class GAGeneration
     End Sub
 
     Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
+        ' An empty table has no current row, or only the empty row for new entries, which stays.
+        If DataGridView1.CurrentRow Is Nothing OrElse DataGridView1.CurrentRow.IsNewRow Then Exit Sub
         Me.DataGridView1.Rows.Remove(DataGridView1.CurrentRow)
     End Sub
 
@@ -304,8 +311,8 @@ Partial Public Class GAGeneration
         On Error Resume Next
         Me.Cursor = Cursors.WaitCursor
         VykresliParameter()
-        ' The parameter panel replaces Chart3 and Chart4 while it is shown. Button16 restores both
-        ' charts.
+        ' The parameter panel replaces Chart3 and Chart4 while it is shown. Button16 shows again
+        ' the one that RadioButton3 and RadioButton4 select.
         GroupBox3.Visible = True
         Chart3.Visible = False
         Chart4.Visible = False
@@ -314,8 +321,8 @@ Partial Public Class GAGeneration
 
     Private Sub Button16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button16.Click
         GroupBox3.Visible = False
-        Chart3.Visible = True
-        Chart4.Visible = True
+        Chart3.Visible = RadioButton3.Checked
+        Chart4.Visible = RadioButton4.Checked
         ' Checking CheckBox3 also re-enables Button15 through its CheckedChanged handler.
         CheckBox3.Checked = True
     End Sub

@@ -183,8 +183,8 @@ Partial Public Class GAGeneration
                 For z = 0 To .Columns.Count - 1
 
                     ' Blank cells are what the segment routines and the plot treat as the end of a
-                    ' row.
-                    If .Rows.Item(j).Cells(z).Value = 0 Then .Rows.Item(j).Cells(z).Value = ""
+                    ' row. An empty cell is blank to all of them, where "" fails their number tests.
+                    If .Rows.Item(j).Cells(z).Value = 0 Then .Rows.Item(j).Cells(z).Value = Nothing
 
                 Next
 
@@ -274,7 +274,7 @@ Partial Public Class GAGeneration
                         If .Rows.Item(j).Cells(z).Value < threshold_value Then
 
                             'VSETKO POD PRAHOVOU HODNOTOU JE NAHRADENE PRAZDNYMI HODNOTAMI
-                            .Rows.Item(j).Cells(z).Value = ""
+                            .Rows.Item(j).Cells(z).Value = Nothing
                             ' counter counts blanked cells, not rows.
                             counter = counter + 1
 
@@ -295,7 +295,7 @@ Partial Public Class GAGeneration
 
     Private Sub DataGridView1_MouseClick(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles DataGridView1.MouseClick
         If e.Button = System.Windows.Forms.MouseButtons.Right Then
-            Me.ContextMenuStrip3.Show(Me, e.X, e.Y)
+            Me.ContextMenuStrip3.Show(Me.DataGridView1, e.X, e.Y)
         End If
 
     End Sub
@@ -327,7 +327,8 @@ Partial Public Class GAGeneration
                         Exit For
                     End If
                 Next
-                If pomocna = True Then
+                ' The empty row for new entries cannot be removed, so it is left out.
+                If pomocna = True AndAlso Not .Rows(j).IsNewRow Then
 
                     .Rows.RemoveAt(j)
                     ' Stepping back re-checks the row that moved up into index j after the
@@ -374,7 +375,7 @@ Partial Public Class GAGeneration
                         Exit For
                     End If
                 Next
-                If pomocna = True Then
+                If pomocna = True AndAlso Not .Rows(j).IsNewRow Then
 
                     .Rows.RemoveAt(j)
                     j = j - 1
@@ -404,7 +405,7 @@ Partial Public Class GAGeneration
                                 Next
                                 ' After the shift the last cell is blanked, so the row length
                                 ' stays the same and the freed slot reads as empty.
-                                .Rows.Item(j).Cells(.Columns.Count - 1).Value = ""
+                                .Rows.Item(j).Cells(.Columns.Count - 1).Value = Nothing
                                 ' counter3 counts dropped values, and counter2 counts removed
                                 ' rows.
                                 counter3 = counter3 + 1
@@ -445,7 +446,7 @@ Partial Public Class GAGeneration
                     If .Rows.Item(j).Cells(z).Value <> "" Then pomocna = False
 
                 Next
-                If pomocna = True Then
+                If pomocna = True AndAlso Not .Rows(j).IsNewRow Then
 
                     .Rows.RemoveAt(j)
                     j = j - 1

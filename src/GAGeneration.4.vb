@@ -2,8 +2,8 @@ Partial Public Class GAGeneration
     Inherits System.Windows.Forms.Form
 
     Private Sub Button23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button23.Click
-        ' Errors never stop this handler, so each failing step is skipped and the cursor is still
-        ' reset at the end.
+        ' Errors are skipped, except while the time values are read: there a missing selection or
+        ' a time that is no number stops the import with a message.
         On Error Resume Next
         Me.Cursor = Cursors.WaitCursor
 
@@ -25,13 +25,15 @@ Partial Public Class GAGeneration
                 Next
                 ' The selected list entry picks which results column supplies the time values.
                 p = ListBox1.SelectedIndex
+                On Error GoTo ImportFailed
                 For j = 0 To DataGridView1.Rows.Count - 1
                     .Rows.Add()
-                    .Rows(j).Cells(0).Value = DataGridView3.Rows(j).Cells(p).Value
+                    .Rows(j).Cells(0).Value = DataGridView3.Rows(j).Cells(p).Value * 1
                     For i = 0 To DataGridView1.Columns.Count - 1
                         .Rows(j).Cells(i + 1).Value = DataGridView1.Rows(j).Cells(i).Value
                     Next
                 Next
+                On Error Resume Next
             End With
 
             Form1.CumulativeAnalysesToolStripMenuItem.PerformClick()
@@ -69,6 +71,10 @@ Partial Public Class GAGeneration
 
         End If
         Me.Cursor = Cursors.Default
+        Exit Sub
+ImportFailed:
+        Me.Cursor = Cursors.Default
+        MsgBox("The solution was not imported: select a saved solution whose values are numbers.", MsgBoxStyle.Exclamation)
     End Sub
 
 End Class

@@ -77,9 +77,9 @@ Partial Public Class GAGeneration
         For I = 0 To PopSize
             For J = 0 To PS
 
-                ' The number is built as text "integer.fraction". With CX = 30 the integer part is
-                ' 0..9, because Next excludes its upper bound.
-                Variable = CDec(CStr(randomObject.Next(0, CInt(CX / 3))) + "." + CStr(randomObject.Next(0, 100)))
+                ' The offset is a whole number and hundredths. With CX = 30 the whole part is 0..9,
+                ' because Next excludes its upper bound.
+                Variable = randomObject.Next(0, CInt(CX / 3)) + randomObject.Next(0, 100) / 100
 
                 TEMP_2(I, J) = BESTFIT(J) + CDbl(Variable)
                 ' An offset that leaves 0..CX is mirrored to the other side of the seed point.
@@ -159,13 +159,15 @@ Partial Public Class GAGeneration
                                             ThisConc = .Rows(J).Cells(T).Value 'conc, this pro
                                             NextConc = .Rows(J).Cells(T + 1).Value 'conc, next pro
 
-                                            ' NextProp - Prop is always 1, so this is ThisConc +
-                                            ' |RoundProp - b| * |NextConc - ThisConc|. For
-                                            ' example, b = 4.7 rounds to 5, giving a weight of
-                                            ' 0.3, and ThisConc 10 with NextConc 14 gives 11.2.
-                                            ' Math.Round on Decimal rounds halves to even, so 4.5
-                                            ' goes to bucket 4 and 5.5 to bucket 6.
-                                            Conc = ThisConc + (Math.Abs(RoundProp - Prop) * (Math.Abs(NextConc - ThisConc) / Math.Abs(NextProp - Prop)))
+                                            ' NextProp - Prop is always 1, so this reads the line
+                                            ' through ThisConc and NextConc at the bucket:
+                                            ' ThisConc + (RoundProp - b) * (NextConc - ThisConc).
+                                            ' For example, ThisConc 10 with NextConc 14 gives 11.2
+                                            ' at b = 4.7, which rounds to 5, and 8.8 at b = 4.3,
+                                            ' which rounds to 4. Math.Round on Decimal rounds
+                                            ' halves to even, so 4.5 goes to bucket 4 and 5.5 to
+                                            ' bucket 6.
+                                            Conc = ThisConc + ((RoundProp - Prop) * ((NextConc - ThisConc) / (NextProp - Prop)))
                                             If TV(CInt(RoundProp + T)) < Conc Then TV(CInt(RoundProp + T)) = Conc
                                             If TS(CInt(RoundProp + T)) = 0 Then TS(CInt(RoundProp + T)) = Conc
                                             If TS(CInt(RoundProp + T)) > Conc Then TS(CInt(RoundProp + T)) = Conc
@@ -178,7 +180,7 @@ Partial Public Class GAGeneration
                         End With
 
                         ' gap calculation (average deriv)
-                        For K = 0 To TS.Length
+                        For K = 0 To TS.Length - 1
                             PV(K) = 0
                             ' A bucket counts only when both its min and max are set and differ,
                             ' so a bucket hit by a single value adds 0.
@@ -187,7 +189,7 @@ Partial Public Class GAGeneration
 
                         ' average calculating
                         c = 0
-                        For K = 0 To TS.Length
+                        For K = 0 To TS.Length - 1
                             c = c + PV(K)
                         Next K
 
@@ -201,10 +203,10 @@ Partial Public Class GAGeneration
                     'ranking 
 
                     c = 50000
-                    For J = 0 To RankArray.Length
+                    For J = 0 To RankArray.Length - 1
                         If RankArray(J) < c Then c = RankArray(J)
                     Next J
-                    For J = 0 To RankArray.Length
+                    For J = 0 To RankArray.Length - 1
                         ' This maps a score to a weight in (0, 1]. The lowest score gets 1, and a
                         ' score 3 above it gets 1 / 4 = 0.25.
                         RankArray(J) = 1 / ((RankArray(J) - c) + 1)
@@ -213,12 +215,12 @@ Partial Public Class GAGeneration
                     'roulette wheel
 
                     c = 0
-                    For J = 0 To RankArray.Length
+                    For J = 0 To RankArray.Length - 1
                         c = c + RankArray(J)
                     Next J
 
                     ' sumarization
-                    For J = 0 To RankArray.Length
+                    For J = 0 To RankArray.Length - 1
                         ' Weights are scaled to percentages summing to 100 so they can be compared
                         ' against a draw in 0..99.
                         RANGE1(J) = 100 / c * RankArray(J)
@@ -226,7 +228,7 @@ Partial Public Class GAGeneration
 
                     ' A running sum turns the percentages into ascending upper bounds, e.g. 50,
                     ' 30, 20 become 50, 80, 100.
-                    For J = 1 To RankArray.Length
+                    For J = 1 To RankArray.Length - 1
                         c = RANGE1(J) + RANGE1(J - 1)
                         RANGE1(J) = CDbl(c)
                     Next J
@@ -262,7 +264,7 @@ Partial Public Class GAGeneration
                                             ThisConc = .Rows(J).Cells(T).Value 'conc, this pro
                                             NextConc = .Rows(J).Cells(T + 1).Value 'conc, next pro
 
-                                            Conc = ThisConc + (Math.Abs(RoundProp - Prop) * (Math.Abs(NextConc - ThisConc) / Math.Abs(NextProp - Prop)))
+                                            Conc = ThisConc + ((RoundProp - Prop) * ((NextConc - ThisConc) / (NextProp - Prop)))
                                             If TVC(CInt(RoundProp + T)) < Conc Then TVC(CInt(RoundProp + T)) = Conc
                                             If TSC(CInt(RoundProp + T)) = 0 Then TSC(CInt(RoundProp + T)) = Conc
                                             If TSC(CInt(RoundProp + T)) > Conc Then TSC(CInt(RoundProp + T)) = Conc
@@ -275,14 +277,14 @@ Partial Public Class GAGeneration
                         End With
 
                         ' gap calculation (average deriv)
-                        For K = 0 To TSC.Length
+                        For K = 0 To TSC.Length - 1
                             PVC(K) = 0
                             If Not TSC(K) = 0 And Not TVC(K) = 0 And Not TVC(K) = TSC(K) Then PVC(K) = TVC(K) - TSC(K)
                         Next K
 
                         ' average calculating
                         c = 0
-                        For K = 0 To TSC.Length
+                        For K = 0 To TSC.Length - 1
                             c = c + PVC(K)
                         Next K
 
@@ -295,26 +297,26 @@ Partial Public Class GAGeneration
                     'ranking 
 
                     c = 50000
-                    For J = 0 To RankArray2.Length
+                    For J = 0 To RankArray2.Length - 1
                         If RankArray2(J) < c Then c = RankArray2(J)
                     Next J
-                    For J = 0 To RankArray2.Length
+                    For J = 0 To RankArray2.Length - 1
                         RankArray2(J) = 1 / ((RankArray2(J) - c) + 1)
                     Next J
 
                     'roulette wheel
 
                     c = 0
-                    For J = 0 To RankArray2.Length
+                    For J = 0 To RankArray2.Length - 1
                         c = c + RankArray2(J)
                     Next J
 
                     ' sumarization
-                    For J = 0 To RankArray2.Length
+                    For J = 0 To RankArray2.Length - 1
                         RANGE2(J) = 100 / c * RankArray2(J)
                     Next J
                     c = 0
-                    For J = 1 To RankArray2.Length
+                    For J = 1 To RankArray2.Length - 1
                         c = RANGE2(J) + RANGE2(J - 1)
                         RANGE2(J) = CDbl(c)
                     Next J
@@ -329,12 +331,12 @@ Partial Public Class GAGeneration
                 Case 1
                     For I = 0 To PopSize
 
-                        ' x and f are 0..98 plus a string-built fraction. The loop makes the two
+                        ' x and f are 0..98 plus a fraction of six places. The loop makes the two
                         ' draws differ, though both can still land on the same parent.
-                        x = CDec(CStr(randomObject.Next(0, 99)) + "." + CStr(randomObject.Next(0, 1000000)))
+                        x = randomObject.Next(0, 99) + randomObject.Next(0, 1000000) / 1000000
 
                         Do
-                            f = CDec(CStr(randomObject.Next(0, 99)) + "." + CStr(randomObject.Next(0, 1000000)))
+                            f = randomObject.Next(0, 99) + randomObject.Next(0, 1000000) / 1000000
                         Loop While f = x
 
                         'The selection
@@ -386,7 +388,7 @@ Partial Public Class GAGeneration
                                             ThisConc = .Rows(J).Cells(N).Value 'conc, this pro
                                             NextConc = .Rows(J).Cells(N + 1).Value 'conc, next pro
 
-                                            Conc = ThisConc + (Math.Abs(RoundProp - Prop) * (Math.Abs(NextConc - ThisConc) / Math.Abs(NextProp - Prop)))
+                                            Conc = ThisConc + ((RoundProp - Prop) * ((NextConc - ThisConc) / (NextProp - Prop)))
                                             If TEMP_1(CInt(RoundProp + N)) < Conc Then TEMP_1(CInt(RoundProp + N)) = Conc
                                             If TEMP_s(CInt(RoundProp + N)) = 0 Then TEMP_s(CInt(RoundProp + N)) = Conc
                                             If TEMP_s(CInt(RoundProp + N)) > Conc Then TEMP_s(CInt(RoundProp + N)) = Conc
@@ -408,7 +410,7 @@ Partial Public Class GAGeneration
                                             ThisConc = .Rows(J).Cells(N).Value 'conc, this pro
                                             NextConc = .Rows(J).Cells(N + 1).Value 'conc, next pro
 
-                                            Conc = ThisConc + (Math.Abs(RoundProp - Prop) * (Math.Abs(NextConc - ThisConc) / Math.Abs(NextProp - Prop)))
+                                            Conc = ThisConc + ((RoundProp - Prop) * ((NextConc - ThisConc) / (NextProp - Prop)))
                                             If TEMP_1(CInt(RoundProp + N)) < Conc Then TEMP_1(CInt(RoundProp + N)) = Conc
                                             If TEMP_s(CInt(RoundProp + N)) = 0 Then TEMP_s(CInt(RoundProp + N)) = Conc
                                             If TEMP_s(CInt(RoundProp + N)) > Conc Then TEMP_s(CInt(RoundProp + N)) = Conc
@@ -441,17 +443,17 @@ Partial Public Class GAGeneration
                                             ' GG = 0 the integer part is 0..4 and the fraction
                                             ' draw 0..499. From GG = 8 the integer part is always
                                             ' 0.
-                                            VAR = CDec(CStr(randomObject.Next(0, CInt(5 / (1 + (0.5 * GG))))) + "." + CStr(randomObject.Next(0, CInt((5 / (1 + (0.5 * GG))) * 100)))) 'lienar tx
+                                            VAR = Val(CStr(randomObject.Next(0, CInt(5 / (1 + (0.5 * GG))))) + "." + CStr(randomObject.Next(0, CInt((5 / (1 + (0.5 * GG))) * 100)))) 'lienar tx
                                         ElseIf RadioButton5.Checked = True Then
                                             ' TextBox4 is read here as the starting step, and it
                                             ' is also the value stored in MU. TextBox7 is the
                                             ' linear decay rate.
-                                            VAR = CDec(CStr(randomObject.Next(0, CInt(CDbl(TextBox4.Text) / (1 + (CDbl(TextBox7.Text) * GG))))) + "." + CStr(randomObject.Next(0, CInt((CDbl(TextBox4.Text) / (1 + (CDbl(TextBox7.Text) * GG))) * 100)))) 'lienar tx
+                                            VAR = Val(CStr(randomObject.Next(0, CInt(CDbl(TextBox4.Text) / (1 + (CDbl(TextBox7.Text) * GG))))) + "." + CStr(randomObject.Next(0, CInt((CDbl(TextBox4.Text) / (1 + (CDbl(TextBox7.Text) * GG))) * 100)))) 'lienar tx
                                         Else
                                             ' The exponential step is TextBox4 * e^(-TextBox7 *
                                             ' GG). With 5, 0.1 and GG = 10 this is about 1.84,
                                             ' which CInt makes 2, so the integer part is 0..1.
-                                            VAR = CDec(CStr(randomObject.Next(0, CInt(CDbl(TextBox4.Text) * Exp(-CDbl(TextBox7.Text) * GG)))) + "." + CStr(randomObject.Next(0, CInt(CDbl(TextBox4.Text) * Exp(-CDbl(TextBox7.Text) * GG) * 100)))) 'exp mut
+                                            VAR = Val(CStr(randomObject.Next(0, CInt(CDbl(TextBox4.Text) * Exp(-CDbl(TextBox7.Text) * GG)))) + "." + CStr(randomObject.Next(0, CInt(CDbl(TextBox4.Text) * Exp(-CDbl(TextBox7.Text) * GG) * 100)))) 'exp mut
                                         End If
 
                                         ' An upward step is kept only while the gene stays at or
@@ -470,11 +472,11 @@ Partial Public Class GAGeneration
                                     If CDbl(BestVal) > (TEMP_1(CInt(RN3)) + TEMP_s(CInt(RN3))) / 2 Then
 
                                         If CheckBox3.Checked = False Then
-                                            VAR = CDec(CStr(randomObject.Next(0, CInt(5 / (1 + (0.5 * GG))))) + "." + CStr(randomObject.Next(0, CInt((5 / (1 + (0.5 * GG))) * 100)))) 'lienar tx
+                                            VAR = Val(CStr(randomObject.Next(0, CInt(5 / (1 + (0.5 * GG))))) + "." + CStr(randomObject.Next(0, CInt((5 / (1 + (0.5 * GG))) * 100)))) 'lienar tx
                                         ElseIf RadioButton5.Checked = True Then
-                                            VAR = CDec(CStr(randomObject.Next(0, CInt(CDbl(TextBox4.Text) / (1 + (CDbl(TextBox7.Text) * GG))))) + "." + CStr(randomObject.Next(0, CInt((CDbl(TextBox4.Text) / (1 + (CDbl(TextBox7.Text) * GG))) * 100)))) 'lienar tx
+                                            VAR = Val(CStr(randomObject.Next(0, CInt(CDbl(TextBox4.Text) / (1 + (CDbl(TextBox7.Text) * GG))))) + "." + CStr(randomObject.Next(0, CInt((CDbl(TextBox4.Text) / (1 + (CDbl(TextBox7.Text) * GG))) * 100)))) 'lienar tx
                                         Else
-                                            VAR = CDec(CStr(randomObject.Next(0, CInt(CDbl(TextBox4.Text) * Exp(-CDbl(TextBox7.Text) * GG)))) + "." + CStr(randomObject.Next(0, CInt(CDbl(TextBox4.Text) * Exp(-CDbl(TextBox7.Text) * GG) * 100)))) 'exp mut
+                                            VAR = Val(CStr(randomObject.Next(0, CInt(CDbl(TextBox4.Text) * Exp(-CDbl(TextBox7.Text) * GG)))) + "." + CStr(randomObject.Next(0, CInt(CDbl(TextBox4.Text) * Exp(-CDbl(TextBox7.Text) * GG) * 100)))) 'exp mut
                                         End If
 
 
@@ -485,8 +487,6 @@ Partial Public Class GAGeneration
                                         Else
                                             TEMP_c(I, N) = CDbl(RN3) 'prvek
                                         End If
-                                    Else
-                                        TEMP_c(I, N) = CDbl(RN3)
                                     End If
                                 Next N
                             End With
@@ -512,10 +512,10 @@ Partial Public Class GAGeneration
                 Case 2
 
                     For I = 0 To PopSize
-                        x = CDec(CStr(randomObject.Next(0, 99)) + "." + CStr(randomObject.Next(0, 1000000)))
+                        x = randomObject.Next(0, 99) + randomObject.Next(0, 1000000) / 1000000
 
                         Do
-                            f = CDec(CStr(randomObject.Next(0, 99)) + "." + CStr(randomObject.Next(0, 1000000)))
+                            f = randomObject.Next(0, 99) + randomObject.Next(0, 1000000) / 1000000
                         Loop While f = x
 
                         'nahodny vyber
@@ -559,7 +559,7 @@ Partial Public Class GAGeneration
                                             ThisConc = .Rows(J).Cells(N).Value 'conc, this pro
                                             NextConc = .Rows(J).Cells(N + 1).Value 'conc, next pro
 
-                                            Conc = ThisConc + (Math.Abs(RoundProp - Prop) * (Math.Abs(NextConc - ThisConc) / Math.Abs(NextProp - Prop)))
+                                            Conc = ThisConc + ((RoundProp - Prop) * ((NextConc - ThisConc) / (NextProp - Prop)))
                                             If TEMP_1(CInt(RoundProp + N)) < Conc Then TEMP_1(CInt(RoundProp + N)) = Conc
                                             If TEMP_s(CInt(RoundProp + N)) = 0 Then TEMP_s(CInt(RoundProp + N)) = Conc
                                             If TEMP_s(CInt(RoundProp + N)) > Conc Then TEMP_s(CInt(RoundProp + N)) = Conc
@@ -581,7 +581,7 @@ Partial Public Class GAGeneration
                                             ThisConc = .Rows(J).Cells(N).Value 'conc, this pro
                                             NextConc = .Rows(J).Cells(N + 1).Value 'conc, next pro
 
-                                            Conc = ThisConc + (Math.Abs(RoundProp - Prop) * (Math.Abs(NextConc - ThisConc) / Math.Abs(NextProp - Prop)))
+                                            Conc = ThisConc + ((RoundProp - Prop) * ((NextConc - ThisConc) / (NextProp - Prop)))
                                             If TEMP_1(CInt(RoundProp + N)) < Conc Then TEMP_1(CInt(RoundProp + N)) = Conc
                                             If TEMP_s(CInt(RoundProp + N)) = 0 Then TEMP_s(CInt(RoundProp + N)) = Conc
                                             If TEMP_s(CInt(RoundProp + N)) > Conc Then TEMP_s(CInt(RoundProp + N)) = Conc
@@ -607,11 +607,11 @@ Partial Public Class GAGeneration
                                     If CDbl(BestVal) > (TEMP_1(CInt(RN3)) + TEMP_s(CInt(RN3))) / 2 Then
 
                                         If CheckBox3.Checked = False Then
-                                            VAR = CDec(CStr(randomObject.Next(0, CInt(5 / (1 + (0.5 * GG))))) + "." + CStr(randomObject.Next(0, CInt((5 / (1 + (0.5 * GG))) * 100)))) 'lienar tx
+                                            VAR = Val(CStr(randomObject.Next(0, CInt(5 / (1 + (0.5 * GG))))) + "." + CStr(randomObject.Next(0, CInt((5 / (1 + (0.5 * GG))) * 100)))) 'lienar tx
                                         ElseIf RadioButton5.Checked = True Then
-                                            VAR = CDec(CStr(randomObject.Next(0, CInt(CDbl(TextBox4.Text) / (1 + (CDbl(TextBox7.Text) * GG))))) + "." + CStr(randomObject.Next(0, CInt((CDbl(TextBox4.Text) / (1 + (CDbl(TextBox7.Text) * GG))) * 100)))) 'lienar tx
+                                            VAR = Val(CStr(randomObject.Next(0, CInt(CDbl(TextBox4.Text) / (1 + (CDbl(TextBox7.Text) * GG))))) + "." + CStr(randomObject.Next(0, CInt((CDbl(TextBox4.Text) / (1 + (CDbl(TextBox7.Text) * GG))) * 100)))) 'lienar tx
                                         Else
-                                            VAR = CDec(CStr(randomObject.Next(0, CInt(CDbl(TextBox4.Text) * Exp(-CDbl(TextBox7.Text) * GG)))) + "." + CStr(randomObject.Next(0, CInt(CDbl(TextBox4.Text) * Exp(-CDbl(TextBox7.Text) * GG) * 100)))) 'exp mut
+                                            VAR = Val(CStr(randomObject.Next(0, CInt(CDbl(TextBox4.Text) * Exp(-CDbl(TextBox7.Text) * GG)))) + "." + CStr(randomObject.Next(0, CInt(CDbl(TextBox4.Text) * Exp(-CDbl(TextBox7.Text) * GG) * 100)))) 'exp mut
                                         End If
 
                                         If RN3 - VAR > 0 Then
@@ -626,11 +626,11 @@ Partial Public Class GAGeneration
                                     If CDbl(BestVal) <= (TEMP_1(CInt(RN3)) + TEMP_s(CInt(RN3))) / 2 Then
 
                                         If CheckBox3.Checked = False Then
-                                            VAR = CDec(CStr(randomObject.Next(0, CInt(5 / (1 + (0.5 * GG))))) + "." + CStr(randomObject.Next(0, CInt((5 / (1 + (0.5 * GG))) * 100)))) 'lienar tx
+                                            VAR = Val(CStr(randomObject.Next(0, CInt(5 / (1 + (0.5 * GG))))) + "." + CStr(randomObject.Next(0, CInt((5 / (1 + (0.5 * GG))) * 100)))) 'lienar tx
                                         ElseIf RadioButton5.Checked = True Then
-                                            VAR = CDec(CStr(randomObject.Next(0, CInt(CDbl(TextBox4.Text) / (1 + (CDbl(TextBox7.Text) * GG))))) + "." + CStr(randomObject.Next(0, CInt((CDbl(TextBox4.Text) / (1 + (CDbl(TextBox7.Text) * GG))) * 100)))) 'lienar tx
+                                            VAR = Val(CStr(randomObject.Next(0, CInt(CDbl(TextBox4.Text) / (1 + (CDbl(TextBox7.Text) * GG))))) + "." + CStr(randomObject.Next(0, CInt((CDbl(TextBox4.Text) / (1 + (CDbl(TextBox7.Text) * GG))) * 100)))) 'lienar tx
                                         Else
-                                            VAR = CDec(CStr(randomObject.Next(0, CInt(CDbl(TextBox4.Text) * Exp(-CDbl(TextBox7.Text) * GG)))) + "." + CStr(randomObject.Next(0, CInt(CDbl(TextBox4.Text) * Exp(-CDbl(TextBox7.Text) * GG) * 100)))) 'exp mut
+                                            VAR = Val(CStr(randomObject.Next(0, CInt(CDbl(TextBox4.Text) * Exp(-CDbl(TextBox7.Text) * GG)))) + "." + CStr(randomObject.Next(0, CInt(CDbl(TextBox4.Text) * Exp(-CDbl(TextBox7.Text) * GG) * 100)))) 'exp mut
                                         End If
 
                                         If RN3 + VAR <= CX Then

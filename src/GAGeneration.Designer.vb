@@ -543,7 +543,7 @@ Partial Class GAGeneration
         Me.TextBox5.Name = "TextBox5"
         Me.TextBox5.Size = New System.Drawing.Size(80, 20)
         Me.TextBox5.TabIndex = 5
-        Me.TextBox5.Text = "0.6"
+        Me.TextBox5.Text = CStr(0.6)
         '
         'Label11
         '
@@ -725,7 +725,7 @@ Partial Class GAGeneration
         Me.TextBox7.Name = "TextBox7"
         Me.TextBox7.Size = New System.Drawing.Size(60, 20)
         Me.TextBox7.TabIndex = 6
-        Me.TextBox7.Text = "0.01"
+        Me.TextBox7.Text = CStr(0.01)
         '
         'Label15
         '
