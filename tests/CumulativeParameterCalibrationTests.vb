@@ -81,7 +81,7 @@ Public Class CumulativeParameterCalibrationTests
         f.CreatedByGeneticAlgorithmToolStripMenuItem.PerformClick()
         TwoSubregimes(f)
 
-        Dim message As String = Nothing
+        Dim said As New List(Of String)
         Answer(Sub(d)
                    Dim c As CumulativeParameterCalibration = CType(d, CumulativeParameterCalibration)
                    c.TextBox1.Text = "10"
@@ -92,13 +92,10 @@ Public Class CumulativeParameterCalibrationTests
                                      c.Close()
                                  End Sub)
                End Sub)
-        Answer(Sub(m)
-                   message = MessageText(m)
-                   m.Controls.OfType(Of Button).First().PerformClick()
-               End Sub)
+        Note(said)
         f.CalibrationFormToolStripMenuItem.PerformClick()
         Assert.Equal(0, Pending())
-        Assert.Contains("Subregime 2, Constant reservoir: α", message)
+        Assert.Contains("Subregime 2, Constant reservoir: α", said.Single())
         Assert.Equal(0.0, CDbl(f.DataGridView10.Rows(0).Cells(0).Value))
 
         ' Load Data computes what it can: sub-regime 2 adds nothing.

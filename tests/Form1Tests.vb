@@ -265,14 +265,11 @@ Public Class Form1Tests
         Assert.True(File.Exists(other))
 
         ' A folder that is not there: the user is told that nothing was saved.
-        Dim message As String = ""
+        Dim said As New List(Of String)
         PickFile(Path.Combine(TempFile(""), "p.xml"))
-        Answer(Sub(m)
-                   message = MessageText(m)
-                   m.Controls.OfType(Of Button).First().PerformClick()
-               End Sub)
+        Note(said)
         f.SaveProjectToolStripMenuItem.PerformClick()
-        Assert.StartsWith("The project cannot be saved", message)
+        Assert.StartsWith("The project cannot be saved", said.Single())
 
         f = Fresh()
         PickFile(project)

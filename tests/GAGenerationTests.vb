@@ -7,19 +7,7 @@ Public Class GAGenerationTests
     ''' Form1's recession table; GAGeneration opened from the menu and the recessions cut into
     ''' parts of 15 values, moved to the evolution page.</summary>
     Private Function Segments() As GAGeneration
-        Dim f As Form1 = Fresh()
-        Dim starts() As Integer = {10, 0, 25}
-        For c As Integer = 0 To 2
-            f.DataGridView6.Columns.Add("A", CStr(c + 1))
-        Next
-        For t As Integer = 0 To 14
-            f.DataGridView6.Rows.Add(starts.Select(Function(s) CObj(Q(s + t).ToString("0.####"))).ToArray())
-        Next
-        f.GAGenerationToolStripMenuItem.PerformClick()
-        Dim g As GAGeneration = Forms.GAGeneration
-        g.TextBox1.Text = "15"
-        Press("OK")
-        g.Button4.PerformClick()
+        Dim g As GAGeneration = Cut(15, {10, 0, 25}.Select(Function(s) Enumerable.Range(s, 15).Select(Function(t) Math.Round(Q(t), 4)).ToArray()).ToArray())
         g.Button2.PerformClick()
         g.Button6.PerformClick()
         Assert.Equal(2, g.TabControl1.SelectedIndex)
@@ -50,14 +38,6 @@ Public Class GAGenerationTests
         Return g.DataGridView1.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(
             Function(r) String.Join(",", r.Cells.Cast(Of DataGridViewCell).Select(Function(c) If(CStr(c.Value) = "", "-", CStr(c.Value))))).ToArray()
     End Function
-
-    ''' <summary>Clicks OK in the next message box and keeps its text.</summary>
-    Private Shared Sub Note(ByVal said As List(Of String))
-        Answer(Sub(m)
-                   said.Add(MessageText(m))
-                   m.Controls.OfType(Of Button).First().PerformClick()
-               End Sub)
-    End Sub
 
     ''' <summary>How far apart, in days, the evolution put the parts against the curve they came
     ''' from.</summary>

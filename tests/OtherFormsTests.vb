@@ -20,18 +20,15 @@ Public Class OtherFormsTests
     Private Function SaveAgain(ByVal path As String, ByVal save As Action) As String
         PickFile(path) : Press("OK")
         save()
-        Dim message As String = ""
+        Dim said As New List(Of String)
         Dim held As String = TempFile(".txt")
         IO.File.WriteAllText(held, "")
         Using IO.File.Open(held, IO.FileMode.Open, IO.FileAccess.Read, IO.FileShare.None)
             PickFile(held) : Press("OK")
-            Answer(Sub(b)
-                       message = MessageText(b)
-                       b.Controls.OfType(Of Button).First().PerformClick()
-                   End Sub)
+            Note(said)
             save()
         End Using
-        Return message
+        Return said.FirstOrDefault()
     End Function
 
     Private Function Ys(ByVal s As Series) As Double()

@@ -85,10 +85,7 @@ Public Class SingleParameterCalibrationTests
                End Sub)
         ' A second answer, for a message that stepping must not show.
         For i As Integer = 1 To 2
-            Answer(Sub(m)
-                       messages.Add(MessageText(m))
-                       m.Controls.OfType(Of Button).First().PerformClick()
-                   End Sub)
+            Note(messages)
         Next
         f.ShowCalibrationFromToolStripMenuItem.PerformClick()
         Assert.Single(messages)

@@ -96,6 +96,15 @@ Module TestSupport
         Return CStr(box.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(box))
     End Function
 
+    ''' <summary>Clicks the first button of the next message box and adds its text to
+    ''' <paramref name="said"/>.</summary>
+    Public Sub Note(ByVal said As List(Of String))
+        Answer(Sub(m)
+                   said.Add(MessageText(m))
+                   m.Controls.OfType(Of Button).First().PerformClick()
+               End Sub)
+    End Sub
+
     ''' <summary>How many answers have not been used yet.</summary>
     Public Function Pending() As Integer
         Return Answers.Count
