@@ -25,7 +25,7 @@ Partial Public Class Form1
         Dim aktualnyriadokDate As Date
         Dim PoslednaModelovanaHodnotaJED As Object
         Dim NocQ As Integer
-        Dim SiteRainfalk As Integer
+        Dim CisloKrivky As Integer
         With TableResults
             .Show()
             .DataGridView1.Rows.Clear()
@@ -67,9 +67,9 @@ Partial Public Class Form1
 
             ' Label194 holds a 1-based row number in DataGridView7. The date in that row is where
             ' the result dates start.
-            SiteRainfalk = CDbl(SingleParameterCalibration.Label194.Text) * 1
+            CisloKrivky = CDbl(SingleParameterCalibration.Label194.Text) * 1
 
-            StartTemp = CDate(Me.DataGridView7.Rows(SiteRainfalk - 1).Cells(0).Value)
+            StartTemp = CDate(Me.DataGridView7.Rows(CisloKrivky - 1).Cells(0).Value)
 
             If DailyToolStripMenuItem.Checked = True Then NocQ = 1 Else NocQ = 7
             For aktualnyriadokJ = 0 To (Me.DataGridView8.Rows.Count - 2)

@@ -166,11 +166,11 @@ Partial Public Class Form1
         TextBox4.Text = DataGridView1.Rows(CDbl(ZaciatocnyRiadok + CDbl(TextBox2.Text) * CDbl(1))).Cells(0).Value.ToString
 
         Chart2.Series(0).Points.Clear()
-        For IndexDivider As Integer = ZaciatocnyRiadok To CDbl(ZaciatocnyRiadok + CDbl(TextBox2.Text)) Step +1
+        For index As Integer = ZaciatocnyRiadok To CDbl(ZaciatocnyRiadok + CDbl(TextBox2.Text)) Step +1
             With DataGridView1
-                Chart2.Series(0).Points.AddXY(.Rows(IndexDivider).Cells(0).Value, .Rows(IndexDivider).Cells(1).Value)
+                Chart2.Series(0).Points.AddXY(.Rows(index).Cells(0).Value, .Rows(index).Cells(1).Value)
             End With
-        Next IndexDivider
+        Next index
 
         DataGridView1.FirstDisplayedScrollingRowIndex = ZaciatocnyRiadok
 
@@ -328,8 +328,8 @@ Partial Public Class Form1
 
         Dim RC_zaciatok As Date = TextBox3.Text
         Dim RC_koniec As Date = TextBox4.Text
-        ' Col counts rows within the new column, starting at 0 for each segment.
-        Dim Col As Integer
+        ' Riadok counts rows within the new column, starting at 0 for each segment.
+        Dim Riadok As Integer
         DataGridView6.Columns.Add("A", CStr(DataGridView6.Columns.Count + 1))
         Dim time As Date
 
@@ -338,12 +338,12 @@ Partial Public Class Form1
 
             If time >= RC_zaciatok And time <= RC_koniec Then
                 ' Earlier, longer segments may already have created this row. A row is added only
-                ' when Col passes the last data row.
-                If Col > DataGridView6.Rows.Count - 2 Then
+                ' when Riadok passes the last data row.
+                If Riadok > DataGridView6.Rows.Count - 2 Then
                     DataGridView6.Rows.Add()
                 End If
-                DataGridView6.Rows(Col).Cells(DataGridView6.Columns.Count - 1).Value = DataGridView1.Rows(index).Cells(1).Value
-                Col = Col + 1
+                DataGridView6.Rows(Riadok).Cells(DataGridView6.Columns.Count - 1).Value = DataGridView1.Rows(index).Cells(1).Value
+                Riadok = Riadok + 1
             End If
             ' Assumes the outflow rows are in time order, so the scan ends at the first row after
             ' the segment.

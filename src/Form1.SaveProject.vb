@@ -36,7 +36,7 @@ Partial Public Class Form1
         Dim xmlDoc As New XmlDocument
 
         Dim o, j, m, k As Integer
-        Dim aa As String
+        Dim Hodnoty As String
 
         ' Create instance of XmlTextWriter
         On Error GoTo Chyba
@@ -275,198 +275,198 @@ Partial Public Class Form1
                     ' "Empty" is written only when nothing at all was appended, such as for a grid
                     ' with no columns. The same flattening is used for every model and subregime
                     ' below.
-                    aa = ""
+                    Hodnoty = ""
                     For j = 0 To m
                         For n = 0 To k
-                            aa = aa & SingleParameterCalibration.DataGridView1.Rows(j).Cells(n).Value & "|"
+                            Hodnoty = Hodnoty & SingleParameterCalibration.DataGridView1.Rows(j).Cells(n).Value & "|"
                         Next
                     Next
-                    If aa = "" Then
+                    If Hodnoty = "" Then
                         w.WriteString("Empty")
                     Else
-                        w.WriteString(aa)
+                        w.WriteString(Hodnoty)
                     End If
                 Case 1   ' Q-t: noharris
                     m = SingleParameterCalibration.DataGridView2.Rows.Count
                     k = SingleParameterCalibration.DataGridView2.Columns.Count - 1
-                    aa = ""
+                    Hodnoty = ""
                     For j = 0 To m
                         For n = 0 To k
-                            aa = aa & SingleParameterCalibration.DataGridView2.Rows(j).Cells(n).Value & "|"
+                            Hodnoty = Hodnoty & SingleParameterCalibration.DataGridView2.Rows(j).Cells(n).Value & "|"
                         Next
                     Next
-                    If aa = "" Then
+                    If Hodnoty = "" Then
                         w.WriteString("Empty")
                     Else
-                        w.WriteString(aa)
+                        w.WriteString(Hodnoty)
                     End If
                 Case 2   ' Q-t: Noharris
                     m = SingleParameterCalibration.DataGridView3.Rows.Count
                     k = SingleParameterCalibration.DataGridView3.Columns.Count - 1
-                    aa = ""
+                    Hodnoty = ""
                     For j = 0 To m
                         For n = 0 To k
-                            aa = aa & SingleParameterCalibration.DataGridView3.Rows(j).Cells(n).Value & "|"
+                            Hodnoty = Hodnoty & SingleParameterCalibration.DataGridView3.Rows(j).Cells(n).Value & "|"
                         Next
                     Next
-                    If aa = "" Then
+                    If Hodnoty = "" Then
                         w.WriteString("Empty")
                     Else
-                        w.WriteString(aa)
+                        w.WriteString(Hodnoty)
                     End If
                 Case 3  ' Q-t: Reserv noharris
                     m = SingleParameterCalibration.DataGridView4.Rows.Count
                     k = SingleParameterCalibration.DataGridView4.Columns.Count - 1
-                    aa = ""
+                    Hodnoty = ""
                     For j = 0 To m
                         For n = 0 To k
-                            aa = aa & SingleParameterCalibration.DataGridView4.Rows(j).Cells(n).Value & "|"
+                            Hodnoty = Hodnoty & SingleParameterCalibration.DataGridView4.Rows(j).Cells(n).Value & "|"
                         Next
                     Next
-                    If aa = "" Then
+                    If Hodnoty = "" Then
                         w.WriteString("Empty")
                     Else
-                        w.WriteString(aa)
+                        w.WriteString(Hodnoty)
                     End If
                 Case 4  '   Exp. function
                     m = SingleParameterCalibration.DataGridView5.Rows.Count
                     k = SingleParameterCalibration.DataGridView5.Columns.Count - 1
-                    aa = ""
+                    Hodnoty = ""
                     For j = 0 To m
                         For n = 0 To k
-                            aa = aa & SingleParameterCalibration.DataGridView5.Rows(j).Cells(n).Value & "|"
+                            Hodnoty = Hodnoty & SingleParameterCalibration.DataGridView5.Rows(j).Cells(n).Value & "|"
                         Next
                     Next
-                    If aa = "" Then
+                    If Hodnoty = "" Then
                         w.WriteString("Empty")
                     Else
-                        w.WriteString(aa)
+                        w.WriteString(Hodnoty)
                     End If
                 Case 5  ' Hypebolic noharris
                     m = SingleParameterCalibration.DataGridView6.Rows.Count
                     k = SingleParameterCalibration.DataGridView6.Columns.Count - 1
-                    aa = ""
+                    Hodnoty = ""
                     For j = 0 To m
                         For n = 0 To k
-                            aa = aa & SingleParameterCalibration.DataGridView6.Rows(j).Cells(n).Value & "|"
+                            Hodnoty = Hodnoty & SingleParameterCalibration.DataGridView6.Rows(j).Cells(n).Value & "|"
                         Next
                     Next
-                    If aa = "" Then
+                    If Hodnoty = "" Then
                         w.WriteString("Empty")
                     Else
-                        w.WriteString(aa)
+                        w.WriteString(Hodnoty)
                     End If
                 Case 6  ' Hyperbolic noharris
                     m = SingleParameterCalibration.DataGridView7.Rows.Count
                     k = SingleParameterCalibration.DataGridView7.Columns.Count - 1
-                    aa = ""
+                    Hodnoty = ""
                     For j = 0 To m
                         For n = 0 To k
-                            aa = aa & SingleParameterCalibration.DataGridView7.Rows(j).Cells(n).Value & "|"
+                            Hodnoty = Hodnoty & SingleParameterCalibration.DataGridView7.Rows(j).Cells(n).Value & "|"
                         Next
                     Next
-                    If aa = "" Then
+                    If Hodnoty = "" Then
                         w.WriteString("Empty")
                     Else
-                        w.WriteString(aa)
+                        w.WriteString(Hodnoty)
                     End If
                 Case 7  ' Pařez
                     m = SingleParameterCalibration.DataGridView8.Rows.Count
                     k = SingleParameterCalibration.DataGridView8.Columns.Count - 1
-                    aa = ""
+                    Hodnoty = ""
                     For j = 0 To m
                         For n = 0 To k
-                            aa = aa & SingleParameterCalibration.DataGridView8.Rows(j).Cells(n).Value & "|"
+                            Hodnoty = Hodnoty & SingleParameterCalibration.DataGridView8.Rows(j).Cells(n).Value & "|"
                         Next
                     Next
-                    If aa = "" Then
+                    If Hodnoty = "" Then
                         w.WriteString("Empty")
                     Else
-                        w.WriteString(aa)
+                        w.WriteString(Hodnoty)
                     End If
                 Case 8  ' Barnes
                     m = SingleParameterCalibration.DataGridView9.Rows.Count
                     k = SingleParameterCalibration.DataGridView9.Columns.Count - 1
-                    aa = ""
+                    Hodnoty = ""
                     For j = 0 To m
                         For n = 0 To k
-                            aa = aa & SingleParameterCalibration.DataGridView9.Rows(j).Cells(n).Value & "|"
+                            Hodnoty = Hodnoty & SingleParameterCalibration.DataGridView9.Rows(j).Cells(n).Value & "|"
                         Next
                     Next
-                    If aa = "" Then
+                    If Hodnoty = "" Then
                         w.WriteString("Empty")
                     Else
-                        w.WriteString(aa)
+                        w.WriteString(Hodnoty)
                     End If
                 Case 9    ' Parabellic
                     m = SingleParameterCalibration.DataGridView10.Rows.Count
                     k = SingleParameterCalibration.DataGridView10.Columns.Count - 1
-                    aa = ""
+                    Hodnoty = ""
                     For j = 0 To m
                         For n = 0 To k
-                            aa = aa & SingleParameterCalibration.DataGridView10.Rows(j).Cells(n).Value & "|"
+                            Hodnoty = Hodnoty & SingleParameterCalibration.DataGridView10.Rows(j).Cells(n).Value & "|"
                         Next
                     Next
-                    If aa = "" Then
+                    If Hodnoty = "" Then
                         w.WriteString("Empty")
                     Else
-                        w.WriteString(aa)
+                        w.WriteString(Hodnoty)
                     End If
                 Case 10   '  Boussinesq
                     m = SingleParameterCalibration.DataGridView11.Rows.Count
                     k = SingleParameterCalibration.DataGridView11.Columns.Count - 1
-                    aa = ""
+                    Hodnoty = ""
                     For j = 0 To m
                         For n = 0 To k
-                            aa = aa & SingleParameterCalibration.DataGridView11.Rows(j).Cells(n).Value & "|"
+                            Hodnoty = Hodnoty & SingleParameterCalibration.DataGridView11.Rows(j).Cells(n).Value & "|"
                         Next
                     Next
-                    If aa = "" Then
+                    If Hodnoty = "" Then
                         w.WriteString("Empty")
                     Else
-                        w.WriteString(aa)
+                        w.WriteString(Hodnoty)
                     End If
                 Case 11  ' Harris
                     m = SingleParameterCalibration.DataGridView12.Rows.Count
                     k = SingleParameterCalibration.DataGridView12.Columns.Count - 1
-                    aa = ""
+                    Hodnoty = ""
                     For j = 0 To m
                         For n = 0 To k
-                            aa = aa & SingleParameterCalibration.DataGridView12.Rows(j).Cells(n).Value & "|"
+                            Hodnoty = Hodnoty & SingleParameterCalibration.DataGridView12.Rows(j).Cells(n).Value & "|"
                         Next
                     Next
-                    If aa = "" Then
+                    If Hodnoty = "" Then
                         w.WriteString("Empty")
                     Else
-                        w.WriteString(aa)
+                        w.WriteString(Hodnoty)
                     End If
                 Case 12   ' Berkovic
                     m = SingleParameterCalibration.DataGridView13.Rows.Count
                     k = SingleParameterCalibration.DataGridView13.Columns.Count - 1
-                    aa = ""
+                    Hodnoty = ""
                     For j = 0 To m
                         For n = 0 To k
-                            aa = aa & SingleParameterCalibration.DataGridView13.Rows(j).Cells(n).Value & "|"
+                            Hodnoty = Hodnoty & SingleParameterCalibration.DataGridView13.Rows(j).Cells(n).Value & "|"
                         Next
                     Next
-                    If aa = "" Then
+                    If Hodnoty = "" Then
                         w.WriteString("Empty")
                     Else
-                        w.WriteString(aa)
+                        w.WriteString(Hodnoty)
                     End If
                 Case 13   ' Maillet
                     m = SingleParameterCalibration.DataGridView14.Rows.Count
                     k = SingleParameterCalibration.DataGridView14.Columns.Count - 1
-                    aa = ""
+                    Hodnoty = ""
                     For j = 0 To m
                         For n = 0 To k
-                            aa = aa & SingleParameterCalibration.DataGridView14.Rows(j).Cells(n).Value & "|"
+                            Hodnoty = Hodnoty & SingleParameterCalibration.DataGridView14.Rows(j).Cells(n).Value & "|"
                         Next
                     Next
-                    If aa = "" Then
+                    If Hodnoty = "" Then
                         w.WriteString("Empty")
                     Else
-                        w.WriteString(aa)
+                        w.WriteString(Hodnoty)
                     End If
             End Select
             w.WriteEndElement()
@@ -480,198 +480,198 @@ Partial Public Class Form1
                     Case 0   ' Q-t: exp. quation in q-t
                         m = SingleParameterCalibration.DataGridView15.Rows.Count
                         k = SingleParameterCalibration.DataGridView15.Columns.Count - 1
-                        aa = ""
+                        Hodnoty = ""
                         For j = 0 To m
                             For n = 0 To k
-                                aa = aa & SingleParameterCalibration.DataGridView15.Rows(j).Cells(n).Value & "|"
+                                Hodnoty = Hodnoty & SingleParameterCalibration.DataGridView15.Rows(j).Cells(n).Value & "|"
                             Next
                         Next
-                        If aa = "" Then
+                        If Hodnoty = "" Then
                             w.WriteString("Empty")
                         Else
-                            w.WriteString(aa)
+                            w.WriteString(Hodnoty)
                         End If
                     Case 1   ' Q-t: noharris
                         m = SingleParameterCalibration.DataGridView16.Rows.Count
                         k = SingleParameterCalibration.DataGridView16.Columns.Count - 1
-                        aa = ""
+                        Hodnoty = ""
                         For j = 0 To m
                             For n = 0 To k
-                                aa = aa & SingleParameterCalibration.DataGridView16.Rows(j).Cells(n).Value & "|"
+                                Hodnoty = Hodnoty & SingleParameterCalibration.DataGridView16.Rows(j).Cells(n).Value & "|"
                             Next
                         Next
-                        If aa = "" Then
+                        If Hodnoty = "" Then
                             w.WriteString("Empty")
                         Else
-                            w.WriteString(aa)
+                            w.WriteString(Hodnoty)
                         End If
                     Case 2   ' Q-t: Noharris
                         m = SingleParameterCalibration.DataGridView17.Rows.Count
                         k = SingleParameterCalibration.DataGridView17.Columns.Count - 1
-                        aa = ""
+                        Hodnoty = ""
                         For j = 0 To m
                             For n = 0 To k
-                                aa = aa & SingleParameterCalibration.DataGridView17.Rows(j).Cells(n).Value & "|"
+                                Hodnoty = Hodnoty & SingleParameterCalibration.DataGridView17.Rows(j).Cells(n).Value & "|"
                             Next
                         Next
-                        If aa = "" Then
+                        If Hodnoty = "" Then
                             w.WriteString("Empty")
                         Else
-                            w.WriteString(aa)
+                            w.WriteString(Hodnoty)
                         End If
                     Case 3  ' Q-t: Reserv noharris
                         m = SingleParameterCalibration.DataGridView18.Rows.Count
                         k = SingleParameterCalibration.DataGridView18.Columns.Count - 1
-                        aa = ""
+                        Hodnoty = ""
                         For j = 0 To m
                             For n = 0 To k
-                                aa = aa & SingleParameterCalibration.DataGridView18.Rows(j).Cells(n).Value & "|"
+                                Hodnoty = Hodnoty & SingleParameterCalibration.DataGridView18.Rows(j).Cells(n).Value & "|"
                             Next
                         Next
-                        If aa = "" Then
+                        If Hodnoty = "" Then
                             w.WriteString("Empty")
                         Else
-                            w.WriteString(aa)
+                            w.WriteString(Hodnoty)
                         End If
                     Case 4  '   Exp. function
                         m = SingleParameterCalibration.DataGridView19.Rows.Count
                         k = SingleParameterCalibration.DataGridView19.Columns.Count - 1
-                        aa = ""
+                        Hodnoty = ""
                         For j = 0 To m
                             For n = 0 To k
-                                aa = aa & SingleParameterCalibration.DataGridView19.Rows(j).Cells(n).Value & "|"
+                                Hodnoty = Hodnoty & SingleParameterCalibration.DataGridView19.Rows(j).Cells(n).Value & "|"
                             Next
                         Next
-                        If aa = "" Then
+                        If Hodnoty = "" Then
                             w.WriteString("Empty")
                         Else
-                            w.WriteString(aa)
+                            w.WriteString(Hodnoty)
                         End If
                     Case 5  ' Hypebolic noharris
                         m = SingleParameterCalibration.DataGridView20.Rows.Count
                         k = SingleParameterCalibration.DataGridView20.Columns.Count - 1
-                        aa = ""
+                        Hodnoty = ""
                         For j = 0 To m
                             For n = 0 To k
-                                aa = aa & SingleParameterCalibration.DataGridView20.Rows(j).Cells(n).Value & "|"
+                                Hodnoty = Hodnoty & SingleParameterCalibration.DataGridView20.Rows(j).Cells(n).Value & "|"
                             Next
                         Next
-                        If aa = "" Then
+                        If Hodnoty = "" Then
                             w.WriteString("Empty")
                         Else
-                            w.WriteString(aa)
+                            w.WriteString(Hodnoty)
                         End If
                     Case 6  ' Hyperbolic noharris
                         m = SingleParameterCalibration.DataGridView21.Rows.Count
                         k = SingleParameterCalibration.DataGridView21.Columns.Count - 1
-                        aa = ""
+                        Hodnoty = ""
                         For j = 0 To m
                             For n = 0 To k
-                                aa = aa & SingleParameterCalibration.DataGridView21.Rows(j).Cells(n).Value & "|"
+                                Hodnoty = Hodnoty & SingleParameterCalibration.DataGridView21.Rows(j).Cells(n).Value & "|"
                             Next
                         Next
-                        If aa = "" Then
+                        If Hodnoty = "" Then
                             w.WriteString("Empty")
                         Else
-                            w.WriteString(aa)
+                            w.WriteString(Hodnoty)
                         End If
                     Case 7  ' Pařez
                         m = SingleParameterCalibration.DataGridView22.Rows.Count
                         k = SingleParameterCalibration.DataGridView22.Columns.Count - 1
-                        aa = ""
+                        Hodnoty = ""
                         For j = 0 To m
                             For n = 0 To k
-                                aa = aa & SingleParameterCalibration.DataGridView22.Rows(j).Cells(n).Value & "|"
+                                Hodnoty = Hodnoty & SingleParameterCalibration.DataGridView22.Rows(j).Cells(n).Value & "|"
                             Next
                         Next
-                        If aa = "" Then
+                        If Hodnoty = "" Then
                             w.WriteString("Empty")
                         Else
-                            w.WriteString(aa)
+                            w.WriteString(Hodnoty)
                         End If
                     Case 8  ' Barnes
                         m = SingleParameterCalibration.DataGridView23.Rows.Count
                         k = SingleParameterCalibration.DataGridView23.Columns.Count - 1
-                        aa = ""
+                        Hodnoty = ""
                         For j = 0 To m
                             For n = 0 To k
-                                aa = aa & SingleParameterCalibration.DataGridView23.Rows(j).Cells(n).Value & "|"
+                                Hodnoty = Hodnoty & SingleParameterCalibration.DataGridView23.Rows(j).Cells(n).Value & "|"
                             Next
                         Next
-                        If aa = "" Then
+                        If Hodnoty = "" Then
                             w.WriteString("Empty")
                         Else
-                            w.WriteString(aa)
+                            w.WriteString(Hodnoty)
                         End If
                     Case 9    ' Parabellic
                         m = SingleParameterCalibration.DataGridView24.Rows.Count
                         k = SingleParameterCalibration.DataGridView24.Columns.Count - 1
-                        aa = ""
+                        Hodnoty = ""
                         For j = 0 To m
                             For n = 0 To k
-                                aa = aa & SingleParameterCalibration.DataGridView24.Rows(j).Cells(n).Value & "|"
+                                Hodnoty = Hodnoty & SingleParameterCalibration.DataGridView24.Rows(j).Cells(n).Value & "|"
                             Next
                         Next
-                        If aa = "" Then
+                        If Hodnoty = "" Then
                             w.WriteString("Empty")
                         Else
-                            w.WriteString(aa)
+                            w.WriteString(Hodnoty)
                         End If
                     Case 10   '  Boussinesq
                         m = SingleParameterCalibration.DataGridView25.Rows.Count
                         k = SingleParameterCalibration.DataGridView25.Columns.Count - 1
-                        aa = ""
+                        Hodnoty = ""
                         For j = 0 To m
                             For n = 0 To k
-                                aa = aa & SingleParameterCalibration.DataGridView25.Rows(j).Cells(n).Value & "|"
+                                Hodnoty = Hodnoty & SingleParameterCalibration.DataGridView25.Rows(j).Cells(n).Value & "|"
                             Next
                         Next
-                        If aa = "" Then
+                        If Hodnoty = "" Then
                             w.WriteString("Empty")
                         Else
-                            w.WriteString(aa)
+                            w.WriteString(Hodnoty)
                         End If
                     Case 11  ' Harris
                         m = SingleParameterCalibration.DataGridView26.Rows.Count
                         k = SingleParameterCalibration.DataGridView26.Columns.Count - 1
-                        aa = ""
+                        Hodnoty = ""
                         For j = 0 To m
                             For n = 0 To k
-                                aa = aa & SingleParameterCalibration.DataGridView26.Rows(j).Cells(n).Value & "|"
+                                Hodnoty = Hodnoty & SingleParameterCalibration.DataGridView26.Rows(j).Cells(n).Value & "|"
                             Next
                         Next
-                        If aa = "" Then
+                        If Hodnoty = "" Then
                             w.WriteString("Empty")
                         Else
-                            w.WriteString(aa)
+                            w.WriteString(Hodnoty)
                         End If
                     Case 12   ' Berkovic
                         m = SingleParameterCalibration.DataGridView27.Rows.Count
                         k = SingleParameterCalibration.DataGridView27.Columns.Count - 1
-                        aa = ""
+                        Hodnoty = ""
                         For j = 0 To m
                             For n = 0 To k
-                                aa = aa & SingleParameterCalibration.DataGridView27.Rows(j).Cells(n).Value & "|"
+                                Hodnoty = Hodnoty & SingleParameterCalibration.DataGridView27.Rows(j).Cells(n).Value & "|"
                             Next
                         Next
-                        If aa = "" Then
+                        If Hodnoty = "" Then
                             w.WriteString("Empty")
                         Else
-                            w.WriteString(aa)
+                            w.WriteString(Hodnoty)
                         End If
                     Case 13   ' Maillet
                         m = SingleParameterCalibration.DataGridView28.Rows.Count
                         k = SingleParameterCalibration.DataGridView28.Columns.Count - 1
-                        aa = ""
+                        Hodnoty = ""
                         For j = 0 To m
                             For n = 0 To k
-                                aa = aa & SingleParameterCalibration.DataGridView28.Rows(j).Cells(n).Value & "|"
+                                Hodnoty = Hodnoty & SingleParameterCalibration.DataGridView28.Rows(j).Cells(n).Value & "|"
                             Next
                         Next
-                        If aa = "" Then
+                        If Hodnoty = "" Then
                             w.WriteString("Empty")
                         Else
-                            w.WriteString(aa)
+                            w.WriteString(Hodnoty)
                         End If
                 End Select
                 w.WriteEndElement()
@@ -686,198 +686,198 @@ Partial Public Class Form1
                     Case 0   ' Q-t: exp. quation in q-t
                         m = SingleParameterCalibration.DataGridView29.Rows.Count
                         k = SingleParameterCalibration.DataGridView29.Columns.Count - 1
-                        aa = ""
+                        Hodnoty = ""
                         For j = 0 To m
                             For n = 0 To k
-                                aa = aa & SingleParameterCalibration.DataGridView29.Rows(j).Cells(n).Value & "|"
+                                Hodnoty = Hodnoty & SingleParameterCalibration.DataGridView29.Rows(j).Cells(n).Value & "|"
                             Next
                         Next
-                        If aa = "" Then
+                        If Hodnoty = "" Then
                             w.WriteString("Empty")
                         Else
-                            w.WriteString(aa)
+                            w.WriteString(Hodnoty)
                         End If
                     Case 1   ' Q-t: noharris
                         m = SingleParameterCalibration.DataGridView30.Rows.Count
                         k = SingleParameterCalibration.DataGridView30.Columns.Count - 1
-                        aa = ""
+                        Hodnoty = ""
                         For j = 0 To m
                             For n = 0 To k
-                                aa = aa & SingleParameterCalibration.DataGridView30.Rows(j).Cells(n).Value & "|"
+                                Hodnoty = Hodnoty & SingleParameterCalibration.DataGridView30.Rows(j).Cells(n).Value & "|"
                             Next
                         Next
-                        If aa = "" Then
+                        If Hodnoty = "" Then
                             w.WriteString("Empty")
                         Else
-                            w.WriteString(aa)
+                            w.WriteString(Hodnoty)
                         End If
                     Case 2   ' Q-t: Noharris
                         m = SingleParameterCalibration.DataGridView31.Rows.Count
                         k = SingleParameterCalibration.DataGridView31.Columns.Count - 1
-                        aa = ""
+                        Hodnoty = ""
                         For j = 0 To m
                             For n = 0 To k
-                                aa = aa & SingleParameterCalibration.DataGridView31.Rows(j).Cells(n).Value & "|"
+                                Hodnoty = Hodnoty & SingleParameterCalibration.DataGridView31.Rows(j).Cells(n).Value & "|"
                             Next
                         Next
-                        If aa = "" Then
+                        If Hodnoty = "" Then
                             w.WriteString("Empty")
                         Else
-                            w.WriteString(aa)
+                            w.WriteString(Hodnoty)
                         End If
                     Case 3  ' Q-t: Reserv noharris
                         m = SingleParameterCalibration.DataGridView32.Rows.Count
                         k = SingleParameterCalibration.DataGridView32.Columns.Count - 1
-                        aa = ""
+                        Hodnoty = ""
                         For j = 0 To m
                             For n = 0 To k
-                                aa = aa & SingleParameterCalibration.DataGridView32.Rows(j).Cells(n).Value & "|"
+                                Hodnoty = Hodnoty & SingleParameterCalibration.DataGridView32.Rows(j).Cells(n).Value & "|"
                             Next
                         Next
-                        If aa = "" Then
+                        If Hodnoty = "" Then
                             w.WriteString("Empty")
                         Else
-                            w.WriteString(aa)
+                            w.WriteString(Hodnoty)
                         End If
                     Case 4  '   Exp. function
                         m = SingleParameterCalibration.DataGridView33.Rows.Count
                         k = SingleParameterCalibration.DataGridView33.Columns.Count - 1
-                        aa = ""
+                        Hodnoty = ""
                         For j = 0 To m
                             For n = 0 To k
-                                aa = aa & SingleParameterCalibration.DataGridView33.Rows(j).Cells(n).Value & "|"
+                                Hodnoty = Hodnoty & SingleParameterCalibration.DataGridView33.Rows(j).Cells(n).Value & "|"
                             Next
                         Next
-                        If aa = "" Then
+                        If Hodnoty = "" Then
                             w.WriteString("Empty")
                         Else
-                            w.WriteString(aa)
+                            w.WriteString(Hodnoty)
                         End If
                     Case 5  ' Hypebolic noharris
                         m = SingleParameterCalibration.DataGridView34.Rows.Count
                         k = SingleParameterCalibration.DataGridView34.Columns.Count - 1
-                        aa = ""
+                        Hodnoty = ""
                         For j = 0 To m
                             For n = 0 To k
-                                aa = aa & SingleParameterCalibration.DataGridView34.Rows(j).Cells(n).Value & "|"
+                                Hodnoty = Hodnoty & SingleParameterCalibration.DataGridView34.Rows(j).Cells(n).Value & "|"
                             Next
                         Next
-                        If aa = "" Then
+                        If Hodnoty = "" Then
                             w.WriteString("Empty")
                         Else
-                            w.WriteString(aa)
+                            w.WriteString(Hodnoty)
                         End If
                     Case 6  ' Hyperbolic noharris
                         m = SingleParameterCalibration.DataGridView35.Rows.Count
                         k = SingleParameterCalibration.DataGridView35.Columns.Count - 1
-                        aa = ""
+                        Hodnoty = ""
                         For j = 0 To m
                             For n = 0 To k
-                                aa = aa & SingleParameterCalibration.DataGridView35.Rows(j).Cells(n).Value & "|"
+                                Hodnoty = Hodnoty & SingleParameterCalibration.DataGridView35.Rows(j).Cells(n).Value & "|"
                             Next
                         Next
-                        If aa = "" Then
+                        If Hodnoty = "" Then
                             w.WriteString("Empty")
                         Else
-                            w.WriteString(aa)
+                            w.WriteString(Hodnoty)
                         End If
                     Case 7  ' Pařez
                         m = SingleParameterCalibration.DataGridView36.Rows.Count
                         k = SingleParameterCalibration.DataGridView36.Columns.Count - 1
-                        aa = ""
+                        Hodnoty = ""
                         For j = 0 To m
                             For n = 0 To k
-                                aa = aa & SingleParameterCalibration.DataGridView36.Rows(j).Cells(n).Value & "|"
+                                Hodnoty = Hodnoty & SingleParameterCalibration.DataGridView36.Rows(j).Cells(n).Value & "|"
                             Next
                         Next
-                        If aa = "" Then
+                        If Hodnoty = "" Then
                             w.WriteString("Empty")
                         Else
-                            w.WriteString(aa)
+                            w.WriteString(Hodnoty)
                         End If
                     Case 8  ' Barnes
                         m = SingleParameterCalibration.DataGridView37.Rows.Count
                         k = SingleParameterCalibration.DataGridView37.Columns.Count - 1
-                        aa = ""
+                        Hodnoty = ""
                         For j = 0 To m
                             For n = 0 To k
-                                aa = aa & SingleParameterCalibration.DataGridView37.Rows(j).Cells(n).Value & "|"
+                                Hodnoty = Hodnoty & SingleParameterCalibration.DataGridView37.Rows(j).Cells(n).Value & "|"
                             Next
                         Next
-                        If aa = "" Then
+                        If Hodnoty = "" Then
                             w.WriteString("Empty")
                         Else
-                            w.WriteString(aa)
+                            w.WriteString(Hodnoty)
                         End If
                     Case 9    ' Parabellic
                         m = SingleParameterCalibration.DataGridView38.Rows.Count
                         k = SingleParameterCalibration.DataGridView38.Columns.Count - 1
-                        aa = ""
+                        Hodnoty = ""
                         For j = 0 To m
                             For n = 0 To k
-                                aa = aa & SingleParameterCalibration.DataGridView38.Rows(j).Cells(n).Value & "|"
+                                Hodnoty = Hodnoty & SingleParameterCalibration.DataGridView38.Rows(j).Cells(n).Value & "|"
                             Next
                         Next
-                        If aa = "" Then
+                        If Hodnoty = "" Then
                             w.WriteString("Empty")
                         Else
-                            w.WriteString(aa)
+                            w.WriteString(Hodnoty)
                         End If
                     Case 10   '  Boussinesq
                         m = SingleParameterCalibration.DataGridView39.Rows.Count
                         k = SingleParameterCalibration.DataGridView39.Columns.Count - 1
-                        aa = ""
+                        Hodnoty = ""
                         For j = 0 To m
                             For n = 0 To k
-                                aa = aa & SingleParameterCalibration.DataGridView39.Rows(j).Cells(n).Value & "|"
+                                Hodnoty = Hodnoty & SingleParameterCalibration.DataGridView39.Rows(j).Cells(n).Value & "|"
                             Next
                         Next
-                        If aa = "" Then
+                        If Hodnoty = "" Then
                             w.WriteString("Empty")
                         Else
-                            w.WriteString(aa)
+                            w.WriteString(Hodnoty)
                         End If
                     Case 11  ' Harris
                         m = SingleParameterCalibration.DataGridView40.Rows.Count
                         k = SingleParameterCalibration.DataGridView40.Columns.Count - 1
-                        aa = ""
+                        Hodnoty = ""
                         For j = 0 To m
                             For n = 0 To k
-                                aa = aa & SingleParameterCalibration.DataGridView40.Rows(j).Cells(n).Value & "|"
+                                Hodnoty = Hodnoty & SingleParameterCalibration.DataGridView40.Rows(j).Cells(n).Value & "|"
                             Next
                         Next
-                        If aa = "" Then
+                        If Hodnoty = "" Then
                             w.WriteString("Empty")
                         Else
-                            w.WriteString(aa)
+                            w.WriteString(Hodnoty)
                         End If
                     Case 12   ' Berkovic
                         m = SingleParameterCalibration.DataGridView41.Rows.Count
                         k = SingleParameterCalibration.DataGridView41.Columns.Count - 1
-                        aa = ""
+                        Hodnoty = ""
                         For j = 0 To m
                             For n = 0 To k
-                                aa = aa & SingleParameterCalibration.DataGridView41.Rows(j).Cells(n).Value & "|"
+                                Hodnoty = Hodnoty & SingleParameterCalibration.DataGridView41.Rows(j).Cells(n).Value & "|"
                             Next
                         Next
-                        If aa = "" Then
+                        If Hodnoty = "" Then
                             w.WriteString("Empty")
                         Else
-                            w.WriteString(aa)
+                            w.WriteString(Hodnoty)
                         End If
                     Case 13   ' Maillet
                         m = SingleParameterCalibration.DataGridView42.Rows.Count
                         k = SingleParameterCalibration.DataGridView42.Columns.Count - 1
-                        aa = ""
+                        Hodnoty = ""
                         For j = 0 To m
                             For n = 0 To k
-                                aa = aa & SingleParameterCalibration.DataGridView42.Rows(j).Cells(n).Value & "|"
+                                Hodnoty = Hodnoty & SingleParameterCalibration.DataGridView42.Rows(j).Cells(n).Value & "|"
                             Next
                         Next
-                        If aa = "" Then
+                        If Hodnoty = "" Then
                             w.WriteString("Empty")
                         Else
-                            w.WriteString(aa)
+                            w.WriteString(Hodnoty)
                         End If
                 End Select
                 w.WriteEndElement()
@@ -892,198 +892,198 @@ Partial Public Class Form1
                     Case 0   ' Q-t: exp. quation in q-t
                         m = SingleParameterCalibration.DataGridView43.Rows.Count
                         k = SingleParameterCalibration.DataGridView43.Columns.Count - 1
-                        aa = ""
+                        Hodnoty = ""
                         For j = 0 To m
                             For n = 0 To k
-                                aa = aa & SingleParameterCalibration.DataGridView43.Rows(j).Cells(n).Value & "|"
+                                Hodnoty = Hodnoty & SingleParameterCalibration.DataGridView43.Rows(j).Cells(n).Value & "|"
                             Next
                         Next
-                        If aa = "" Then
+                        If Hodnoty = "" Then
                             w.WriteString("Empty")
                         Else
-                            w.WriteString(aa)
+                            w.WriteString(Hodnoty)
                         End If
                     Case 1   ' Q-t: noharris
                         m = SingleParameterCalibration.DataGridView44.Rows.Count
                         k = SingleParameterCalibration.DataGridView44.Columns.Count - 1
-                        aa = ""
+                        Hodnoty = ""
                         For j = 0 To m
                             For n = 0 To k
-                                aa = aa & SingleParameterCalibration.DataGridView44.Rows(j).Cells(n).Value & "|"
+                                Hodnoty = Hodnoty & SingleParameterCalibration.DataGridView44.Rows(j).Cells(n).Value & "|"
                             Next
                         Next
-                        If aa = "" Then
+                        If Hodnoty = "" Then
                             w.WriteString("Empty")
                         Else
-                            w.WriteString(aa)
+                            w.WriteString(Hodnoty)
                         End If
                     Case 2   ' Q-t: Noharris
                         m = SingleParameterCalibration.DataGridView45.Rows.Count
                         k = SingleParameterCalibration.DataGridView45.Columns.Count - 1
-                        aa = ""
+                        Hodnoty = ""
                         For j = 0 To m
                             For n = 0 To k
-                                aa = aa & SingleParameterCalibration.DataGridView45.Rows(j).Cells(n).Value & "|"
+                                Hodnoty = Hodnoty & SingleParameterCalibration.DataGridView45.Rows(j).Cells(n).Value & "|"
                             Next
                         Next
-                        If aa = "" Then
+                        If Hodnoty = "" Then
                             w.WriteString("Empty")
                         Else
-                            w.WriteString(aa)
+                            w.WriteString(Hodnoty)
                         End If
                     Case 3  ' Q-t: Reserv noharris
                         m = SingleParameterCalibration.DataGridView46.Rows.Count
                         k = SingleParameterCalibration.DataGridView46.Columns.Count - 1
-                        aa = ""
+                        Hodnoty = ""
                         For j = 0 To m
                             For n = 0 To k
-                                aa = aa & SingleParameterCalibration.DataGridView46.Rows(j).Cells(n).Value & "|"
+                                Hodnoty = Hodnoty & SingleParameterCalibration.DataGridView46.Rows(j).Cells(n).Value & "|"
                             Next
                         Next
-                        If aa = "" Then
+                        If Hodnoty = "" Then
                             w.WriteString("Empty")
                         Else
-                            w.WriteString(aa)
+                            w.WriteString(Hodnoty)
                         End If
                     Case 4  '   Exp. function
                         m = SingleParameterCalibration.DataGridView47.Rows.Count
                         k = SingleParameterCalibration.DataGridView47.Columns.Count - 1
-                        aa = ""
+                        Hodnoty = ""
                         For j = 0 To m
                             For n = 0 To k
-                                aa = aa & SingleParameterCalibration.DataGridView47.Rows(j).Cells(n).Value & "|"
+                                Hodnoty = Hodnoty & SingleParameterCalibration.DataGridView47.Rows(j).Cells(n).Value & "|"
                             Next
                         Next
-                        If aa = "" Then
+                        If Hodnoty = "" Then
                             w.WriteString("Empty")
                         Else
-                            w.WriteString(aa)
+                            w.WriteString(Hodnoty)
                         End If
                     Case 5  ' Hypebolic noharris
                         m = SingleParameterCalibration.DataGridView48.Rows.Count
                         k = SingleParameterCalibration.DataGridView48.Columns.Count - 1
-                        aa = ""
+                        Hodnoty = ""
                         For j = 0 To m
                             For n = 0 To k
-                                aa = aa & SingleParameterCalibration.DataGridView48.Rows(j).Cells(n).Value & "|"
+                                Hodnoty = Hodnoty & SingleParameterCalibration.DataGridView48.Rows(j).Cells(n).Value & "|"
                             Next
                         Next
-                        If aa = "" Then
+                        If Hodnoty = "" Then
                             w.WriteString("Empty")
                         Else
-                            w.WriteString(aa)
+                            w.WriteString(Hodnoty)
                         End If
                     Case 6  ' Hyperbolic noharris
                         m = SingleParameterCalibration.DataGridView49.Rows.Count
                         k = SingleParameterCalibration.DataGridView49.Columns.Count - 1
-                        aa = ""
+                        Hodnoty = ""
                         For j = 0 To m
                             For n = 0 To k
-                                aa = aa & SingleParameterCalibration.DataGridView49.Rows(j).Cells(n).Value & "|"
+                                Hodnoty = Hodnoty & SingleParameterCalibration.DataGridView49.Rows(j).Cells(n).Value & "|"
                             Next
                         Next
-                        If aa = "" Then
+                        If Hodnoty = "" Then
                             w.WriteString("Empty")
                         Else
-                            w.WriteString(aa)
+                            w.WriteString(Hodnoty)
                         End If
                     Case 7  ' Pařez
                         m = SingleParameterCalibration.DataGridView50.Rows.Count
                         k = SingleParameterCalibration.DataGridView50.Columns.Count - 1
-                        aa = ""
+                        Hodnoty = ""
                         For j = 0 To m
                             For n = 0 To k
-                                aa = aa & SingleParameterCalibration.DataGridView50.Rows(j).Cells(n).Value & "|"
+                                Hodnoty = Hodnoty & SingleParameterCalibration.DataGridView50.Rows(j).Cells(n).Value & "|"
                             Next
                         Next
-                        If aa = "" Then
+                        If Hodnoty = "" Then
                             w.WriteString("Empty")
                         Else
-                            w.WriteString(aa)
+                            w.WriteString(Hodnoty)
                         End If
                     Case 8  ' Barnes
                         m = SingleParameterCalibration.DataGridView51.Rows.Count
                         k = SingleParameterCalibration.DataGridView51.Columns.Count - 1
-                        aa = ""
+                        Hodnoty = ""
                         For j = 0 To m
                             For n = 0 To k
-                                aa = aa & SingleParameterCalibration.DataGridView51.Rows(j).Cells(n).Value & "|"
+                                Hodnoty = Hodnoty & SingleParameterCalibration.DataGridView51.Rows(j).Cells(n).Value & "|"
                             Next
                         Next
-                        If aa = "" Then
+                        If Hodnoty = "" Then
                             w.WriteString("Empty")
                         Else
-                            w.WriteString(aa)
+                            w.WriteString(Hodnoty)
                         End If
                     Case 9    ' Parabellic
                         m = SingleParameterCalibration.DataGridView52.Rows.Count
                         k = SingleParameterCalibration.DataGridView52.Columns.Count - 1
-                        aa = ""
+                        Hodnoty = ""
                         For j = 0 To m
                             For n = 0 To k
-                                aa = aa & SingleParameterCalibration.DataGridView52.Rows(j).Cells(n).Value & "|"
+                                Hodnoty = Hodnoty & SingleParameterCalibration.DataGridView52.Rows(j).Cells(n).Value & "|"
                             Next
                         Next
-                        If aa = "" Then
+                        If Hodnoty = "" Then
                             w.WriteString("Empty")
                         Else
-                            w.WriteString(aa)
+                            w.WriteString(Hodnoty)
                         End If
                     Case 10   '  Boussinesq
                         m = SingleParameterCalibration.DataGridView53.Rows.Count
                         k = SingleParameterCalibration.DataGridView53.Columns.Count - 1
-                        aa = ""
+                        Hodnoty = ""
                         For j = 0 To m
                             For n = 0 To k
-                                aa = aa & SingleParameterCalibration.DataGridView53.Rows(j).Cells(n).Value & "|"
+                                Hodnoty = Hodnoty & SingleParameterCalibration.DataGridView53.Rows(j).Cells(n).Value & "|"
                             Next
                         Next
-                        If aa = "" Then
+                        If Hodnoty = "" Then
                             w.WriteString("Empty")
                         Else
-                            w.WriteString(aa)
+                            w.WriteString(Hodnoty)
                         End If
                     Case 11  ' Harris
                         m = SingleParameterCalibration.DataGridView54.Rows.Count
                         k = SingleParameterCalibration.DataGridView54.Columns.Count - 1
-                        aa = ""
+                        Hodnoty = ""
                         For j = 0 To m
                             For n = 0 To k
-                                aa = aa & SingleParameterCalibration.DataGridView54.Rows(j).Cells(n).Value & "|"
+                                Hodnoty = Hodnoty & SingleParameterCalibration.DataGridView54.Rows(j).Cells(n).Value & "|"
                             Next
                         Next
-                        If aa = "" Then
+                        If Hodnoty = "" Then
                             w.WriteString("Empty")
                         Else
-                            w.WriteString(aa)
+                            w.WriteString(Hodnoty)
                         End If
                     Case 12   ' Berkovic
                         m = SingleParameterCalibration.DataGridView55.Rows.Count
                         k = SingleParameterCalibration.DataGridView55.Columns.Count - 1
-                        aa = ""
+                        Hodnoty = ""
                         For j = 0 To m
                             For n = 0 To k
-                                aa = aa & SingleParameterCalibration.DataGridView55.Rows(j).Cells(n).Value & "|"
+                                Hodnoty = Hodnoty & SingleParameterCalibration.DataGridView55.Rows(j).Cells(n).Value & "|"
                             Next
                         Next
-                        If aa = "" Then
+                        If Hodnoty = "" Then
                             w.WriteString("Empty")
                         Else
-                            w.WriteString(aa)
+                            w.WriteString(Hodnoty)
                         End If
                     Case 13   ' Maillet
                         m = SingleParameterCalibration.DataGridView56.Rows.Count
                         k = SingleParameterCalibration.DataGridView56.Columns.Count - 1
-                        aa = ""
+                        Hodnoty = ""
                         For j = 0 To m
                             For n = 0 To k
-                                aa = aa & SingleParameterCalibration.DataGridView56.Rows(j).Cells(n).Value & "|"
+                                Hodnoty = Hodnoty & SingleParameterCalibration.DataGridView56.Rows(j).Cells(n).Value & "|"
                             Next
                         Next
-                        If aa = "" Then
+                        If Hodnoty = "" Then
                             w.WriteString("Empty")
                         Else
-                            w.WriteString(aa)
+                            w.WriteString(Hodnoty)
                         End If
                 End Select
 

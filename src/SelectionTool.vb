@@ -32,7 +32,7 @@ Public Class SelectionTool
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         On Error Resume Next
-        Dim i, Col, Koniec As Integer
+        Dim i, Riadok, Koniec As Integer
         ' Form1 puts the end bar at row 3 even when that is the new-row line, so the end is held to
         ' the last data row here too. With no data rows nothing is selected.
         Koniec = Math.Min(TrackBar1.Value, DataGridView1.Rows.Count - 2)
@@ -45,9 +45,9 @@ Public Class SelectionTool
             .DataGridView5.Rows(.DataGridView5.Rows.Count - 2).Cells(1).Value = DataGridView1.Rows(Koniec).Cells(0).Value
             .DataGridView6.Columns.Add("A", CStr(.DataGridView6.Columns.Count + 1))
             For i = TrackBar2.Value To Koniec
-                If Col > .DataGridView6.Rows.Count - 2 Then .DataGridView6.Rows.Add()
-                .DataGridView6.Rows(Col).Cells(.DataGridView6.Columns.Count - 1).Value = DataGridView1.Rows(i).Cells(1).Value
-                Col = Col + 1
+                If Riadok > .DataGridView6.Rows.Count - 2 Then .DataGridView6.Rows.Add()
+                .DataGridView6.Rows(Riadok).Cells(.DataGridView6.Columns.Count - 1).Value = DataGridView1.Rows(i).Cells(1).Value
+                Riadok = Riadok + 1
             Next
         End With
 
