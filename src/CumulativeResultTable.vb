@@ -229,8 +229,8 @@ Public Class CumulativeResultTable
             ' label. For example, if sub-regime 1 is Padilla (columns 0 to 4), "2.subregime" lands
             ' at 5 and its parameters at 6 onward.
             Col = DataGridView1.Columns.Count - 1
-            ' The parameter boxes for sub-regime 2 are TextBox35 to TextBox68, the same 34-box
-            ' layout as sub-regime 1 shifted by 34.
+            ' The parameter boxes for sub-regime 2 are TextBox35 to TextBox68; a model's boxes
+            ' there need not come in the order of sub-regime 1's.
             Select Case CumulativeModelSelection.ComboBox2.SelectedIndex
                 Case 0
                     'Add

@@ -4,8 +4,6 @@ Option Explicit On
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-#Region "3 PAGE MODELS"
-
     ''' <summary>
     ''' Assigning a new control to a WithEvents field moves the Handles-bound handlers from the old
     ''' instance to the new one. Replacing a control through its field therefore keeps its handlers,
@@ -54,7 +52,5 @@ Partial Public Class Form1
     Friend WithEvents ToolStripMenuItem30 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem31 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem34 As System.Windows.Forms.ToolStripMenuItem
-
-#End Region
 
 End Class

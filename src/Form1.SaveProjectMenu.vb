@@ -18,8 +18,7 @@ Partial Public Class Form1
         SaveFileDialog1.Filter = "RC Project (*.xml)|*.xml"
         SaveFileDialog1.CheckPathExists = True
         SaveFileDialog1.Title = "Save RC project"
-        ' Project starts as Nothing, and VB treats Nothing as equal to "", so the first save also
-        ' suggests the default name.
+        ' Project starts as "", so the first save suggests the default name.
         If Project <> "" Then
             SaveFileDialog1.FileName = Project
         Else

@@ -1,7 +1,8 @@
 ''' <summary>
 ''' The 14 recession models of the calibration forms, in the order of the model names of
 ''' SingleModelSelection and CumulativeModelSelection. t is the time step counted from the first
-''' value of the curve (0, 1, 2 ...); the parameters come in the order of the result tables.
+''' value of the curve (0, 1, 2 ...); the parameters come in the order of the result tables,
+''' which list k before α only for the channel bank storage of sub-regime 3.
 ''' </summary>
 Module RecessionModels
 
