@@ -21,7 +21,7 @@ Public Class GAGenerationTests
         For c As Integer = 0 To columns.Length - 1
             f.DataGridView6.Columns.Add("A", CStr(c + 1))
         Next
-        For t As Integer = 0 To columns.Max(Function(c) c.Length) - 1
+        For Each t As Integer In Enumerable.Range(0, columns.Max(Function(c) c.Length))
             f.DataGridView6.Rows.Add(columns.Select(Function(c) If(t < c.Length, CObj(c(t).ToString()), Nothing)).ToArray())
         Next
         f.GAGenerationToolStripMenuItem.PerformClick()
