@@ -16,7 +16,7 @@ Partial Public Class Form1
         On Error Resume Next
         ' A table with fewer than three rows, counting the placeholder, is treated as having no
         ' results.
-        If Me.DataGridView8.Rows.Count < 3 Then MsgBox("No calculated recession data.", 48) : Exit Sub
+        If Me.DataGridView8.Rows.Count < 3 Then MsgBox("No calculated recession data.", MsgBoxStyle.Exclamation) : Exit Sub
         Me.Cursor = Cursors.WaitCursor
         Dim SUMtemp As Decimal
         Dim jtemp As Integer
@@ -91,8 +91,9 @@ Partial Public Class Form1
 
             For aktualnyriadokJ = 0 To (.DataGridView1.Rows.Count - 2)
                 For jtemp = 2 To .DataGridView1.Columns.Count - 2
-                    ' Empty cells left at 53/56 become 0 through "* 1", so they show as 0.00E+00
-                    ' after formatting. SUM is skipped because it is already formatted.
+                    ' Cells left empty above (negative values) become 0 through "* 1", so they
+                    ' show as 0.00E+00 after formatting. SUM is skipped because it is already
+                    ' formatted.
                     SUMtemp = .DataGridView1.Rows(aktualnyriadokJ).Cells(jtemp).Value * 1
                     .DataGridView1.Rows(aktualnyriadokJ).Cells(jtemp).Value = Format(SUMtemp, "Scientific")
                 Next
@@ -109,7 +110,7 @@ Partial Public Class Form1
 
     Private Sub CalculatedRecessionToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CalculatedRecessionToolStripMenuItem.Click
         On Error Resume Next
-        If Me.DataGridView10.Rows.Count < 3 Then MsgBox("No calculated recession data.", 48) : Exit Sub
+        If Me.DataGridView10.Rows.Count < 3 Then MsgBox("No calculated recession data.", MsgBoxStyle.Exclamation) : Exit Sub
         Me.Cursor = Cursors.WaitCursor
         TableResults.Show()
         Dim Result As Decimal
@@ -187,7 +188,7 @@ Partial Public Class Form1
         On Error Resume Next
         ' TypMRC says whether the MRC table came from the "Gen" or the "Manual" path. An empty
         ' value means nothing was generated.
-        If TypMRC = "" Then MsgBox("No MRC was generated.", 48) : Me.Cursor = Cursors.Default : Exit Sub
+        If TypMRC = "" Then MsgBox("No MRC was generated.", MsgBoxStyle.Exclamation) : Me.Cursor = Cursors.Default : Exit Sub
         Select Case TypMRC
             Case "Gen"
                 Dim i, j As Integer
@@ -195,7 +196,7 @@ Partial Public Class Form1
                 TableResults.Show()
                 ' Needs a start-time column plus at least two value columns before there is
                 ' anything to show.
-                If DataGridView13.Columns.Count < 3 Or DataGridView13.Rows.Count < 5 Then MsgBox("No MRC was generated.", 48) : Me.Cursor = Cursors.Default : Exit Sub
+                If DataGridView13.Columns.Count < 3 Or DataGridView13.Rows.Count < 5 Then MsgBox("No MRC was generated.", MsgBoxStyle.Exclamation) : Me.Cursor = Cursors.Default : Exit Sub
                 With TableResults.DataGridView1
                     .Rows.Clear()
                     .Columns.Clear()
@@ -242,7 +243,7 @@ Partial Public Class Form1
                 Dim i, j As Integer
                 Dim Result As Decimal
                 TableResults.Show()
-                If DataGridView11.Columns.Count < 5 Or DataGridView11.Rows.Count < 5 Then MsgBox("No MRC was generated.", 48) : Me.Cursor = Cursors.Default : Exit Sub
+                If DataGridView11.Columns.Count < 5 Or DataGridView11.Rows.Count < 5 Then MsgBox("No MRC was generated.", MsgBoxStyle.Exclamation) : Me.Cursor = Cursors.Default : Exit Sub
                 With TableResults.DataGridView1
                     .Rows.Clear()
                     .Columns.Clear()

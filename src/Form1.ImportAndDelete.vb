@@ -775,9 +775,7 @@ Partial Public Class Form1
     ''' blocks do not run, and unsaved data in any open window is lost without a further prompt.
     ''' </summary>
     Private Sub CloseARC20ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseARC20ToolStripMenuItem.Click
-        Dim result As String
-        result = MsgBox("Can you really close the ARC program?", MsgBoxStyle.YesNo)
-        If result = vbYes Then
+        If MsgBox("Can you really close the ARC program?", MsgBoxStyle.YesNo) = vbYes Then
             End
         End If
     End Sub
@@ -799,9 +797,9 @@ Partial Public Class Form1
 
     Private Sub UsersManualForARC20ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UsersManualForARC20ToolStripMenuItem.Click
         On Error Resume Next
-        ' The manual is looked up next to the program's own directory. Windows accepts the forward
+        ' The manual is looked up in the program's own directory. Windows accepts the forward
         ' slash as a path separator.
-        Dim UsersManual As String = My.Application.Info.DirectoryPath.ToString & "/RC 4.0 User's Manual.pdf"
+        Dim UsersManual As String = My.Application.Info.DirectoryPath & "/RC 4.0 User's Manual.pdf"
         If IO.File.Exists(UsersManual) Then
             ' Process.Start opens the PDF with the program associated with that file type. If none
             ' is registered, the error is skipped and nothing is shown.

@@ -85,11 +85,11 @@ Partial Public Class Form1
             ZaciatocnyRiadok = 0
             ' With the start row at 0, the end row equals the window length. For example, TextBox2
             ' = 30 gives rows 0..30.
-            KonecnyRiadok = CDbl(TextBox2.Text) * CDbl(1)
+            KonecnyRiadok = CDbl(TextBox2.Text)
 
             DrawGraph()
 
-            Cesta_Outflow = OpenFileDialog1.FileName.ToString
+            Cesta_Outflow = OpenFileDialog1.FileName
 
             HScrollBar1.Minimum = 1
             ' Rows.Count - 2 is the index of the last data row, because the blank new row comes
@@ -122,7 +122,7 @@ Partial Public Class Form1
             Me.Cursor = Cursors.WaitCursor
 
             Dim Jednotlive_hodnoty() As String
-            Dim New_File As New System.IO.StreamReader(OpenFileDialog1.FileName.ToString)
+            Dim New_File As New System.IO.StreamReader(OpenFileDialog1.FileName)
             If New_File Is Nothing Then MsgBox("The rainfall data cannot be read!" & vbCrLf & "(" & Err.Description & ")", MsgBoxStyle.Exclamation) : Me.Text = stored_text : Me.Cursor = Cursors.Default : Exit Sub
 
             Dim New_Line As String = ""
@@ -144,7 +144,7 @@ Partial Public Class Form1
             End With
             New_File.Close()
 
-            Cesta_Zrazky = OpenFileDialog1.FileName.ToString
+            Cesta_Zrazky = OpenFileDialog1.FileName
 
             ' Loading rainfall resets the window to 30, which makes the next drawing span 31 rows.
             TextBox2.Text = 30
@@ -163,10 +163,10 @@ Partial Public Class Form1
         On Error Resume Next
         TextBox3.Text = DataGridView1.Rows(ZaciatocnyRiadok).Cells(0).Value.ToString
         ' If the window runs past the last row, this fails and TextBox4 keeps its previous date.
-        TextBox4.Text = DataGridView1.Rows(CDbl(ZaciatocnyRiadok + CDbl(TextBox2.Text) * CDbl(1))).Cells(0).Value.ToString
+        TextBox4.Text = DataGridView1.Rows(ZaciatocnyRiadok + CDbl(TextBox2.Text)).Cells(0).Value.ToString
 
         Chart2.Series(0).Points.Clear()
-        For index As Integer = ZaciatocnyRiadok To CDbl(ZaciatocnyRiadok + CDbl(TextBox2.Text)) Step +1
+        For index As Integer = ZaciatocnyRiadok To ZaciatocnyRiadok + CDbl(TextBox2.Text) Step +1
             With DataGridView1
                 Chart2.Series(0).Points.AddXY(.Rows(index).Cells(0).Value, .Rows(index).Cells(1).Value)
             End With
@@ -197,7 +197,7 @@ Partial Public Class Form1
             If Nasiel = True Then
                 Chart1.Series(0).Points.Clear()
                 With DataGridView2
-                    For index As Integer = Riadok_zaciatok To CDbl(Riadok_zaciatok + CDbl(TextBox2.Text)) Step +1
+                    For index As Integer = Riadok_zaciatok To Riadok_zaciatok + CDbl(TextBox2.Text) Step +1
                         Chart1.Series(0).Points.AddXY(.Rows(index).Cells(0).Value, .Rows(index).Cells(1).Value)
                     Next index
                 End With
@@ -251,7 +251,7 @@ Partial Public Class Form1
             End If
         Next index
 
-        KonecnyRiadok = CDbl(ZaciatocnyRiadok + CDbl(TextBox2.Text) * CDbl(1))
+        KonecnyRiadok = ZaciatocnyRiadok + CDbl(TextBox2.Text)
 
 
         DrawGraph()
@@ -272,12 +272,12 @@ Partial Public Class Form1
         Dim Datum_zaciatok As Date = TextBox3.Text
         For index As Integer = 0 To Max_index
             If DataGridView1.Rows(index).Cells(0).Value = Datum_zaciatok Then
-                ZaciatocnyRiadok = CDbl(index + CDbl(TextBox5.Text) * CDbl(1))
+                ZaciatocnyRiadok = index + CDbl(TextBox5.Text)
                 Exit For
             End If
         Next index
 
-        KonecnyRiadok = CDbl(ZaciatocnyRiadok + CDbl(TextBox2.Text) * CDbl(1))
+        KonecnyRiadok = ZaciatocnyRiadok + CDbl(TextBox2.Text)
 
         ' The chart is redrawn only when the whole shifted window lies inside the data, whose last
         ' row is Max_index - 2 (the blank new row comes after it). A refused step redraws the
@@ -301,12 +301,12 @@ Partial Public Class Form1
         Dim Datum_zaciatok As Date = TextBox3.Text
         For index As Integer = 0 To Max_index
             If DataGridView1.Rows(index).Cells(0).Value = Datum_zaciatok Then
-                ZaciatocnyRiadok = CDbl(index - CDbl(TextBox5.Text) * CDbl(1))
+                ZaciatocnyRiadok = index - CDbl(TextBox5.Text)
                 Exit For
             End If
         Next index
 
-        KonecnyRiadok = CDbl(ZaciatocnyRiadok + CDbl(TextBox2.Text) * CDbl(1))
+        KonecnyRiadok = ZaciatocnyRiadok + CDbl(TextBox2.Text)
 
         If ZaciatocnyRiadok >= 0 And KonecnyRiadok < Max_index - 1 Then
             DrawGraph()
@@ -323,8 +323,8 @@ Partial Public Class Form1
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         On Error Resume Next
         DataGridView5.Rows.Add()
-        DataGridView5.Rows(DataGridView5.Rows.Count - 2).Cells(0).Value = TextBox3.Text.ToString
-        DataGridView5.Rows(DataGridView5.Rows.Count - 2).Cells(1).Value = TextBox4.Text.ToString
+        DataGridView5.Rows(DataGridView5.Rows.Count - 2).Cells(0).Value = TextBox3.Text
+        DataGridView5.Rows(DataGridView5.Rows.Count - 2).Cells(1).Value = TextBox4.Text
 
         Dim RC_zaciatok As Date = TextBox3.Text
         Dim RC_koniec As Date = TextBox4.Text

@@ -1920,7 +1920,7 @@ Partial Public Class Form1
 
                         ' A leading "|" is dropped first. Otherwise Split would return an empty
                         ' first entry and every value would land one column to the right.
-                        If s.Substring(0, 1).ToString = "|" Then s = s.Substring(1, s.Length - 1)
+                        If s.Substring(0, 1) = "|" Then s = s.Substring(1, s.Length - 1)
 
                         If s <> "" Then
 
@@ -2425,7 +2425,7 @@ Partial Public Class Form1
                                     ' a cell holding "0.5" passes. Empty cells count as 0 and are
                                     ' skipped. X is the 1-based row number.
                                     If DataGridView11.Rows(Riadok).Cells(PocStlpcov).Value * 1 > 0 Then
-                                        .Series(.Series.Count - 1).Points.AddXY(CType(Riadok + 1, Integer), DataGridView11.Rows(Riadok).Cells(PocStlpcov).Value)
+                                        .Series(.Series.Count - 1).Points.AddXY(Riadok + 1, DataGridView11.Rows(Riadok).Cells(PocStlpcov).Value)
                                     End If
 
                                 Next Riadok

@@ -87,7 +87,7 @@ Partial Public Class Form1
 
         w.WriteStartElement("RainfallFile", "")
         ' With no rainfall path, the literal "Empty" is stored, so the element is never blank.
-        If Cesta_Zrazky.ToString <> "" Then
+        If Cesta_Zrazky <> "" Then
             w.WriteString(Cesta_Zrazky)
         Else
             w.WriteString("Empty")
@@ -104,7 +104,7 @@ Partial Public Class Form1
         w.WriteEndElement()
 
         w.WriteStartElement("DischargeFile", "")
-        If Cesta_Outflow.ToString <> "" Then
+        If Cesta_Outflow <> "" Then
             w.WriteString(Cesta_Outflow)
         Else
             w.WriteString("Empty")
@@ -1501,8 +1501,7 @@ Partial Public Class Form1
         w.WriteEndElement()
 
         ' This closes MasterRecessionCurve. Main, the root, is still open at this point, and
-        ' WriteEndDocument below is what closes it. Without that call the root element would be
-        ' left unclosed.
+        ' WriteEndDocument below is what closes it.
         w.WriteEndElement()
 
         ' Close the document (not necessary)

@@ -387,7 +387,7 @@ Partial Public Class Form1
 
         SaveFileDialog1.ShowDialog()
 
-        Pripona = Path.GetExtension(SaveFileDialog1.FileName.ToString)
+        Pripona = Path.GetExtension(SaveFileDialog1.FileName)
 
         If SaveFileDialog1.FileName <> "" Then
             Cursor = Cursors.WaitCursor

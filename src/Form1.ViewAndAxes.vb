@@ -360,7 +360,7 @@ Partial Public Class Form1
 
         ' The format comes from the chosen file's extension, not from the filter index. Any
         ' extension other than the six listed cases writes nothing.
-        m_Extension = System.IO.Path.GetExtension(dialog.FileName.ToString)
+        m_Extension = System.IO.Path.GetExtension(dialog.FileName)
 
         If dialog.FileName = "" Then
         Else
@@ -417,7 +417,7 @@ Partial Public Class Form1
         dialog.FileName = ""
         dialog.ShowDialog()
 
-        m_Extension = System.IO.Path.GetExtension(dialog.FileName.ToString)
+        m_Extension = System.IO.Path.GetExtension(dialog.FileName)
 
         If dialog.FileName = "" Then
         Else

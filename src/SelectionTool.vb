@@ -36,7 +36,7 @@ Public Class SelectionTool
         ' Form1 puts the end bar at row 3 even when that is the new-row line, so the end is held to
         ' the last data row here too. With no data rows nothing is selected.
         Koniec = Math.Min(TrackBar1.Value, DataGridView1.Rows.Count - 2)
-        If Koniec < TrackBar2.Value Then MsgBox("No data are selected.", 48) : Exit Sub
+        If Koniec < TrackBar2.Value Then MsgBox("No data are selected.", MsgBoxStyle.Exclamation) : Exit Sub
         If Form1.DataGridView6.Columns.Count >= 256 Then MsgBox("The maximal count of selected recession curves is 256.", MsgBoxStyle.Information) : Exit Sub
 
         With Form1

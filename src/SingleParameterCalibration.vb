@@ -62,7 +62,7 @@ Public Class SingleParameterCalibration
             If g = 0 Or Not kontrola Then Continue For
             For i = 0 To Boxes(g - 1).Length - 1
                 If Not IsNumeric(Box(Boxes(g - 1)(i)).Text) Then
-                    MsgBox("Subregime " & (g - 1) \ 14 + 1 & ": " & Grid(g).Columns(i).HeaderText & " is empty or not a number.", 48)
+                    MsgBox("Subregime " & (g - 1) \ 14 + 1 & ": " & Grid(g).Columns(i).HeaderText & " is empty or not a number.", MsgBoxStyle.Exclamation)
                     Return False
                 End If
             Next
