@@ -71,11 +71,11 @@ Public Class CumulativeModelSelection
     ''' </summary>
     Public Sub VyriesVyber()
         On Error Resume Next
-        Dim účtúč As Integer
-        Dim účtpol As Integer
-        Dim výpočet As Integer
-        Dim TúpravaV As Decimal
-        Dim HúpravaV As Decimal
+        Dim Krivka As Integer
+        Dim Posun As Integer
+        Dim Riadok As Integer
+        Dim Zaciatok As Decimal
+        Dim Hodnota As Decimal
 
         With Form1.Chart4
             ' The chart is cleared first so that pressing OK again does not stack duplicate
@@ -92,36 +92,36 @@ Public Class CumulativeModelSelection
                 ' Column 0 of each row holds a start time, and columns 1 onward hold values. The x
                 ' value is start + 1 + column offset. For example, a start of 10 with three values
                 ' gives x = 11, 12, 13.
-                For výpočet = 0 To Form1.DataGridView13.Rows.Count - 1
-                    TúpravaV = Form1.DataGridView13.Rows.Item(výpočet).Cells(0).Value
-                    For účtpol = 0 To Form1.DataGridView13.Columns.Count - 2
-                        HúpravaV = Form1.DataGridView13.Rows.Item(výpočet).Cells(účtpol + 1).Value
+                For Riadok = 0 To Form1.DataGridView13.Rows.Count - 1
+                    Zaciatok = Form1.DataGridView13.Rows.Item(Riadok).Cells(0).Value
+                    For Posun = 0 To Form1.DataGridView13.Columns.Count - 2
+                        Hodnota = Form1.DataGridView13.Rows.Item(Riadok).Cells(Posun + 1).Value
                         ' The first value of zero or less ends that row. Any values after it in
                         ' the same row are not plotted.
-                        If HúpravaV <= 0D Then Exit For
-                        .Series(0).Points.AddXY(Convert.ToDouble(TúpravaV + 1 + účtpol), Convert.ToDouble(HúpravaV))
+                        If Hodnota <= 0D Then Exit For
+                        .Series(0).Points.AddXY(Convert.ToDouble(Zaciatok + 1 + Posun), Convert.ToDouble(Hodnota))
                         ' Resetting to 0 means a cell that fails to convert leaves 0 in place, so
                         ' the check above ends the row instead of re-plotting the previous value.
-                        HúpravaV = 0
-                    Next účtpol
-                Next výpočet
+                        Hodnota = 0
+                    Next Posun
+                Next Riadok
 
             ElseIf Form1.TypMRC = "Manual" Then
 
                 'manual
-                For účtúč = 0 To Form1.DataGridView11.Columns.Count - 5
+                For Krivka = 0 To Form1.DataGridView11.Columns.Count - 5
                     ' The last four columns of DataGridView11 are not plotted. Each remaining
                     ' column becomes one line series, named from 1, with x equal to the row number
                     ' + 1.
-                    .Series.Add("R.C. " & účtúč + 1)
+                    .Series.Add("R.C. " & Krivka + 1)
 
-                    .Series(účtúč).ChartType = DataVisualization.Charting.SeriesChartType.Line
-                    .Series(účtúč).Color = Color.Blue
-                    .Legends(účtúč).Enabled = True
-                    For výpočet = 0 To Form1.DataGridView11.Rows.Count - 1
-                        .Series(účtúč).Points.AddXY(výpočet + 1, Form1.DataGridView11.Rows.Item(výpočet).Cells(účtúč).Value)
-                    Next výpočet
-                Next účtúč
+                    .Series(Krivka).ChartType = DataVisualization.Charting.SeriesChartType.Line
+                    .Series(Krivka).Color = Color.Blue
+                    .Legends(Krivka).Enabled = True
+                    For Riadok = 0 To Form1.DataGridView11.Rows.Count - 1
+                        .Series(Krivka).Points.AddXY(Riadok + 1, Form1.DataGridView11.Rows.Item(Riadok).Cells(Krivka).Value)
+                    Next Riadok
+                Next Krivka
             End If
             ' Sub-regime series are added in the order 4, 3, 2, 1. Later series paint over earlier
             ' ones, so sub-regime 1 ends up on top. Series.Count - 1 always addresses the series

@@ -131,7 +131,7 @@ Public Class CumulativeSliding
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         On Error Resume Next
         Dim RadaPrvok As Integer
-        Dim SearchUser As Boolean = False
+        Dim UseCurve As Boolean = False
         Dim i As Integer
         Dim a As Integer
         Dim answer As String
@@ -149,8 +149,8 @@ Public Class CumulativeSliding
             With DataGridView2
                 RadaPrvok = 0
                 For i = 0 To DataGridView1.Rows.Count - 1
-                    SearchUser = DataGridView1.Rows(i).Cells(2).Value
-                    If SearchUser = True Then
+                    UseCurve = DataGridView1.Rows(i).Cells(2).Value
+                    If UseCurve = True Then
                         ' Each used curve gets its own column, named after its original curve
                         ' number, so skipped curves leave gaps in the numbering.
                         Form1.DataGridView11.Columns.Add(i + 1, i + 1)

@@ -22,16 +22,16 @@ Partial Public Class GAGeneration
 
         Dim I, J, K, N, T, pI, pK, SEM As Integer 'counter
         Dim PART As Integer 'partitioning
-        Dim LA As String
-        Dim Variable As Decimal
+        Dim Answer As String
+        Dim Offset As Decimal
         Dim CX As Decimal
-        Dim RN3, VAR, BestVal As Decimal
+        Dim RN3, VAR, FirstValue As Decimal
         Dim RandomRow As Integer
         Dim NO_IND As Integer
 
-        Dim temp1(), temp2() As Double
+        Dim Scores1(), Scores2() As Double
         Dim TS(), TV(), PV(), TSC(), TVC(), PVC() As Decimal
-        Dim TEMP_1(), TEMP_s() As Double
+        Dim EnvelopeMax(), EnvelopeMin() As Double
 
         NumOfGen = CInt(TextBox2.Text)   '800
         ' PopSize holds the highest index, so an entry of 100 gives slots 0..99, which is 100
@@ -54,14 +54,14 @@ Partial Public Class GAGeneration
         Dim TEMP_c(PopSize, PS) As Double
         Dim RankArray2(PopSize) As Double
         Dim RANGE2(PopSize) As Double
-        ReDim temp1(PopSize)
-        ReDim temp2(PopSize)
+        ReDim Scores1(PopSize)
+        ReDim Scores2(PopSize)
 
         PART = CInt(TextBox1.Text) ' 15
 
         Dim LineColors(PS) As Color
         Dim Algorithm As Integer = 2
-        BestVal = 0
+        FirstValue = 0
 
         ReDim LineColors(PS)
 
@@ -79,11 +79,11 @@ Partial Public Class GAGeneration
 
                 ' The offset is a whole number and hundredths. With CX = 30 the whole part is 0..9,
                 ' because Next excludes its upper bound.
-                Variable = randomObject.Next(0, CInt(CX / 3)) + randomObject.Next(0, 100) / 100
+                Offset = randomObject.Next(0, CInt(CX / 3)) + randomObject.Next(0, 100) / 100
 
-                TEMP_2(I, J) = BESTFIT(J) + CDbl(Variable)
+                TEMP_2(I, J) = BESTFIT(J) + CDbl(Offset)
                 ' An offset that leaves 0..CX is mirrored to the other side of the seed point.
-                If TEMP_2(I, J) < 0 Or TEMP_2(I, J) > CDbl(CX) Then TEMP_2(I, J) = BESTFIT(J) - CDbl(Variable)
+                If TEMP_2(I, J) < 0 Or TEMP_2(I, J) > CDbl(CX) Then TEMP_2(I, J) = BESTFIT(J) - CDbl(Offset)
 
             Next J
             ' Position 0 is pinned at 0. The breeding loops over N start at 1, and the Case 2 copy
@@ -195,7 +195,7 @@ Partial Public Class GAGeneration
 
                         ' The individual's score is the summed spread over all buckets. Lower is
                         ' better, as the search at the end of the generation picks the minimum.
-                        temp1(I) = c
+                        Scores1(I) = c
                         RankArray(I) = c
                         c = 0
                     Next I
@@ -288,7 +288,7 @@ Partial Public Class GAGeneration
                             c = c + PVC(K)
                         Next K
 
-                        temp2(I) = c
+                        Scores2(I) = c
                         RankArray2(I) = c
                         c = 0
                     Next I
@@ -323,8 +323,8 @@ Partial Public Class GAGeneration
             End Select
 
             'Selection
-            ReDim TEMP_s(CInt(CX))
-            ReDim TEMP_1(CInt(CX))
+            ReDim EnvelopeMin(CInt(CX))
+            ReDim EnvelopeMax(CInt(CX))
 
             Select Case Algorithm
 
@@ -373,7 +373,7 @@ Partial Public Class GAGeneration
                                 For J = 0 To PS
 
                                     b = CDec(TEMP_2(pI, J))
-                                    ' TEMP_1 and TEMP_s collect the max and min interpolated
+                                    ' EnvelopeMax and EnvelopeMin collect the max and min interpolated
                                     ' values over both parents' positions. They are reset only
                                     ' once per generation, so this envelope accumulates across
                                     ' every crossover child in the generation.
@@ -389,9 +389,9 @@ Partial Public Class GAGeneration
                                             NextConc = .Rows(J).Cells(N + 1).Value 'conc, next pro
 
                                             Conc = ThisConc + ((RoundProp - Prop) * ((NextConc - ThisConc) / (NextProp - Prop)))
-                                            If TEMP_1(CInt(RoundProp + N)) < Conc Then TEMP_1(CInt(RoundProp + N)) = Conc
-                                            If TEMP_s(CInt(RoundProp + N)) = 0 Then TEMP_s(CInt(RoundProp + N)) = Conc
-                                            If TEMP_s(CInt(RoundProp + N)) > Conc Then TEMP_s(CInt(RoundProp + N)) = Conc
+                                            If EnvelopeMax(CInt(RoundProp + N)) < Conc Then EnvelopeMax(CInt(RoundProp + N)) = Conc
+                                            If EnvelopeMin(CInt(RoundProp + N)) = 0 Then EnvelopeMin(CInt(RoundProp + N)) = Conc
+                                            If EnvelopeMin(CInt(RoundProp + N)) > Conc Then EnvelopeMin(CInt(RoundProp + N)) = Conc
                                         Else
                                             Exit For
                                         End If
@@ -411,9 +411,9 @@ Partial Public Class GAGeneration
                                             NextConc = .Rows(J).Cells(N + 1).Value 'conc, next pro
 
                                             Conc = ThisConc + ((RoundProp - Prop) * ((NextConc - ThisConc) / (NextProp - Prop)))
-                                            If TEMP_1(CInt(RoundProp + N)) < Conc Then TEMP_1(CInt(RoundProp + N)) = Conc
-                                            If TEMP_s(CInt(RoundProp + N)) = 0 Then TEMP_s(CInt(RoundProp + N)) = Conc
-                                            If TEMP_s(CInt(RoundProp + N)) > Conc Then TEMP_s(CInt(RoundProp + N)) = Conc
+                                            If EnvelopeMax(CInt(RoundProp + N)) < Conc Then EnvelopeMax(CInt(RoundProp + N)) = Conc
+                                            If EnvelopeMin(CInt(RoundProp + N)) = 0 Then EnvelopeMin(CInt(RoundProp + N)) = Conc
+                                            If EnvelopeMin(CInt(RoundProp + N)) > Conc Then EnvelopeMin(CInt(RoundProp + N)) = Conc
                                         Else
                                             Exit For
                                         End If
@@ -424,10 +424,10 @@ Partial Public Class GAGeneration
                             With DataGridView1
                                 For N = 1 To PS
 
-                                    BestVal = 0
+                                    FirstValue = 0
                                     RandomRow = 0
                                     'vyber
-                                    BestVal = .Rows(N).Cells(0).Value
+                                    FirstValue = .Rows(N).Cells(0).Value
 
                                     ' The child gene starts at the parents' midpoint. CInt(RN3)
                                     ' rounds it to the nearest bucket of the envelope.
@@ -436,7 +436,7 @@ Partial Public Class GAGeneration
                                     ' Row N's first cell is compared with the midpoint of the
                                     ' envelope's max and min at that bucket to choose the
                                     ' direction of the step.
-                                    If CDbl(BestVal) <= (TEMP_1(CInt(RN3)) + TEMP_s(CInt(RN3))) / 2 Then
+                                    If CDbl(FirstValue) <= (EnvelopeMax(CInt(RN3)) + EnvelopeMin(CInt(RN3))) / 2 Then
 
                                         If CheckBox3.Checked = False Then
                                             ' The default step shrinks as 5 / (1 + 0.5 * GG). At
@@ -469,7 +469,7 @@ Partial Public Class GAGeneration
 
                                     End If
 
-                                    If CDbl(BestVal) > (TEMP_1(CInt(RN3)) + TEMP_s(CInt(RN3))) / 2 Then
+                                    If CDbl(FirstValue) > (EnvelopeMax(CInt(RN3)) + EnvelopeMin(CInt(RN3))) / 2 Then
 
                                         If CheckBox3.Checked = False Then
                                             VAR = Val(CStr(randomObject.Next(0, CInt(5 / (1 + (0.5 * GG))))) + "." + CStr(randomObject.Next(0, CInt((5 / (1 + (0.5 * GG))) * 100)))) 'lienar tx
@@ -560,9 +560,9 @@ Partial Public Class GAGeneration
                                             NextConc = .Rows(J).Cells(N + 1).Value 'conc, next pro
 
                                             Conc = ThisConc + ((RoundProp - Prop) * ((NextConc - ThisConc) / (NextProp - Prop)))
-                                            If TEMP_1(CInt(RoundProp + N)) < Conc Then TEMP_1(CInt(RoundProp + N)) = Conc
-                                            If TEMP_s(CInt(RoundProp + N)) = 0 Then TEMP_s(CInt(RoundProp + N)) = Conc
-                                            If TEMP_s(CInt(RoundProp + N)) > Conc Then TEMP_s(CInt(RoundProp + N)) = Conc
+                                            If EnvelopeMax(CInt(RoundProp + N)) < Conc Then EnvelopeMax(CInt(RoundProp + N)) = Conc
+                                            If EnvelopeMin(CInt(RoundProp + N)) = 0 Then EnvelopeMin(CInt(RoundProp + N)) = Conc
+                                            If EnvelopeMin(CInt(RoundProp + N)) > Conc Then EnvelopeMin(CInt(RoundProp + N)) = Conc
                                         Else
                                             Exit For
                                         End If
@@ -582,9 +582,9 @@ Partial Public Class GAGeneration
                                             NextConc = .Rows(J).Cells(N + 1).Value 'conc, next pro
 
                                             Conc = ThisConc + ((RoundProp - Prop) * ((NextConc - ThisConc) / (NextProp - Prop)))
-                                            If TEMP_1(CInt(RoundProp + N)) < Conc Then TEMP_1(CInt(RoundProp + N)) = Conc
-                                            If TEMP_s(CInt(RoundProp + N)) = 0 Then TEMP_s(CInt(RoundProp + N)) = Conc
-                                            If TEMP_s(CInt(RoundProp + N)) > Conc Then TEMP_s(CInt(RoundProp + N)) = Conc
+                                            If EnvelopeMax(CInt(RoundProp + N)) < Conc Then EnvelopeMax(CInt(RoundProp + N)) = Conc
+                                            If EnvelopeMin(CInt(RoundProp + N)) = 0 Then EnvelopeMin(CInt(RoundProp + N)) = Conc
+                                            If EnvelopeMin(CInt(RoundProp + N)) > Conc Then EnvelopeMin(CInt(RoundProp + N)) = Conc
                                         Else
                                             Exit For
                                         End If
@@ -595,16 +595,16 @@ Partial Public Class GAGeneration
                             With DataGridView1
                                 For N = 1 To PS
 
-                                    BestVal = 0
+                                    FirstValue = 0
                                     RandomRow = 0
-                                    BestVal = .Rows(N).Cells(0).Value
+                                    FirstValue = .Rows(N).Cells(0).Value
 
                                     RN3 = CDec((TEMP_c(pI, N) + TEMP_c(pK, N)) / 2)
 
                                     ' Case 2 mirrors Case 1 with the buffers swapped: it steps
                                     ' down when the cell is above the envelope midpoint and up
                                     ' when it is at or below it.
-                                    If CDbl(BestVal) > (TEMP_1(CInt(RN3)) + TEMP_s(CInt(RN3))) / 2 Then
+                                    If CDbl(FirstValue) > (EnvelopeMax(CInt(RN3)) + EnvelopeMin(CInt(RN3))) / 2 Then
 
                                         If CheckBox3.Checked = False Then
                                             VAR = Val(CStr(randomObject.Next(0, CInt(5 / (1 + (0.5 * GG))))) + "." + CStr(randomObject.Next(0, CInt((5 / (1 + (0.5 * GG))) * 100)))) 'lienar tx
@@ -623,7 +623,7 @@ Partial Public Class GAGeneration
                                         TEMP_2(I, N) = CDbl(RN3)
                                     End If
 
-                                    If CDbl(BestVal) <= (TEMP_1(CInt(RN3)) + TEMP_s(CInt(RN3))) / 2 Then
+                                    If CDbl(FirstValue) <= (EnvelopeMax(CInt(RN3)) + EnvelopeMin(CInt(RN3))) / 2 Then
 
                                         If CheckBox3.Checked = False Then
                                             VAR = Val(CStr(randomObject.Next(0, CInt(5 / (1 + (0.5 * GG))))) + "." + CStr(randomObject.Next(0, CInt((5 / (1 + (0.5 * GG))) * 100)))) 'lienar tx
@@ -675,21 +675,21 @@ Partial Public Class GAGeneration
 
                 Case 1
                     For I = 0 To PopSize
-                        If temp1(I) < c Then
-                            c = temp1(I)
+                        If Scores1(I) < c Then
+                            c = Scores1(I)
                             BESTIND = I
                         End If
                     Next I
-                    DrawBest = CDec(temp1(BESTIND))
+                    DrawBest = CDec(Scores1(BESTIND))
 
                 Case 2
                     For I = 0 To PopSize
-                        If temp2(I) < c Then
-                            c = temp2(I)
+                        If Scores2(I) < c Then
+                            c = Scores2(I)
                             BESTIND = I
                         End If
                     Next I
-                    DrawBest = CDec(temp2(BESTIND))
+                    DrawBest = CDec(Scores2(BESTIND))
             End Select
 
 
@@ -702,14 +702,14 @@ Partial Public Class GAGeneration
                 Case 1
 
                     For I = 0 To PopSize
-                        d = CDbl(d) + temp1(I)
+                        d = CDbl(d) + Scores1(I)
                     Next I
                     ' The average is over PopSize + 1 individuals, e.g. 100 when PopSize is 99.
                     DrawAverage = d / (PopSize + 1)
 
                 Case 2
                     For I = 0 To PopSize
-                        d = CDbl(d) + temp2(I)
+                        d = CDbl(d) + Scores2(I)
                     Next I
                     DrawAverage = d / (PopSize + 1)
             End Select
@@ -717,18 +717,18 @@ Partial Public Class GAGeneration
 
             ' ReDim allocates a new array each generation, so an array handed out by an earlier
             ' report is not written to again.
-            ReDim GrawBestGen(PS)
+            ReDim DrawBestGen(PS)
 
             Select Case Algorithm
 
                 Case 1
                     For K = 0 To PS
-                        GrawBestGen(K) = CDec(TEMP_2(BESTIND, K))
+                        DrawBestGen(K) = CDec(TEMP_2(BESTIND, K))
                     Next K
 
                 Case 2
                     For K = 0 To PS
-                        GrawBestGen(K) = CDec(TEMP_c(BESTIND, K))
+                        DrawBestGen(K) = CDec(TEMP_c(BESTIND, K))
                     Next K
             End Select
 
@@ -743,8 +743,8 @@ Partial Public Class GAGeneration
             If BackgroundWorker1.CancellationPending = True Then
                 e.Cancel = True
 
-                LA = MsgBox("The evolution was calceled. Can you save the best solution from last generation?", MsgBoxStyle.YesNo + MsgBoxStyle.Question)
-                If LA = vbYes Then
+                Answer = MsgBox("The evolution was calceled. Can you save the best solution from last generation?", MsgBoxStyle.YesNo + MsgBoxStyle.Question)
+                If Answer = vbYes Then
                     With DataGridView2
 
                         Select Case Algorithm
@@ -826,7 +826,7 @@ Partial Public Class GAGeneration
 
     Private Sub BackgroundWorker1_ProgressChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ProgressChangedEventArgs) Handles BackgroundWorker1.ProgressChanged
         Dim J, T As Integer
-        Dim Best() As Decimal = GrawBestGen
+        Dim Best() As Decimal = DrawBestGen
         Chart3.Series(0).Points.AddXY(GG, DrawBest)
         Chart3.Series(1).Points.AddXY(GG, DrawAverage)
         ' Each segment is drawn from its position in the best individual, up to its first empty cell.

@@ -13,11 +13,11 @@ Partial Public Class GAGeneration
         Dim i As Integer
         Dim g As Integer
         Dim h As Integer
-        ' e1 is the last column index, one less than the segment length typed in TextBox1.
-        Dim e1 As Integer = CDbl(TextBox1.Text) - 1
+        ' LastColumn is the last column index, one less than the segment length typed in TextBox1.
+        Dim LastColumn As Integer = CDbl(TextBox1.Text) - 1
         DataGridView1.Columns.Clear()
         Dim n As Integer
-        For i = 0 To e1
+        For i = 0 To LastColumn
             Me.DataGridView1.Columns.Add("N " & CStr(i + 1), "N " & CStr(i + 1))
         Next
         n = 0
@@ -37,10 +37,10 @@ Partial Public Class GAGeneration
                     If .Rows(i).Cells(g).Value > 0 Then
                         Me.DataGridView1.Rows(n).Cells(h).Value = (.Rows(i).Cells(g).Value * 1)
                         h = h + 1
-                        ' A row is full after e1 + 1 values, and the next values go into a freshly
+                        ' A row is full after LastColumn + 1 values, and the next values go into a freshly
                         ' added row. Example: length 3 and 7 positive values give rows of 3 and 3,
                         ' and a third row holding 1 value.
-                        If h = e1 + 1 Then
+                        If h = LastColumn + 1 Then
                             n = n + 1
                             Me.DataGridView1.Rows.Add()
                             h = 0

@@ -12,7 +12,7 @@ Partial Public Class GAGeneration
 
         Me.Cursor = Cursors.WaitCursor
 
-        Dim d, avg_value As Object
+        Dim d, FirstValue As Object
         Dim z As Integer
         Dim run_number As Integer
         Dim Solution_Name As String
@@ -39,9 +39,9 @@ Partial Public Class GAGeneration
 
             'normalizacia
             If Me.DataGridView2.Rows.Item(0).Cells(0).Value > 0 Then
-                avg_value = Math.Abs(Me.DataGridView2.Rows.Item(0).Cells(0).Value)
+                FirstValue = Math.Abs(Me.DataGridView2.Rows.Item(0).Cells(0).Value)
                 For z = 0 To Me.DataGridView2.Rows.Count - 1
-                    Me.DataGridView2.Rows.Item(z).Cells(0).Value = Me.DataGridView2.Rows.Item(z).Cells(0).Value - avg_value
+                    Me.DataGridView2.Rows.Item(z).Cells(0).Value = Me.DataGridView2.Rows.Item(z).Cells(0).Value - FirstValue
                 Next
 
             End If
@@ -311,7 +311,7 @@ Partial Public Class GAGeneration
 
         Me.Cursor = Cursors.WaitCursor
 
-        Dim j, z, counter2 As Integer
+        Dim j, z, RemovedSegments As Integer
         Dim pomocna As Boolean
 
         With Me.DataGridView1
@@ -334,7 +334,7 @@ Partial Public Class GAGeneration
                     ' Stepping back re-checks the row that moved up into index j after the
                     ' removal.
                     j = j - 1
-                    counter2 = counter2 + 1
+                    RemovedSegments = RemovedSegments + 1
 
                 End If
             Next
@@ -342,7 +342,7 @@ Partial Public Class GAGeneration
         End With
 
         Me.Cursor = Cursors.Default
-        MsgBox("The process was finished." & vbNewLine & "(" & counter2 & " segment(s) was removed.)", MsgBoxStyle.Information)
+        MsgBox("The process was finished." & vbNewLine & "(" & RemovedSegments & " segment(s) was removed.)", MsgBoxStyle.Information)
     End Sub
 
     ''' <summary>
@@ -356,7 +356,7 @@ Partial Public Class GAGeneration
 
         Me.Cursor = Cursors.WaitCursor
         Dim s As String
-        Dim j, z, w, k, counter2, counter3 As Integer
+        Dim j, z, w, k, RemovedSegments, RepairedPoints As Integer
 
         Dim pomocna As Boolean
 
@@ -379,7 +379,7 @@ Partial Public Class GAGeneration
 
                     .Rows.RemoveAt(j)
                     j = j - 1
-                    counter2 = counter2 + 1
+                    RemovedSegments = RemovedSegments + 1
 
                 End If
             Next
@@ -406,9 +406,9 @@ Partial Public Class GAGeneration
                                 ' After the shift the last cell is blanked, so the row length
                                 ' stays the same and the freed slot reads as empty.
                                 .Rows.Item(j).Cells(.Columns.Count - 1).Value = Nothing
-                                ' counter3 counts dropped values, and counter2 counts removed
+                                ' RepairedPoints counts dropped values, and RemovedSegments counts removed
                                 ' rows.
-                                counter3 = counter3 + 1
+                                RepairedPoints = RepairedPoints + 1
 
                             End If
                         End If
@@ -420,7 +420,7 @@ Partial Public Class GAGeneration
         End With
 
         Me.Cursor = Cursors.Default
-        MsgBox("The process was finished." & vbNewLine & "(" & counter3 & " point(s) was repaired and " & counter2 & " segment(s) was removed.)", MsgBoxStyle.Information)
+        MsgBox("The process was finished." & vbNewLine & "(" & RepairedPoints & " point(s) was repaired and " & RemovedSegments & " segment(s) was removed.)", MsgBoxStyle.Information)
 
     End Sub
 
@@ -493,11 +493,11 @@ Partial Public Class GAGeneration
         If Me.ListBox1.Items.Count > 0 Then
             ' The list index is also the DataGridView3 column index. Button18 adds a list item and
             ' a column together, and Button21 removes both at the same index.
-            Dim ab As Integer = Me.ListBox1.SelectedIndex
+            Dim SolutionIndex As Integer = Me.ListBox1.SelectedIndex
             Dim w, j As Integer
             Dim l As Decimal
 
-            Me.TextBox8.Text = ab
+            Me.TextBox8.Text = SolutionIndex
 
             With Me.Chart6.Series.Item(0).Points
                 .Clear()
@@ -515,7 +515,7 @@ Partial Public Class GAGeneration
                         ElseIf Me.DataGridView1.Rows.Item(j).Cells(w).Value > 0 Or Me.DataGridView1.Rows.Item(j).Cells(w).Value <> "" Then
                             ' X is this solution's stored value for the row plus the cell
                             ' position, so a stored 12 puts cells 0 to 3 at x = 12 to 15.
-                            If Me.DataGridView3.Rows.Item(j).Cells(ab).Value <> "" Then .AddXY(Me.DataGridView3.Rows.Item(j).Cells(ab).Value + (w), Me.DataGridView1.Rows.Item(j).Cells(w).Value)
+                            If Me.DataGridView3.Rows.Item(j).Cells(SolutionIndex).Value <> "" Then .AddXY(Me.DataGridView3.Rows.Item(j).Cells(SolutionIndex).Value + (w), Me.DataGridView1.Rows.Item(j).Cells(w).Value)
                         End If
 
                         ' Resetting l to 0 is what makes a failed conversion on the next cell read

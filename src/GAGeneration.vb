@@ -71,10 +71,10 @@ Partial Public Class GAGeneration
 
     ''' <summary>
     ''' Class-level Dim fields are Private. The numbers start at 0 and the arrays start as Nothing,
-    ''' so indexing GrawBestGen or RndColor before a ReDim throws a NullReferenceException.
+    ''' so indexing DrawBestGen or RndColor before a ReDim throws a NullReferenceException.
     ''' </summary>
     Dim GG As Integer
-    Dim GrawBestGen() As Decimal
+    Dim DrawBestGen() As Decimal
     Dim DrawBest As Decimal
     Dim DrawAverage As Decimal
     Dim Prep As Integer

@@ -257,11 +257,11 @@ Public Class ViewSelectedRecession
 
         On Error Resume Next
 
-        Dim myi As String
+        Dim Answer As String
 
-        myi = MsgBox("Can you really detele unneeded recession curves.", MsgBoxStyle.YesNo)
+        Answer = MsgBox("Can you really detele unneeded recession curves.", MsgBoxStyle.YesNo)
 
-        If myi = vbYes Then
+        If Answer = vbYes Then
 
             Me.Cursor = Cursors.WaitCursor
 
@@ -272,7 +272,7 @@ Public Class ViewSelectedRecession
                 .Rows.Clear()
                 Form1.DataGridView6.Columns.Clear()
 
-                Dim iRowDGV2, iCol As Integer
+                Dim iRowDGV3, iCol As Integer
                 For iCol = 0 To DataGridView1.Rows.Count - 1
                     If DataGridView1.Rows(iCol).Cells(1).Value = "1" Then
                         .Rows.Add()
@@ -290,9 +290,9 @@ Public Class ViewSelectedRecession
                         ' curve is added (one data row plus the new row).
                         If .Rows.Count = 2 Then Form1.DataGridView6.Rows.Add(DataGridView3.Rows.Count - 1)
 
-                        For iRowDGV2 = 0 To Form1.DataGridView6.Rows.Count
-                            Form1.DataGridView6.Rows(iRowDGV2).Cells(Form1.DataGridView6.Columns.Count - 1).Value = _
-                                                                        DataGridView3.Rows(iRowDGV2).Cells(iCol).Value.ToString
+                        For iRowDGV3 = 0 To Form1.DataGridView6.Rows.Count
+                            Form1.DataGridView6.Rows(iRowDGV3).Cells(Form1.DataGridView6.Columns.Count - 1).Value = _
+                                                                        DataGridView3.Rows(iRowDGV3).Cells(iCol).Value.ToString
                         Next
 
                     End If
@@ -516,12 +516,12 @@ Public Class ViewSelectedRecession
 
             If Form1.DailyToolStripMenuItem.Checked Then daystep = 1 Else daystep = 7
 
-            Dim laststep As Date
+            Dim RowDate As Date
 
             ' The last row is the grid's new row and gets no date.
             For j = 0 To .Rows.Count - 2
-                laststep = startdate.AddDays(daystep * j)
-                .Rows(j).Cells(1).Value = laststep.ToShortDateString()
+                RowDate = startdate.AddDays(daystep * j)
+                .Rows(j).Cells(1).Value = RowDate.ToShortDateString()
             Next
 
             .ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.AutoSize
