@@ -40,13 +40,13 @@ Public Class CumulativeSliding
             Next
         End With
 
-        ' Label2 holds the 1-based number of the current curve, and every other handler reads it.
-        ' Series i, row i of DataGridView1 and column i of DataGridView2 all belong to curve i +
-        ' 1.
+        ' Label2 holds the 1-based number of the current curve, which the handlers that step, shift
+        ' or redraw the current curve read. Series i, row i of DataGridView1 and column i of
+        ' DataGridView2 all belong to curve i + 1.
         Label2.Text = 1
         With Chart4
             .Series.Clear()
-            For pom = 1 To DataGridView1.Rows.Count * 1
+            For pom = 1 To DataGridView1.Rows.Count
                 .Series.Add(pom)
                 .Series.Item(pom - 1).Color = Color.Blue
                 .Series.Item(pom - 1).ChartType = DataVisualization.Charting.SeriesChartType.Line
@@ -80,12 +80,12 @@ Public Class CumulativeSliding
         On Error Resume Next
         Dim a, b As Integer
         ' Moves to the previous curve. Nothing happens on curve 1.
-        If CDbl(Label2.Text) * 1 > 1 Then
+        If CDbl(Label2.Text) > 1 Then
             Me.Cursor = Cursors.WaitCursor
-            a = CDbl(Label2.Text) * 1
-            Label2.Text = CDbl(Label2.Text) * 1 - 1
+            a = CDbl(Label2.Text)
+            Label2.Text = CDbl(Label2.Text) - 1
             With DataGridView1
-                .FirstDisplayedScrollingRowIndex = CDbl(Label2.Text) * 1 - 1
+                .FirstDisplayedScrollingRowIndex = CDbl(Label2.Text) - 1
                 For b = 0 To .Rows.Count
                     .Rows.Item(b).Selected = False
                 Next
@@ -107,12 +107,12 @@ Public Class CumulativeSliding
         On Error Resume Next
         Dim a, b As Integer
         ' Moves to the next curve. Nothing happens on the last curve.
-        If CDbl(Label2.Text) * 1 < DataGridView1.Rows.Count Then
+        If CDbl(Label2.Text) < DataGridView1.Rows.Count Then
             Me.Cursor = Cursors.WaitCursor
-            a = CDbl(Label2.Text) * 1
-            Label2.Text = CDbl(Label2.Text) * 1 + 1
+            a = CDbl(Label2.Text)
+            Label2.Text = CDbl(Label2.Text) + 1
             With DataGridView1
-                .FirstDisplayedScrollingRowIndex = CDbl(Label2.Text) * 1 - 1
+                .FirstDisplayedScrollingRowIndex = CDbl(Label2.Text) - 1
                 For b = 0 To .Rows.Count
                     .Rows.Item(b).Selected = False
                 Next
@@ -362,7 +362,7 @@ Public Class CumulativeSliding
         b = e.RowIndex
         ' The previous current curve number is read before Label2 is overwritten. Swapping these
         ' steps would leave the old curve red.
-        a = CDbl(Label2.Text) * 1
+        a = CDbl(Label2.Text)
         Label2.Text = b + 1
 
         With DataGridView1

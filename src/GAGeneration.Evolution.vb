@@ -347,7 +347,7 @@ Partial Public Class GAGeneration
                             ' search runs over the whole population, and if no bound exceeds x,
                             ' pI keeps its value from the previous child.
                             If RANGE1(J) > x Then
-                                pI = CInt(J - 1)
+                                pI = J - 1
                                 Exit For
 
                             End If
@@ -355,7 +355,7 @@ Partial Public Class GAGeneration
                         For J = 1 To PopSize
 
                             If RANGE1(J) > f Then
-                                pK = CInt(J - 1)
+                                pK = J - 1
                                 Exit For
 
                             End If
@@ -523,7 +523,7 @@ Partial Public Class GAGeneration
                         For J = 1 To PopSize
 
                             If RANGE2(J) > x Then
-                                pI = CInt(J - 1)
+                                pI = J - 1
                                 Exit For
 
                             End If
@@ -531,7 +531,7 @@ Partial Public Class GAGeneration
                         For J = 1 To PopSize
 
                             If RANGE2(J) > f Then
-                                pK = CInt(J - 1)
+                                pK = J - 1
                                 Exit For
 
                             End If

@@ -37,9 +37,9 @@ Partial Public Class GAGeneration
                     If .Rows(i).Cells(g).Value > 0 Then
                         Me.DataGridView1.Rows(n).Cells(h).Value = (.Rows(i).Cells(g).Value * 1)
                         h = h + 1
-                        ' A row is full after LastColumn + 1 values, and the next values go into a freshly
-                        ' added row. Example: length 3 and 7 positive values give rows of 3 and 3,
-                        ' and a third row holding 1 value.
+                        ' A row is full after LastColumn + 1 values, and the next values go into a
+                        ' freshly added row. Example: length 3 and 7 positive values give rows of 3
+                        ' and 3, and a third row holding 1 value.
                         If h = LastColumn + 1 Then
                             n = n + 1
                             Me.DataGridView1.Rows.Add()
@@ -269,9 +269,7 @@ Partial Public Class GAGeneration
     End Sub
 
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
-        Dim i As String
-        i = MsgBox("Can you really clear table of selected recession parts?", MsgBoxStyle.Question + MsgBoxStyle.YesNo)
-        If i = vbYes Then
+        If MsgBox("Can you really clear table of selected recession parts?", MsgBoxStyle.Question + MsgBoxStyle.YesNo) = vbYes Then
             ' Removing all columns also removes all rows, so the segment table is emptied
             ' completely.
             Me.DataGridView1.Columns.Clear()
@@ -286,11 +284,9 @@ Partial Public Class GAGeneration
     End Sub
 
     Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
-        Dim Text As String
-        Text = MsgBox("Can you really cancel the evolution?", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.Critical)
         ' CancelAsync only requests cancellation. The worker stops only where it checks
         ' CancellationPending.
-        If Text = vbYes Then BackgroundWorker1.CancelAsync()
+        If MsgBox("Can you really cancel the evolution?", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.Critical) = vbYes Then BackgroundWorker1.CancelAsync()
     End Sub
 
     Private Sub RadioButton3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton3.CheckedChanged
@@ -357,12 +353,12 @@ Partial Public Class GAGeneration
         If RadioButton5.Checked = True Then
             ' Draws TextBox2 + 1 points, for i from 0 through TextBox2. RadioButton5 selects the
             ' hyperbolic form a / (1 + b*i). Example: a = 10, b = 0.5, i = 2 gives 5.
-            For i = 0 To (CDbl(TextBox2.Text) * 1)
+            For i = 0 To CDbl(TextBox2.Text)
                 Chart5.Series(0).Points.AddXY(i, (CDbl(TextBox4.Text) / (1 + (CDbl(TextBox7.Text) * i))))
             Next
         Else
             ' Exponential form a * exp(-b*i). Example: a = 10, b = 0.5, i = 2 gives about 3.68.
-            For i = 0 To (CDbl(TextBox2.Text) * 1)
+            For i = 0 To CDbl(TextBox2.Text)
                 Chart5.Series(0).Points.AddXY(i, (CDbl(TextBox4.Text) * Math.Exp(-CDbl(TextBox7.Text) * i)))
             Next
         End If
@@ -441,7 +437,7 @@ Partial Public Class GAGeneration
         DBox.Title = "Save Graph"
         DBox.FileName = ""
         DBox.ShowDialog()
-        Format = System.IO.Path.GetExtension(DBox.FileName.ToString)
+        Format = System.IO.Path.GetExtension(DBox.FileName)
         ' A cancelled dialog leaves FileName empty, and nothing is saved.
         If DBox.FileName = "" Then Exit Sub
         Me.Cursor = Cursors.WaitCursor

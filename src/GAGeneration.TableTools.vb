@@ -114,7 +114,7 @@ Partial Public Class GAGeneration
             ' That skips the histogram, but the charts are still swapped below.
             Dim interval_count As Integer = InputBox("Insert the interval count.", , 10)
 
-            If interval_count * 1 > 0 Then
+            If interval_count > 0 Then
 
                 ' These start values mean max_value is never below 0 and min_value is never above
                 ' 1000000.
@@ -263,7 +263,7 @@ Partial Public Class GAGeneration
         ' changes nothing and shows no message.
         threshold_value = InputBox("Insert threshold level value.", , 0)
 
-        If threshold_value * 1 > 0 Then
+        If threshold_value > 0 Then
 
             With Me.DataGridView1
 
@@ -406,8 +406,8 @@ Partial Public Class GAGeneration
                                 ' After the shift the last cell is blanked, so the row length
                                 ' stays the same and the freed slot reads as empty.
                                 .Rows.Item(j).Cells(.Columns.Count - 1).Value = Nothing
-                                ' RepairedPoints counts dropped values, and RemovedSegments counts removed
-                                ' rows.
+                                ' RepairedPoints counts dropped values, and RemovedSegments counts
+                                ' removed rows.
                                 RepairedPoints = RepairedPoints + 1
 
                             End If
@@ -594,7 +594,7 @@ Partial Public Class GAGeneration
 
         s.ShowDialog()
 
-        imgSuf = System.IO.Path.GetExtension(s.FileName.ToString)
+        imgSuf = System.IO.Path.GetExtension(s.FileName)
 
         ' A cancelled dialog leaves FileName empty, so nothing is saved.
         If s.FileName <> "" Then
