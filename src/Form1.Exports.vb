@@ -67,7 +67,7 @@ Partial Public Class Form1
 
             ' Label194 holds a 1-based row number in DataGridView7. The date in that row is where
             ' the result dates start.
-            CisloKrivky = CDbl(SingleParameterCalibration.Label194.Text) * 1
+            CisloKrivky = CDbl(SingleParameterCalibration.Label194.Text)
 
             StartTemp = CDate(Me.DataGridView7.Rows(CisloKrivky - 1).Cells(0).Value)
 
@@ -499,7 +499,7 @@ Partial Public Class Form1
             ZaciatocnyRiadok = 0
             ' Read before TextBox2 is reset to 100 below. If rainfall was loaded above, it already
             ' holds 100.
-            KonecnyRiadok = CDbl(Me.TextBox2.Text) * 1
+            KonecnyRiadok = CDbl(Me.TextBox2.Text)
             Me.TextBox2.Text = 100
             Me.DrawGraph()
             Me.HScrollBar1.Minimum = 1
